@@ -1,0 +1,36 @@
+Public Class Lsizebnset
+
+    Private Sub btnbn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbn.Click
+
+        ' Enabled even on cancel, so Button4 may pass an empty or earlier path.
+        Button4.Enabled = True
+        Dim file As New OpenFileDialog
+
+        file = New OpenFileDialog
+        file.Title = "L Size Banner AD"
+        file.InitialDirectory = "d:\channelHD\Lsizebanner\"
+        file.Filter = "Image Files(*.swf)|*.swf"
+        If file.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            TextBox1.Text = file.FileName
+        End If
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Me.Hide()
+        Crawlersettings.Show()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ' Hidden, not closed, so the default instance keeps TextBox1's path when shown again.
+        Me.Hide()
+        Crawlersettings.txtbn.Text = TextBox1.Text
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub Lsizebnset_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+End Class
