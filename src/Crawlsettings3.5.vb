@@ -251,7 +251,7 @@ ENDIF1:
         crawl2.Close()
         crawl4.Close()
         clockDigital.Close()
-        SpLogo.Close()
+        spotad1.Close()
         Scoreboard.Close()
 
 

@@ -323,15 +323,15 @@ Partial Public Class Filmscreen
             crawl4.Show()
             crawl4.Timer8.Enabled = True
         End If
-        If PlayControl.Label9.Text = "SpLogo" Then
-            SpLogo.Show()
+        If PlayControl.Label9.Text = "spotad1" Then
+            spotad1.Show()
         End If
         If PlayControl.Label12.Text = "Scoreboard" Then
             Scoreboard.Show()
         End If
 
 
-        ' crawl3 mode wins over the settings above: crawl2, crawl4, SpLogo and Scoreboard may have
+        ' crawl3 mode wins over the settings above: crawl2, crawl4, spotad1 and Scoreboard may have
         ' been shown in this same tick, and they are closed here.
         If PlayControl.Label7.Text = "crawl3" Then
             ' The numeric text in ListBox47 is added as a number, e.g. "100" gives a Left of 300;
@@ -344,7 +344,7 @@ Partial Public Class Filmscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             crawl3.Timer12.Enabled = True
         Else

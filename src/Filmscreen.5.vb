@@ -260,7 +260,7 @@ Partial Public Class Filmscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             crawl3.Timer12.Enabled = True
         Else

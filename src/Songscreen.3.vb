@@ -129,7 +129,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             ' Each slot has its own follow-on timer; a match on Label27 starts Timer8.
@@ -207,7 +207,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer9.Enabled = True
@@ -283,7 +283,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer10.Enabled = True
@@ -360,7 +360,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer11.Enabled = True
@@ -438,7 +438,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer14.Enabled = True
@@ -514,7 +514,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer15.Enabled = True
@@ -590,7 +590,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer16.Enabled = True
@@ -666,7 +666,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer17.Enabled = True
@@ -742,7 +742,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer18.Enabled = True
@@ -819,7 +819,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer20.Enabled = True
@@ -895,7 +895,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer21.Enabled = True
@@ -973,7 +973,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer22.Enabled = True
@@ -1049,7 +1049,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer23.Enabled = True
@@ -1125,7 +1125,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer24.Enabled = True
@@ -1201,7 +1201,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer25.Enabled = True
@@ -1278,7 +1278,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             ChLogo.Close()
             Timer26.Enabled = True

@@ -151,7 +151,7 @@ Partial Public Class Songscreen
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
             crawl3.Timer12.Enabled = True
 

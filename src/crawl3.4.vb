@@ -620,8 +620,8 @@ Partial Public Class crawl3
         If PlayControl.Label8.Text = "clockDigital" Then
             clockDigital.Show()
         End If
-        If PlayControl.Label9.Text = "SpLogo" Then
-            SpLogo.Show()
+        If PlayControl.Label9.Text = "spotad1" Then
+            spotad1.Show()
         End If
         If PlayControl.Label12.Text = "Scoreboard" Then
             Scoreboard.Show()
@@ -666,7 +666,7 @@ Partial Public Class crawl3
             crawl2.Close()
             crawl4.Close()
             clockDigital.Close()
-            SpLogo.Close()
+            spotad1.Close()
             Scoreboard.Close()
 
             ' Shrinks the screen back to 1093x627, 200 px right of the position held in its

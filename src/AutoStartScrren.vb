@@ -1,0 +1,3 @@
+Public Class AutoStartScrren
+
+End Class

@@ -1,0 +1,3 @@
+Public Class Azanscreen
+
+End Class

@@ -1,0 +1,3 @@
+Public Class BreackScreen
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ChannelLogosetimage
+
+End Class

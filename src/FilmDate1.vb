@@ -1,0 +1,3 @@
+Public Class FilmDate1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class PlayControl
+
+End Class

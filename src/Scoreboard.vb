@@ -1,0 +1,3 @@
+Public Class Scoreboard
+
+End Class

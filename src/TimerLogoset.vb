@@ -1,0 +1,3 @@
+Public Class TimerLogoset
+
+End Class

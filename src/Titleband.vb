@@ -1,0 +1,3 @@
+Public Class Titleband
+
+End Class

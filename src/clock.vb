@@ -1,0 +1,3 @@
+Public Class clock
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmmain2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmmain3
+
+End Class

@@ -1,0 +1,3 @@
+Public Class schedulescreen
+
+End Class

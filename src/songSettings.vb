@@ -1,0 +1,3 @@
+Public Class songSettings
+
+End Class
