@@ -11,6 +11,9 @@ Public MustInherit Class Harness
     Implements IDisposable
 
     Protected ReadOnly Work As String
+    ' The texts of the message boxes the program showed; each was answered with its default button.
+    Protected ReadOnly Messages As New List(Of String)
+    Private WithEvents Answerer As New System.Windows.Forms.Timer() With {.Interval = 50, .Enabled = True}
 
     Protected Sub New()
         Thread.CurrentThread.CurrentCulture = New CultureInfo("en-US")
@@ -46,6 +49,31 @@ Public MustInherit Class Harness
         Next
     End Sub
 
+    ' A modal message box or file dialog would stop a test: the answerer closes it (its default button, or
+    ' Cancel) from inside its own message loop.
+    Private Sub Answerer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Answerer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso f.GetType().Assembly Is GetType(Form).Assembly Then
+                Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ' Writes a silent WAV file of the given length (8 kHz, 8-bit mono): the media player stand-in plays it
+    ' for that long.
+    Protected Function Wave(ByVal name As String, ByVal seconds As Double) As String
+        Dim file As String = Path.Combine(Work, name)
+        Dim size As Integer = CInt(8000 * seconds)
+        Using w As New BinaryWriter(System.IO.File.Create(file))
+            w.Write("RIFF".ToCharArray()) : w.Write(36 + size) : w.Write("WAVEfmt ".ToCharArray())
+            w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(1)) : w.Write(8000) : w.Write(8000) : w.Write(CShort(1)) : w.Write(CShort(8))
+            w.Write("data".ToCharArray()) : w.Write(size) : w.Write(Enumerable.Repeat(CByte(128), size).ToArray())
+        End Using
+        Return file
+    End Function
+
     ' Raises an event of a control or timer as Windows Forms does: On<name>(EventArgs.Empty).
     Protected Shared Sub Raise(ByVal target As Object, Optional ByVal name As String = "Click")
         target.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, New Type() {GetType(EventArgs)}, Nothing).Invoke(target, New Object() {EventArgs.Empty})
@@ -66,6 +94,7 @@ Public MustInherit Class Harness
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Answerer.Dispose()
         ResetForms()
         Directory.SetCurrentDirectory(Path.GetTempPath())
         Try
