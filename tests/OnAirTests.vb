@@ -56,12 +56,47 @@ Public Class OnAirTests
     Public Sub Spotad1LoopsItsTwoItemList()
         Dim a As String = Wave("a.wav", 0.3), c As String = Wave("b.wav", 0.3)
         File.WriteAllLines(Data("spotad1\spotad1.txt"), {a, c})
+        File.WriteAllText(Data("spotad1\spotad1width.txt"), "320") : File.WriteAllText(Data("spotad1\spotad1height.txt"), "240")
+        File.WriteAllText(Data("spotad1\LPosspotad1.txt"), "20") : File.WriteAllText(Data("spotad1\Tposspotad1.txt"), "30")
+        File.WriteAllText(Data("spotad1\trans.txt"), "0.8") : File.WriteAllText(Data("spotad1\sound.txt"), "1")
         Dim f As spotad1 = Forms.spotad1
         f.Show()
         Assert.True(PumpUntil(Function() Not f.Timer1.Enabled, 2))
-        Assert.Equal(New Rectangle(20, 20, 320, 240), f.Bounds)
+        Assert.Equal(New Rectangle(20, 30, 320, 240), f.Bounds)
+        Assert.Equal(0.8, f.Opacity, 2)
+        Assert.True(PumpUntil(Function() f.AxWindowsMediaPlayer1.settings.mute, 1))
         Assert.Equal(a, f.AxWindowsMediaPlayer1.URL)
         Assert.True(PumpUntil(Function() f.AxWindowsMediaPlayer1.URL = c, 3))
         Assert.True(PumpUntil(Function() f.AxWindowsMediaPlayer1.URL = a, 3))
+    End Sub
+
+    <Fact>
+    Public Sub EmergencyVideoInterruptsTheSongPlayoutAndResumesItAtTheSavedItem()
+        Dim a As String = Wave("a.wav", 0.3), b As String = Wave("b.wav", 5), em As String = Wave("em.wav", 0.3)
+        File.WriteAllLines(Data("Songlist\Date" & Today.Day & "\Playlist1.txt"), {a, b})
+        File.WriteAllLines(Data("Songlist\Date" & Today.Day & "\songname1.txt"), {"Morning songs"})
+        Dim song As Songscreen = Forms.Songscreen
+        song.Show()
+        song.Timer1.Enabled = True
+        Assert.True(PumpUntil(Function() song.AxWindowsMediaPlayer1.URL = b AndAlso Val(song.Label21.Text) > 0.3, 5))
+
+        Dim s As emerVideoSettings = Forms.emerVideoSettings
+        s.Show()
+        s.ListBox1.Items.Add(em)
+        Raise(s.Button2)
+        Assert.Equal({em}, File.ReadAllLines(Data("Emergency video\Playlist1.txt")))
+        Raise(s.Button21)
+        Assert.True(song.IsDisposed)
+        Assert.Equal("1", File.ReadAllText(Data("song prev position\Lfileno.txt")).Trim())
+        Dim v As EmerVideoScreen = Forms.EmerVideoScreen
+        Assert.True(v.Visible)
+        Assert.True(PumpUntil(Function() v.AxWindowsMediaPlayer1.URL = em, 2))
+
+        ' At the end of its list the song playout resumes at the saved item and position.
+        Assert.True(PumpUntil(Function() v.IsDisposed, 3))
+        Dim back As Songscreen = Forms.Songscreen
+        Assert.True(back.Visible)
+        Assert.True(PumpUntil(Function() back.AxWindowsMediaPlayer1.URL = b, 3))
+        Assert.True(back.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition > 0.3)
     End Sub
 End Class
