@@ -678,6 +678,7 @@ Partial Class crawl1
         Me.lg2pos.Name = "lg2pos"
         Me.lg2pos.Size = New System.Drawing.Size(49, 25)
         Me.lg2pos.TabIndex = 182
+        Me.TrackBar10.Maximum = 1280
         Me.lg2pos.Text = "867"
         Me.lg2pos.Visible = False
         '
@@ -700,6 +701,7 @@ Partial Class crawl1
         Me.scpos.Name = "scpos"
         Me.scpos.Size = New System.Drawing.Size(44, 25)
         Me.scpos.TabIndex = 180
+        Me.TrackBar4.Maximum = 1280
         Me.scpos.Text = "70"
         Me.scpos.Visible = False
         '
@@ -776,7 +778,6 @@ Partial Class crawl1
         '
         Me.TrackBar10.BackColor = System.Drawing.Color.Red
         Me.TrackBar10.Location = New System.Drawing.Point(826, 64)
-        Me.TrackBar10.Maximum = 1280
         Me.TrackBar10.Name = "TrackBar10"
         Me.TrackBar10.Size = New System.Drawing.Size(108, 45)
         Me.TrackBar10.TabIndex = 172
@@ -877,7 +878,6 @@ Partial Class crawl1
         '
         Me.TrackBar4.BackColor = System.Drawing.Color.Red
         Me.TrackBar4.Location = New System.Drawing.Point(465, 64)
-        Me.TrackBar4.Maximum = 1280
         Me.TrackBar4.Name = "TrackBar4"
         Me.TrackBar4.Size = New System.Drawing.Size(110, 45)
         Me.TrackBar4.TabIndex = 161

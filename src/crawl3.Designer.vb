@@ -711,6 +711,7 @@ Partial Class crawl3
         Me.scpos.Name = "scpos"
         Me.scpos.Size = New System.Drawing.Size(44, 25)
         Me.scpos.TabIndex = 180
+        Me.TrackBar4.Maximum = 1024
         Me.scpos.Text = "70"
         Me.scpos.Visible = False
         '
@@ -899,7 +900,6 @@ Partial Class crawl3
         '
         Me.TrackBar4.BackColor = System.Drawing.Color.Red
         Me.TrackBar4.Location = New System.Drawing.Point(465, 64)
-        Me.TrackBar4.Maximum = 1024
         Me.TrackBar4.Name = "TrackBar4"
         Me.TrackBar4.Size = New System.Drawing.Size(110, 45)
         Me.TrackBar4.TabIndex = 161
