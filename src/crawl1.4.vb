@@ -411,6 +411,7 @@ Partial Public Class crawl1
         End If
 
         Label18.Text = ListBox47.Text
+        ListBox3.SelectedIndex = "0"
         Label19.Text = ListBox3.Text
         ' The window is 2 px taller than PictureBox9.
         n = 2 + PictureBox9.Height

@@ -1,0 +1,71 @@
+Imports Mono.Data.Sqlite
+
+Public Class CrawlTests
+    Inherits Harness
+
+    ' Inserts records into tblContacts of a crawler database as the settings forms' Save writes them:
+    ' FirstName banner, Surname its height, Address1/Address2 company clip and top, Address3/Postcode
+    ' crawl picture and top, Phone/Email left logo and left, ex1/ex2 right logo and left, ex3-ex5 width,
+    ' height, left, ex6 speed, ex7 banner left, ex8 auto position, ex9 step interval, ex10 motion style,
+    ' ex11 transparency ("0" = no medium).
+    Private Sub Insert(ByVal db As String, ByVal ParamArray rows As String()())
+        Dim names As String() = {"FirstName", "Surname", "Address1", "Address2", "Address3", "Postcode", "Phone", "Email", "ex1", "ex2", "ex3", "ex4", "ex5", "ex6", "ex7", "ex8", "ex9", "ex10", "ex11"}
+        Using con As New SqliteConnection("Data Source=" & Data("Data\" & db))
+            con.Open()
+            For Each row As String() In rows
+                Using cmd As New SqliteCommand("insert into tblContacts (" & String.Join(", ", names) & ") values (" & String.Join(", ", names.Select(Function(n) "@" & n)) & ")", con)
+                    For i As Integer = 0 To names.Length - 1
+                        cmd.Parameters.AddWithValue("@" & names(i), row(i))
+                    Next
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    ' A crawl picture of the given width.
+    Private Function Picture(ByVal name As String, ByVal width As Integer) As String
+        Dim file As String = Path.Combine(Work, name)
+        Using b As New Drawing.Bitmap(width, 70)
+            b.Save(file, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return file
+    End Function
+
+    ' A scrolling crawl record: picture, top 70, canvas 1280 x 140, speed 6 px per 10 ms, placed from the
+    ' crawlpos files (auto position off).
+    Private Function CrawlRecord(ByVal picture As String) As String()
+        Return {"0", "140", "0", "0", picture, "70", "0", "0", "0", "1122", "1280", "140", "0", "6", "0", "0", "10", "0", "1"}
+    End Function
+
+    ' Steps the crawl timer until the picture has left the screen.
+    Private Shared Function Scroll(ByVal timer As System.Windows.Forms.Timer) As Boolean
+        For i As Integer = 1 To 1000
+            If Not timer.Enabled Then Return True
+            Tick(timer)
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub Crawl1PlaysTheNextRecordAfterTheFirstAndSavesItsPosition()
+        Dim first As String = Picture("first.png", 200), second As String = Picture("second.png", 300)
+        Insert("AddressBook.mdb", CrawlRecord(first), CrawlRecord(second))
+        Dim form As crawl1 = Forms.crawl1
+        form.Show()
+        Tick(form.Timer8)
+        Tick(form.Timer5)
+        Assert.Equal(first, form.txtsc.Text)
+        Assert.True(form.Timer3.Enabled)
+        Tick(form.Timer15)
+        Assert.Equal("1", File.ReadAllText(Data("data\datapos.txt")).Trim())
+        Assert.True(Scroll(form.Timer3))
+        Tick(form.Timer6)
+        Tick(form.Timer5)
+        Assert.Equal(second, form.txtsc.Text)
+        Assert.True(form.Timer3.Enabled)
+        Assert.Equal(578, form.Top)
+        Tick(form.Timer15)
+        Assert.Equal("2", File.ReadAllText(Data("data\datapos.txt")).Trim())
+    End Sub
+End Class
