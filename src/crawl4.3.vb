@@ -73,11 +73,11 @@ Partial Public Class crawl4
         End If
         ' Delete only marks the row. It is removed from the database when the adapter's Update
         ' processes that row.
-        ds.Tables("V").Rows(inc).Delete()
+        ds.Tables("crawl4").Rows(inc).Delete()
 
         MaxRows = MaxRows - 1
         inc = 0
-        da.Update(ds, "crawl2")
+        da.Update(ds, "crawl4")
         NavigateRecords()
         Label10.Text = MaxRows
         ' For example, deleting from three rows leaves MaxRows at 2, so inc moves from 0 to 1 and
@@ -130,7 +130,7 @@ Partial Public Class crawl4
             con.Open()
             ' The count comes from the DataSet in memory. Opening the connection above does not
             ' reload it.
-            MaxRows = ds.Tables("crawl2").Rows.Count
+            MaxRows = ds.Tables("crawl4").Rows.Count
             Label10.Text = MaxRows
             ' The new row is last, so position and total both show the count, for example 5 and 5
             ' after a fifth layout.
@@ -251,7 +251,7 @@ Partial Public Class crawl4
             banner.Visible = True
             compname.Visible = False
             Pic.Visible = False
-            AxWindowsMediaPlayer3.Visible = False
+            AxWindowsMediaPlayer2.Visible = False
 
             AxWindowsMediaPlayer3.Visible = False
             banner.URL = fd.FileName
@@ -360,7 +360,7 @@ Partial Public Class crawl4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
-            MaxRows = ds.Tables("crawl2").Rows.Count
+            MaxRows = ds.Tables("crawl4").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows
 
@@ -421,7 +421,7 @@ Partial Public Class crawl4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
-            MaxRows = ds.Tables("crawl2").Rows.Count
+            MaxRows = ds.Tables("crawl4").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows
 
@@ -578,12 +578,12 @@ Partial Public Class crawl4
 
     Private Sub txtlg1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtlg1.TextChanged
         If txtlg1.Text = "0" Then
-            AxWindowsMediaPlayer3.Visible = False
+            AxWindowsMediaPlayer2.Visible = False
         Else
-            AxWindowsMediaPlayer3.Visible = True
+            AxWindowsMediaPlayer2.Visible = True
             banner.Visible = False
             AxWindowsMediaPlayer2.URL = txtlg1.Text
-            AxWindowsMediaPlayer3.Left = lg1pos.Text
+            AxWindowsMediaPlayer2.Left = lg1pos.Text
         End If
     End Sub
 
@@ -654,10 +654,10 @@ Partial Public Class crawl4
         fd.Filter = "Image Files(*.swf)|*.swf"
 
         If fd.ShowDialog() = DialogResult.OK Then
-            AxWindowsMediaPlayer3.Visible = True
+            AxWindowsMediaPlayer2.Visible = True
             AxWindowsMediaPlayer2.URL = fd.FileName
             txtlg1.Text = fd.FileName
-            AxWindowsMediaPlayer3.Left = lg1pos.Text
+            AxWindowsMediaPlayer2.Left = lg1pos.Text
         End If
     End Sub
 
@@ -689,9 +689,9 @@ Partial Public Class crawl4
     Private Sub TrackBar6_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar6.Scroll
         lg1pos.Text = TrackBar6.Value.ToString
         If lg1pos.Text = "0" Then
-            AxWindowsMediaPlayer3.Left = 0
+            AxWindowsMediaPlayer2.Left = 0
         Else
-            AxWindowsMediaPlayer3.Left = lg1pos.Text
+            AxWindowsMediaPlayer2.Left = lg1pos.Text
         End If
     End Sub
 

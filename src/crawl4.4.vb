@@ -31,7 +31,7 @@ Partial Public Class crawl4
         ' The text must parse as a whole number within TrackBar6's range, or the assignment
         ' throws.
         TrackBar6.Value = lg1pos.Text
-        AxWindowsMediaPlayer3.Left = lg1pos.Text
+        AxWindowsMediaPlayer2.Left = lg1pos.Text
     End Sub
     Private Sub cnpos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cnpos.TextChanged
         ' The text must parse as a whole number within TrackBar8's range, or the assignment
@@ -275,7 +275,7 @@ Partial Public Class crawl4
 
         banner.Visible = False
         Pic.Visible = False
-        AxWindowsMediaPlayer3.Visible = False
+        AxWindowsMediaPlayer2.Visible = False
         AxWindowsMediaPlayer3.Visible = False
 
 
@@ -754,7 +754,7 @@ Partial Public Class crawl4
     Private Sub Timer11_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer11.Tick
         banner.Visible = False
         compname.Visible = False
-        AxWindowsMediaPlayer3.Visible = False
+        AxWindowsMediaPlayer2.Visible = False
         AxWindowsMediaPlayer3.Visible = False
 
         ' This slides back 50 px per tick. From -1280 it takes 26 ticks to reach 20, then snaps to

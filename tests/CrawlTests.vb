@@ -68,4 +68,53 @@ Public Class CrawlTests
         Tick(form.Timer15)
         Assert.Equal("2", File.ReadAllText(Data("data\datapos.txt")).Trim())
     End Sub
+
+    <Fact>
+    Public Sub Crawl2PlaysTheNextBannerAfterTheFirstEndsAndSavesItsPosition()
+        Dim first As String = Wave("first.wav", 0.3), second As String = Wave("second.wav", 0.3)
+        Dim banner As Func(Of String, String()) = Function(medium) New String() {medium, "140", "0", "0", "0", "70", "0", "0", "0", "1122", "1280", "140", "0", "6", "0", "0", "10", "0", "1"}
+        Insert("crawl2.mdb", banner(first), banner(second))
+        Dim form As crawl2 = Forms.crawl2
+        form.Show()
+        Tick(form.Timer8)
+        Tick(form.Timer5)
+        Assert.Equal(first, form.banner.URL)
+        Assert.True(form.Timer2.Enabled)
+        Tick(form.Timer15)
+        Assert.Equal("1", File.ReadAllText(Data("data\datapos2.txt")).Trim())
+        Assert.True(PumpUntil(Function() form.banner.playState = WMPLib.WMPPlayState.wmppsStopped, 5))
+        form.Timer2.Enabled = False
+        Tick(form.Timer2)
+        Tick(form.Timer6)
+        Tick(form.Timer5)
+        Assert.Equal(second, form.banner.URL)
+        Assert.Equal(578, form.Top)
+        Tick(form.Timer15)
+        Assert.Equal("2", File.ReadAllText(Data("data\datapos2.txt")).Trim())
+    End Sub
+
+    <Fact>
+    Public Sub Crawl4PlaysTheNextRecordWithItsLogosInPlace()
+        Dim left As String = Wave("left.wav", 1), right As String = Wave("right.wav", 1)
+        Dim first As String() = CrawlRecord(Picture("first.png", 200)), second As String() = CrawlRecord(Picture("second.png", 300))
+        second(6) = left : second(7) = "100" : second(8) = right : second(9) = "1000"
+        Insert("crawl4.mdb", first, second)
+        Dim form As crawl4 = Forms.crawl4
+        form.Show()
+        Tick(form.Timer8)
+        Tick(form.Timer5)
+        Assert.Equal(first(4), form.txtsc.Text)
+        Tick(form.Timer15)
+        Assert.Equal("1", File.ReadAllText(Data("data\datapos4.txt")).Trim())
+        Assert.True(Scroll(form.Timer3))
+        Tick(form.Timer6)
+        Tick(form.Timer5)
+        Assert.Equal(second(4), form.txtsc.Text)
+        Assert.True(form.AxWindowsMediaPlayer2.Visible)
+        Assert.Equal(New Object() {left, 100}, New Object() {form.AxWindowsMediaPlayer2.URL, form.AxWindowsMediaPlayer2.Left})
+        Assert.True(form.AxWindowsMediaPlayer3.Visible)
+        Assert.Equal(New Object() {right, 1000}, New Object() {form.AxWindowsMediaPlayer3.URL, form.AxWindowsMediaPlayer3.Left})
+        Tick(form.Timer15)
+        Assert.Equal("2", File.ReadAllText(Data("data\datapos4.txt")).Trim())
+    End Sub
 End Class
