@@ -117,4 +117,31 @@ Public Class CrawlTests
         Tick(form.Timer15)
         Assert.Equal("2", File.ReadAllText(Data("data\datapos4.txt")).Trim())
     End Sub
+
+    <Fact>
+    Public Sub Crawl3PlaysTheNextRecordAndAfterTheLastComesBackToTheFirstAfterItsRollingTime()
+        Dim first As String = Picture("first.png", 200), second As String = Picture("second.png", 300)
+        Insert("crawl3.mdb", CrawlRecord(first), CrawlRecord(second))
+        Dim form As crawl3 = Forms.crawl3
+        form.Show()
+        Tick(form.Timer12)
+        Tick(form.Timer5)
+        Assert.Equal(first, form.txtsc.Text)
+        Assert.True(Scroll(form.Timer3))
+        Tick(form.Timer6)
+        Tick(form.Timer5)
+        Assert.Equal(second, form.txtsc.Text)
+        Assert.Equal("2", form.Label9.Text)
+        Assert.True(Scroll(form.Timer3))
+        Tick(form.Timer6)
+        Tick(form.Timer14)
+        Assert.Equal(1000, form.Top)
+        For i As Integer = 1 To CInt(form.Label22.Text)
+            Tick(form.Timer15)
+        Next
+        Assert.Equal(0, form.Top)
+        Tick(form.Timer7)
+        Tick(form.Timer5)
+        Assert.Equal(first, form.txtsc.Text)
+    End Sub
 End Class
