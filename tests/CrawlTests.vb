@@ -51,6 +51,7 @@ Public Class CrawlTests
     Public Sub Crawl1PlaysTheNextRecordAfterTheFirstAndSavesItsPosition()
         Dim first As String = Picture("first.png", 200), second As String = Picture("second.png", 300)
         Insert("AddressBook.mdb", CrawlRecord(first), CrawlRecord(second))
+        File.WriteAllText(Data("crawlpos\crawlposT1.txt"), "578")
         Dim form As crawl1 = Forms.crawl1
         form.Show()
         Tick(form.Timer8)
@@ -74,6 +75,7 @@ Public Class CrawlTests
         Dim first As String = Wave("first.wav", 0.3), second As String = Wave("second.wav", 0.3)
         Dim banner As Func(Of String, String()) = Function(medium) New String() {medium, "140", "0", "0", "0", "70", "0", "0", "0", "1122", "1280", "140", "0", "6", "0", "0", "10", "0", "1"}
         Insert("crawl2.mdb", banner(first), banner(second))
+        File.WriteAllText(Data("crawlpos2\crawlposT1.txt"), "578")
         Dim form As crawl2 = Forms.crawl2
         form.Show()
         Tick(form.Timer8)
@@ -143,5 +145,18 @@ Public Class CrawlTests
         Tick(form.Timer7)
         Tick(form.Timer5)
         Assert.Equal(first, form.txtsc.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Crawl4DeleteRemovesTheRecordFromItsOwnDatabase()
+        Insert("crawl4.mdb", CrawlRecord(Picture("first.png", 200)), CrawlRecord(Picture("second.png", 300)))
+        Dim form As crawl4 = Forms.crawl4
+        form.Show()
+        Raise(form.btnDelete)
+        Using con As New SqliteConnection("Data Source=" & Data("Data\crawl4.mdb"))
+            con.Open()
+            Assert.Equal(1L, New SqliteCommand("select count(*) from tblContacts", con).ExecuteScalar())
+        End Using
+        Assert.Equal("1", form.Label10.Text)
     End Sub
 End Class
