@@ -166,6 +166,11 @@ Partial Public Class Crawlersettings
     End Sub
 
     Private Sub btnBN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBN.Click
+        ' As in Crawlsettings1, an enabled btnComit marks a banner chosen but not saved; the
+        ' banner itself is picked on Lsizebnset, whose Confirm writes txtbn.
+        Picbn.Visible = False
+        btnComit.Enabled = True
+        Lsizebnset.Show()
     End Sub
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click

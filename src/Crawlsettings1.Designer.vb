@@ -708,6 +708,7 @@ Partial Class Crawlsettings1
         Me.lg2pos.Name = "lg2pos"
         Me.lg2pos.Size = New System.Drawing.Size(49, 23)
         Me.lg2pos.TabIndex = 182
+        Me.TrackBar10.Maximum = 1280
         Me.lg2pos.Text = "1122"
         '
         'lg1pos
@@ -732,6 +733,7 @@ Partial Class Crawlsettings1
         Me.scpos.Name = "scpos"
         Me.scpos.Size = New System.Drawing.Size(45, 23)
         Me.scpos.TabIndex = 180
+        Me.TrackBar4.Maximum = 720
         Me.scpos.Text = "70"
         '
         'cnpos
@@ -813,7 +815,6 @@ Partial Class Crawlsettings1
         Me.TrackBar10.BackColor = System.Drawing.Color.Gray
         Me.TrackBar10.Location = New System.Drawing.Point(827, 64)
         Me.TrackBar10.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.TrackBar10.Maximum = 1280
         Me.TrackBar10.Name = "TrackBar10"
         Me.TrackBar10.Size = New System.Drawing.Size(108, 45)
         Me.TrackBar10.TabIndex = 172
@@ -930,7 +931,6 @@ Partial Class Crawlsettings1
         Me.TrackBar4.BackColor = System.Drawing.Color.Gray
         Me.TrackBar4.Location = New System.Drawing.Point(465, 64)
         Me.TrackBar4.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.TrackBar4.Maximum = 720
         Me.TrackBar4.Name = "TrackBar4"
         Me.TrackBar4.Size = New System.Drawing.Size(109, 45)
         Me.TrackBar4.TabIndex = 161

@@ -3,10 +3,10 @@ Partial Public Class Crawlsettings2
     Inherits System.Windows.Forms.Form
 
     Dim inc, MaxRows As Integer
-    Dim con As OleDb.OleDbConnection
+    Dim con As New OleDb.OleDbConnection
     Dim dbProvider As String
     Dim dbSource As String
-    Dim ds As DataSet
+    Dim ds As New DataSet
     Dim da As OleDb.OleDbDataAdapter
     Dim k As Integer
     Dim l As Integer

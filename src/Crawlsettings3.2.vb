@@ -8,7 +8,7 @@ Partial Public Class Crawlsettings3
     ''' adding stays enabled.
     ''' </summary>
     Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim sre As StreamReader = New StreamReader("D:\channelHD\data\datapos2.txt")
+        Dim sre As StreamReader = New StreamReader("D:\channelHD\data\datapos3.txt")
         ' Peek returns -1 at end of file, so each remaining line becomes one list item, in file
         ' order.
         While sre.Peek() > -1

@@ -557,6 +557,7 @@ Partial Class Crawlsettings3
         Me.lg2pos.Name = "lg2pos"
         Me.lg2pos.Size = New System.Drawing.Size(49, 25)
         Me.lg2pos.TabIndex = 182
+        Me.TrackBar10.Maximum = 1024
         Me.lg2pos.Text = "867"
         Me.lg2pos.Visible = False
         '
@@ -581,6 +582,7 @@ Partial Class Crawlsettings3
         Me.scpos.Name = "scpos"
         Me.scpos.Size = New System.Drawing.Size(45, 25)
         Me.scpos.TabIndex = 180
+        Me.TrackBar4.Maximum = 1024
         Me.scpos.Text = "70"
         Me.scpos.Visible = False
         '
@@ -661,7 +663,6 @@ Partial Class Crawlsettings3
         Me.TrackBar10.BackColor = System.Drawing.Color.Red
         Me.TrackBar10.Location = New System.Drawing.Point(827, 64)
         Me.TrackBar10.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.TrackBar10.Maximum = 1024
         Me.TrackBar10.Name = "TrackBar10"
         Me.TrackBar10.Size = New System.Drawing.Size(108, 45)
         Me.TrackBar10.TabIndex = 172
@@ -777,7 +778,6 @@ Partial Class Crawlsettings3
         Me.TrackBar4.BackColor = System.Drawing.Color.Red
         Me.TrackBar4.Location = New System.Drawing.Point(465, 64)
         Me.TrackBar4.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.TrackBar4.Maximum = 1024
         Me.TrackBar4.Name = "TrackBar4"
         Me.TrackBar4.Size = New System.Drawing.Size(109, 45)
         Me.TrackBar4.TabIndex = 161

@@ -49,7 +49,7 @@ Partial Public Class Crawlsettings4
 
     End Sub
     Private Sub txtcn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcn2.Click
-        txtbn1.Clear()
+        txtcn2.Clear()
     End Sub
 
     Private Sub txtcn_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcn2.TextChanged

@@ -9,10 +9,10 @@ Partial Public Class Crawlsettings4
     ''' </summary>
     Dim inc As Integer 'integer increment.
     Dim MaxRows As Integer 'the total number of rows in the dataset
-    Dim con As OleDbConnection 'variable for database connection.
+    Dim con As New OleDbConnection 'variable for database connection.
     Dim dbProvider As String 'variable that holds what database provider we are using.
     Dim dbSource As String
-    Dim ds As DataSet ' virtual copy of the database table that we will fill
+    Dim ds As New DataSet ' virtual copy of the database table that we will fill
     Dim da As OleDbDataAdapter 'variable to fill the dataset and apply changes back to the file
     ''' <summary>
     ''' k is the crawl step in pixels and l is the Timer3 interval in milliseconds. Both are read

@@ -719,6 +719,7 @@ Partial Class Crawlsettings4
         Me.lg2pos.Name = "lg2pos"
         Me.lg2pos.Size = New System.Drawing.Size(49, 25)
         Me.lg2pos.TabIndex = 182
+        Me.TrackBar10.Maximum = 1280
         Me.lg2pos.Text = "1122"
         Me.lg2pos.Visible = False
         '
@@ -744,6 +745,7 @@ Partial Class Crawlsettings4
         Me.scpos.Name = "scpos"
         Me.scpos.Size = New System.Drawing.Size(45, 25)
         Me.scpos.TabIndex = 180
+        Me.TrackBar4.Maximum = 1280
         Me.scpos.Text = "70"
         '
         'cnpos
@@ -828,7 +830,6 @@ Partial Class Crawlsettings4
         Me.TrackBar10.BackColor = System.Drawing.Color.Gray
         Me.TrackBar10.Location = New System.Drawing.Point(814, 64)
         Me.TrackBar10.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.TrackBar10.Maximum = 1280
         Me.TrackBar10.Name = "TrackBar10"
         Me.TrackBar10.Size = New System.Drawing.Size(108, 45)
         Me.TrackBar10.TabIndex = 172
@@ -950,7 +951,6 @@ Partial Class Crawlsettings4
         Me.TrackBar4.BackColor = System.Drawing.Color.Gray
         Me.TrackBar4.Location = New System.Drawing.Point(463, 64)
         Me.TrackBar4.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.TrackBar4.Maximum = 1280
         Me.TrackBar4.Name = "TrackBar4"
         Me.TrackBar4.Size = New System.Drawing.Size(109, 45)
         Me.TrackBar4.TabIndex = 161

@@ -47,8 +47,8 @@ Partial Public Class Crawlsettings4
     Friend WithEvents Timer12 As System.Windows.Forms.Timer
 
     Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        banner.Height = 1280
-        banner.Width = 140
+        banner.Height = 140
+        banner.Width = 1280
         ' Each line of this file becomes one entry in ListBox1, in file order. Blank lines are
         ' kept as empty entries.
         Dim sr4 As StreamReader = New StreamReader("D:\channelHD\data\datapos4.txt")

@@ -44,8 +44,8 @@ Partial Public Class Crawlsettings2
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
 
     Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        banner.Height = 1280
-        banner.Width = 140
+        banner.Height = 140
+        banner.Width = 1280
         ' Each line of this file becomes one ListBox1 entry. Peek returns -1 at the end of the
         ' stream, so reading stops after the last line.
         Dim Lines As New IO.StreamReader("D:\channelHD\data\datapos2.txt")
