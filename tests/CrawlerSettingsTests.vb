@@ -41,6 +41,13 @@ Public Class CrawlerSettingsTests
         Return list
     End Function
 
+    ' A Flash movie header (uncompressed SWF) of the given frame count at 60 frames a second.
+    Private Function Swf(ByVal name As String, ByVal frames As Byte) As String
+        Dim file As String = Path.Combine(Work, name)
+        System.IO.File.WriteAllBytes(file, New Byte() {70, 87, 83, 10, 21, 0, 0, 0, 0, 0, 60, frames, 0, 0, 0, 0, 0, 0, 0, 0, 0})
+        Return file
+    End Function
+
     <Fact>
     Public Sub Crawlsettings1SaveAddsARecordTheReopenedFormShows()
         Dim clip As String = Wave("banner.wav", 1)
@@ -97,6 +104,29 @@ Public Class CrawlerSettingsTests
         Assert.Equal(Data("Lsizebanner\ad.swf"), form.txtbn.Text)
         Raise(form.btnComit)
         Assert.Equal(New String() {Data("Lsizebanner\ad.swf")}, Banners("AddressBook.mdb").ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub CrawlersettingsViewEndsEachFlashBannerAndPlaysTheNextRecord()
+        Dim second As String = Swf("b.swf", 6)
+        Seed("AddressBook.mdb", Row(Swf("a.swf", 6)), Row(second))
+        Dim form As Crawlersettings = Forms.Crawlersettings
+        form.Show()
+        Raise(form.Button19)
+        Assert.True(PumpUntil(Function() form.Label9.Text = "2", 5))
+        Assert.Equal(second, form.banner.Movie)
+        Raise(form.Button18)
+    End Sub
+
+    <Fact>
+    Public Sub Crawlsettings1PositionSaveWritesTheCrawlposFiles()
+        Dim form As Crawlsettings1 = Forms.Crawlsettings1
+        form.Show()
+        form.TextBox2.Text = "100"
+        form.TextBox3.Text = "600"
+        Raise(form.Button22)
+        Assert.Equal(New String() {"100"}, File.ReadAllLines(Data("crawlpos\crawlposL1.txt")))
+        Assert.Equal(New String() {"600"}, File.ReadAllLines(Data("crawlpos\crawlposT1.txt")))
     End Sub
 
     <Fact>
