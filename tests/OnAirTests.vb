@@ -75,10 +75,21 @@ Public Class OnAirTests
         Dim a As String = Wave("a.wav", 0.3), b As String = Wave("b.wav", 5), em As String = Wave("em.wav", 0.3)
         File.WriteAllLines(Data("Songlist\Date" & Today.Day & "\Playlist1.txt"), {a, b})
         File.WriteAllLines(Data("Songlist\Date" & Today.Day & "\songname1.txt"), {"Morning songs"})
+        ' Image.FromFile checks the file with File.Exists, which MONO_IOMAP does not map, so the song
+        ' title band's background is also laid under its Windows name.
+        Process.Start(New ProcessStartInfo("ln", "-sf ""D:/channelHD/Film name display/backimage.jpg"" ""D:\channelHD\Film name display\backimage.jpg""") With {.WorkingDirectory = Work, .UseShellExecute = False}).WaitForExit()
         Dim song As Songscreen = Forms.Songscreen
         song.Show()
-        song.Timer1.Enabled = True
-        Assert.True(PumpUntil(Function() song.AxWindowsMediaPlayer1.URL = b AndAlso Val(song.Label21.Text) > 0.3, 5))
+        Tick(song.Timer2)
+        Tick(song.Timer1)
+        Tick(song.Timer3)
+        ' With no crawler record set, crawl1 (shown with the playout) would end the program.
+        Forms.crawl1.Timer5.Enabled = False
+        Threading.Thread.Sleep(400)
+        Tick(song.Timer4)
+        Assert.Equal(b, song.AxWindowsMediaPlayer1.URL)
+        Threading.Thread.Sleep(400)
+        Tick(song.Timer4)
 
         Dim s As emerVideoSettings = Forms.emerVideoSettings
         s.Show()
@@ -87,16 +98,25 @@ Public Class OnAirTests
         Assert.Equal({em}, File.ReadAllLines(Data("Emergency video\Playlist1.txt")))
         Raise(s.Button21)
         Assert.True(song.IsDisposed)
-        Assert.Equal("1", File.ReadAllText(Data("song prev position\Lfileno.txt")).Trim())
+        Assert.Equal({"1"}, File.ReadAllLines(Data("song prev position\Lfileno.txt")))
+        Dim saved As Double = CDbl(File.ReadAllLines(Data("song prev position\Ltpos.txt"))(0))
+        Assert.True(saved >= 0.3)
         Dim v As EmerVideoScreen = Forms.EmerVideoScreen
         Assert.True(v.Visible)
-        Assert.True(PumpUntil(Function() v.AxWindowsMediaPlayer1.URL = em, 2))
+        Tick(v.Timer1)
+        Assert.Equal(em, v.AxWindowsMediaPlayer1.URL)
+        Threading.Thread.Sleep(400)
+        Tick(v.Timer2)
 
         ' At the end of its list the song playout resumes at the saved item and position.
-        Assert.True(PumpUntil(Function() v.IsDisposed, 3))
+        Assert.True(v.IsDisposed)
         Dim back As Songscreen = Forms.Songscreen
         Assert.True(back.Visible)
-        Assert.True(PumpUntil(Function() back.AxWindowsMediaPlayer1.URL = b, 3))
-        Assert.True(back.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition > 0.3)
+        Assert.True(back.Timer7.Enabled)
+        Tick(back.Timer2)
+        Tick(back.Timer7)
+        Tick(back.Timer6)
+        Assert.Equal(b, back.AxWindowsMediaPlayer1.URL)
+        Assert.InRange(back.AxWindowsMediaPlayer1.Ctlcontrols.currentPosition, saved, saved + 0.5)
     End Sub
 End Class
