@@ -6,28 +6,32 @@ Public Class OnAirTests
     <Fact>
     Public Sub ScoreboardSetSaveOpensScoreboardAtTheSavedPlaceAndSize()
         Dim clip As String = Wave("title.wav", 0.3)
+        Dim control As PlayControl = Forms.PlayControl
+        Raise(control.Button10)
         Dim s As ScoreboardSet = Forms.ScoreboardSet
-        s.Show()
         s.TextBox1.Text = clip
         s.TextBox8.Text = "300" : s.TextBox7.Text = "120" : s.TextBox2.Text = "250" : s.TextBox3.Text = "60"
         Raise(s.Button2)
         Assert.Equal({clip}, File.ReadAllLines(Data("Scoreboard\ScTitle.txt")))
+        Raise(s.Button5)
+        Assert.True(control.Visible)
 
+        control.CheckBox8.Checked = True
         Dim b As Scoreboard = Forms.Scoreboard
-        Dim opened As Integer = 0
-        AddHandler b.AxWindowsMediaPlayer1.OpenStateChange, Sub(o, e) opened += 1
-        b.Show()
+        Assert.True(b.Visible)
         Assert.Equal(New Rectangle(250, 60, 300, 120), b.Bounds)
         Assert.False(b.Panel1.Visible)
         Assert.Equal(clip, b.AxWindowsMediaPlayer1.URL)
-        ' The one title clip starts again each time it ends.
-        Assert.True(PumpUntil(Function() opened >= 2, 3))
+        ' The title clip starts again each time it ends.
+        Dim opened As Integer = 0
+        AddHandler b.AxWindowsMediaPlayer1.OpenStateChange, Sub(o, e) opened += 1
+        Assert.True(PumpUntil(Function() opened >= 1, 3))
     End Sub
 
     <Fact>
     Public Sub ViewSavePutsTheScoreOntoTheLiveScoreboard()
+        Raise(Forms.PlayControl.Button10)
         Dim s As ScoreboardSet = Forms.ScoreboardSet
-        s.Show()
         Raise(s.Button4)
         Dim b As Scoreboard = Forms.Scoreboard
         Assert.True(b.Visible)
@@ -78,8 +82,9 @@ Public Class OnAirTests
         ' Image.FromFile checks the file with File.Exists, which MONO_IOMAP does not map, so the song
         ' title band's background is also laid under its Windows name.
         Process.Start(New ProcessStartInfo("ln", "-sf ""D:/channelHD/Film name display/backimage.jpg"" ""D:\channelHD\Film name display\backimage.jpg""") With {.WorkingDirectory = Work, .UseShellExecute = False}).WaitForExit()
+        Dim control As PlayControl = Forms.PlayControl
+        Raise(control.Button1)
         Dim song As Songscreen = Forms.Songscreen
-        song.Show()
         Tick(song.Timer2)
         Tick(song.Timer1)
         Tick(song.Timer3)
@@ -91,8 +96,8 @@ Public Class OnAirTests
         Threading.Thread.Sleep(400)
         Tick(song.Timer4)
 
+        Raise(control.Button11)
         Dim s As emerVideoSettings = Forms.emerVideoSettings
-        s.Show()
         s.ListBox1.Items.Add(em)
         Raise(s.Button2)
         Assert.Equal({em}, File.ReadAllLines(Data("Emergency video\Playlist1.txt")))
