@@ -131,7 +131,7 @@ Partial Public Class Filmscreen
 
 
 
-    Private Sub ListBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox6.SelectedIndexChanged
         ' TextBox3 is the position that Timer20_Tick seeks to.
         Label21.Text = ListBox6.Text
         Me.TextBox3.Text = ListBox6.Text

@@ -14,7 +14,7 @@ Partial Public Class Filmscreen
     ''' ListBox47's text converts to an Integer, and every file for the matched value exists under
     ''' the drive D folder named in the paths below.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' The list box text is converted to Integer implicitly, which needs Option Strict Off. An
         ' empty or non-numeric text throws InvalidCastException. The rest of the handler is then
         ' skipped, including stopping Timer2, so the same tick work comes back on the next

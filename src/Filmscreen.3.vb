@@ -27,7 +27,7 @@ Partial Public Class Filmscreen
     ''' Keeps ListBox3 and ListBox4 at one entry each: ListBox3 holds "1" and ListBox4 holds
     ''' ListBox1's current index, so selecting the third item leaves 2 in ListBox4.
     ''' </summary>
-    Private Sub ListBox1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
         ListBox3.Items.Clear()
         ListBox3.Items.Add("1")
         ' The string "0" is converted to the integer 0 on assignment; the same holds for every
@@ -44,7 +44,7 @@ Partial Public Class Filmscreen
     ''' Mirrors ListBox7's current text into ListBox5 as its only entry, so ListBox5 always holds at
     ''' most one item.
     ''' </summary>
-    Private Sub ListBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox7_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox7.SelectedIndexChanged
         ListBox5.Items.Clear()
         ListBox5.Items.Add(ListBox7.Text)
         ListBox5.SelectedIndex = "0"
@@ -56,7 +56,7 @@ Partial Public Class Filmscreen
     ''' Polls the player on every tick and steps the active channel's playlist forward one item each
     ''' time playback has stopped.
     ''' </summary>
-    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer4.Tick
         ' Label22 holds the channel number "1" to "7"; the channels use ListBox1, 8, 10, 12, 14,
         ' 16 and 18 as playlists, and each block below differs only in that list.
         If Label22.Text = "1" Then
@@ -222,7 +222,7 @@ Partial Public Class Filmscreen
     ''' Start-up step: cues the first item of the active channel and its companion list, then hands
     ''' over to the Timer4 poller.
     ''' </summary>
-    Private Sub Timer3_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
 
         If Label22.Text = "1" Then
 
@@ -319,7 +319,7 @@ Partial Public Class Filmscreen
             crawl2.Timer8.Enabled = True
         End If
 
-        If PlayControl.Label10.Text = "crawl4" Then
+        If PlayControl.Label11.Text = "crawl4" Then
             crawl4.Show()
             crawl4.Timer8.Enabled = True
         End If

@@ -13,7 +13,7 @@ Partial Public Class Filmscreen
     ''' saves the ticker list and the two crawl positions, closes every overlay window and hands
     ''' over to the timer for the next segment.
     ''' </summary>
-    Private Sub Timer5_Tick(sender As System.Object, e As System.EventArgs)
+    Private Sub Timer5_Tick(sender As System.Object, e As System.EventArgs) Handles Timer5.Tick
         ' Each cue is a plain text equality, so the cue label must use exactly the same format as
         ' Label26. A tick must also fall while the two are equal, or the cue is missed. The checks
         ' are separate Ifs, not ElseIf, so if two cue labels hold the same text, both blocks run

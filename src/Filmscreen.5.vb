@@ -11,7 +11,7 @@ Partial Public Class Filmscreen
     ''' Mirrors the paired list's text into ListBox5 as its only item. Clear followed by index 0
     ''' always raises ListBox5's change event.
     ''' </summary>
-    Private Sub ListBox2_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox2_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         ListBox5.Items.Clear()
         ListBox5.Items.Add(ListBox2.Text)
         ListBox5.SelectedIndex = "0"
@@ -21,7 +21,7 @@ Partial Public Class Filmscreen
     ''' Records list 4 and the picked row. Clear resets the selection to -1, so setting index 0
     ''' always raises ListBox4's change event, which copies the row into Label25.
     ''' </summary>
-    Private Sub ListBox12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox12_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox12.SelectedIndexChanged
         ListBox3.Items.Clear()
         ListBox3.Items.Add("4")
         ListBox3.SelectedIndex = "0"
@@ -31,7 +31,7 @@ Partial Public Class Filmscreen
         ListBox4.SelectedIndex = "0"
     End Sub
 
-    Private Sub ListBox14_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox14_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox14.SelectedIndexChanged
         ListBox3.Items.Clear()
         ListBox3.Items.Add("5")
         ListBox3.SelectedIndex = "0"
@@ -41,7 +41,7 @@ Partial Public Class Filmscreen
         ListBox4.SelectedIndex = "0"
     End Sub
 
-    Private Sub ListBox16_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox16_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox16.SelectedIndexChanged
         ListBox3.Items.Clear()
         ListBox3.Items.Add("6")
         ListBox3.SelectedIndex = "0"
@@ -50,7 +50,7 @@ Partial Public Class Filmscreen
         ListBox4.Items.Add(ListBox16.SelectedIndex)
         ListBox4.SelectedIndex = "0"
     End Sub
-    Private Sub ListBox18_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox18_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox18.SelectedIndexChanged
         ListBox3.Items.Clear()
         ListBox3.Items.Add("7")
         ListBox3.SelectedIndex = "0"
@@ -60,19 +60,19 @@ Partial Public Class Filmscreen
         ListBox4.SelectedIndex = "0"
     End Sub
 
-    Private Sub ListBox9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox9_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox9.SelectedIndexChanged
         ListBox5.Items.Clear()
         ListBox5.Items.Add(ListBox9.Text)
         ListBox5.SelectedIndex = "0"
     End Sub
 
-    Private Sub ListBox11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox11_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox11.SelectedIndexChanged
         ListBox5.Items.Clear()
         ListBox5.Items.Add(ListBox11.Text)
         ListBox5.SelectedIndex = "0"
     End Sub
 
-    Private Sub ListBox13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox13_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox13.SelectedIndexChanged
         ListBox5.Items.Clear()
         ListBox5.Items.Add(ListBox13.Text)
         ListBox5.SelectedIndex = "0"
@@ -82,12 +82,12 @@ Partial Public Class Filmscreen
 
     End Sub
 
-    Private Sub ListBox15_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox15_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox15.SelectedIndexChanged
         ListBox5.Items.Clear()
         ListBox5.Items.Add(ListBox15.Text)
         ListBox5.SelectedIndex = "0"
     End Sub
-    Private Sub ListBox17_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox17_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox17.SelectedIndexChanged
         ListBox5.Items.Clear()
         ListBox5.Items.Add(ListBox17.Text)
         ListBox5.SelectedIndex = "0"
@@ -97,7 +97,7 @@ Partial Public Class Filmscreen
     ''' Runs once per start: each list branch turns Timer6 off. If ListBox3 holds none of "1" to
     ''' "7", Timer6 stays on and the overlay steps below repeat every tick.
     ''' </summary>
-    Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
 
         ' ListBox3 holds the list number as text and Label25 holds the row index. Lists 1 to 7 map
         ' to ListBox1, 8, 10, 12, 14, 16 and 18, each paired with ListBox2, 7, 9, 11, 13, 15 and
@@ -273,7 +273,7 @@ Partial Public Class Filmscreen
     ''' <summary>
     ''' Only list 1 is handled here. Timer3 is stopped, while Timer5 and Timer6 are left unchanged.
     ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If ListBox3.Text = "1" Then
             Label22.Text = "1"
             ListBox1.SelectedIndex = Label25.Text
@@ -292,7 +292,7 @@ Partial Public Class Filmscreen
     ''' This is the only place Label25 is set from a list pick, so Timer6 and Button3 read the last
     ''' row chosen through ListBox4.
     ''' </summary>
-    Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
         Label25.Text = ListBox4.Text
     End Sub
 

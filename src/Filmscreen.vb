@@ -324,10 +324,10 @@ Partial Public Class Filmscreen
         '**************************************************************************************************************
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Timer3.Enabled = True
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         Dim currDate As Date = Date.Today
         ' The format "dd" gives the two-digit day of the month and "mm" the two-digit minute. For
@@ -348,7 +348,7 @@ Partial Public Class Filmscreen
     ''' Saves the current playback state to the four files that Filmscreen_Load reads back from
     ''' "film prev position". Each file gets every item of its list, one per line, in list order.
     ''' </summary>
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Ltpos.txt always ends up holding a single line, the text shown in Label21 at the moment
         ' of saving.
         ListBox6.Items.Clear()
@@ -466,7 +466,7 @@ Partial Public Class Filmscreen
     ''' <summary>
     ''' Same as for ListBox1, but records list number 2 with the position chosen in ListBox8.
     ''' </summary>
-    Private Sub ListBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox8_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox8.SelectedIndexChanged
         ListBox3.Items.Clear()
         ListBox3.Items.Add("2")
         ListBox3.SelectedIndex = "0"
@@ -478,7 +478,7 @@ Partial Public Class Filmscreen
     ''' <summary>
     ''' Same as for ListBox1, but records list number 3 with the position chosen in ListBox10.
     ''' </summary>
-    Private Sub ListBox10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox10_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox10.SelectedIndexChanged
         ListBox3.Items.Clear()
         ListBox3.Items.Add("3")
         ListBox3.SelectedIndex = "0"

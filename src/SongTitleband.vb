@@ -154,7 +154,11 @@ Public Class SongTitleband
 
     End Sub
 
-    Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
+    ''' <summary>
+    ''' Titleband, the film screen's band, inherits this form and overrides only this handler, which
+    ''' is where the band's texts come from.
+    ''' </summary>
+    Protected Overridable Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
 
 
         ' ListBox25 on Songscreen picks the slot. An empty value starts the Timer7 rotation, "1"

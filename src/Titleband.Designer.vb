@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Titleband
-    Inherits System.Windows.Forms.Form
+    Inherits SongTitleband
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -22,21 +22,17 @@ Partial Class Titleband
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
-        Me.Timer6 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'Titleband
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
-
+        Me.ClientSize = New System.Drawing.Size(950, 79)
         Me.Name = "Titleband"
         Me.Text = "Titleband"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Timer6 As System.Windows.Forms.Timer
 End Class

@@ -33,14 +33,27 @@ Partial Class schedulescreen
         Me.Label50.Location = New System.Drawing.Point(12, 12)
         Me.Label50.Name = "Label50"
         Me.Label50.TabIndex = 0
+        Me.Label50.Visible = False
+        '
+        'Timer4
+        '
+        Me.Timer4.Interval = 1000
+        '
+        'Timer6
+        '
+        Me.Timer6.Interval = 1000
         '
         'schedulescreen
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.BackColor = System.Drawing.Color.Black
+        Me.ClientSize = New System.Drawing.Size(1280, 720)
+        Me.ControlBox = False
         Me.Controls.Add(Me.Label50)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "schedulescreen"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "schedulescreen"
         Me.ResumeLayout(False)
         Me.PerformLayout()
