@@ -26,25 +26,22 @@ Public Class FilmDate1
     End Function
 
     ''' <summary>
-    ''' Shows the chosen slot of the day. Nothing loads before filmsettings1 has set the day.
+    ''' Shows the chosen slot of the day. Nothing loads before filmsettings1 has set the day. The
+    ''' data tree ships every day's fourteen files, as Filmscreen needs them all.
     ''' </summary>
     Private Sub LoadSlot()
         ListBox1.Items.Clear()
         TextBox1.Text = ""
         If Label9.Text = "" Or ComboBox1.Text = "" Then Exit Sub
 
-        If File.Exists(DayFolder() & "Playlist" & ComboBox1.Text & ".txt") Then
-            Dim reader As New StreamReader(DayFolder() & "Playlist" & ComboBox1.Text & ".txt")
-            While reader.Peek() > -1
-                ListBox1.Items.Add(reader.ReadLine())
-            End While
-            reader.Close()
-        End If
-        If File.Exists(DayFolder() & "filmname" & ComboBox1.Text & ".txt") Then
-            Dim reader1 As New StreamReader(DayFolder() & "filmname" & ComboBox1.Text & ".txt")
-            If reader1.Peek() > -1 Then TextBox1.Text = reader1.ReadLine()
-            reader1.Close()
-        End If
+        Dim reader As New StreamReader(DayFolder() & "Playlist" & ComboBox1.Text & ".txt")
+        While reader.Peek() > -1
+            ListBox1.Items.Add(reader.ReadLine())
+        End While
+        reader.Close()
+        Dim reader1 As New StreamReader(DayFolder() & "filmname" & ComboBox1.Text & ".txt")
+        If reader1.Peek() > -1 Then TextBox1.Text = reader1.ReadLine()
+        reader1.Close()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -64,7 +61,6 @@ Public Class FilmDate1
     ''' line is written even when it is empty.
     ''' </summary>
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Directory.CreateDirectory(DayFolder())
         Dim writer As New StreamWriter(DayFolder() & "Playlist" & ComboBox1.Text & ".txt")
         For Each item As Object In ListBox1.Items
             writer.WriteLine(item)

@@ -114,6 +114,18 @@ Partial Public Class Filmscreen
         InitializeComponent()
     End Sub
 
+    ' Disposing the components stops this screen's timers when it closes (Timer1 and Timer19 run
+    ' from the start and would otherwise go on ticking, Timer19 saving a closed screen's position).
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
 
     ''' <summary>
     ''' Loads every list from its text file and selects the first entry. These files must exist and
