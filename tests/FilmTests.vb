@@ -39,9 +39,13 @@ Public Class FilmTests
         Dim dates As FilmDate1 = Forms.FilmDate1
         Assert.Equal(CStr(Now.Day), dates.Label9.Text)
         dates.ComboBox1.SelectedIndex = 1
-        dates.ListBox1.Items.Add(a)
+        dates.ListBox1.Items.AddRange({"old.wav", a})
+        dates.ListBox1.SelectedIndex = 0
+        Raise(dates.Button2)
         dates.TextBox1.Text = "Evening film"
         Raise(dates.Button3)
+        Raise(dates.Button4)
+        Assert.True(calendar.Visible)
 
         Assert.Equal({a}, File.ReadAllLines(Today("Playlist2.txt")))
         Assert.Equal("Evening film", File.ReadAllLines(Today("filmname2.txt"))(0))
@@ -81,6 +85,16 @@ Public Class FilmTests
         Tick(film.Timer3)
         Assert.Equal(a, film.AxWindowsMediaPlayer3.URL)
         Assert.Equal("Filmscreen", Forms.PlayControl.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SchedulescreenResumedAfterAnEmergencyVideoResumesTheFilm()
+        Dim schedule As schedulescreen = Forms.schedulescreen
+        schedule.Show()
+        schedule.Timer6.Enabled = True
+        Tick(schedule.Timer6)
+        Assert.True(Forms.Filmscreen.Timer7.Enabled)
+        Assert.Equal("schedulescreen", Forms.PlayControl.Label1.Text)
     End Sub
 
     <Fact>
