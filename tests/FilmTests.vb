@@ -4,7 +4,7 @@ Public Class FilmTests
     Public Sub New()
         ' Under Mono, MONO_IOMAP maps D:\ paths for file streams only, not for Image.FromFile: the
         ' title band's fixed background path (SongTitleband's Load) is given here as that file name.
-        Process.Start(New ProcessStartInfo("cp", """D:/channelHD/Film name display/backimage.jpg"" ""D:\channelHD\Film name display\backimage.jpg""") With {.UseShellExecute = False, .WorkingDirectory = Work}).WaitForExit()
+        Process.Start(New ProcessStartInfo("ln", "-sf ""D:/channelHD/Film name display/backimage.jpg"" ""D:\channelHD\Film name display\backimage.jpg""") With {.UseShellExecute = False, .WorkingDirectory = Work}).WaitForExit()
     End Sub
 
     ' Songscreen has no Dispose that stops its timers, so the resume a hand-back starts is stopped here.
