@@ -15,7 +15,7 @@ Public Class FilmTests
     End Sub
 
     ' Today's film list folder, as Filmscreen reads it (Date<day of month>).
-    Private Function Today(ByVal file As String) As String
+    Private Function DayFile(ByVal file As String) As String
         Return Data("Filmlist\Date" & Now.Day & "\" & file)
     End Function
 
@@ -47,8 +47,8 @@ Public Class FilmTests
         Raise(dates.Button4)
         Assert.True(calendar.Visible)
 
-        Assert.Equal({a}, File.ReadAllLines(Today("Playlist2.txt")))
-        Assert.Equal("Evening film", File.ReadAllLines(Today("filmname2.txt"))(0))
+        Assert.Equal({a}, File.ReadAllLines(DayFile("Playlist2.txt")))
+        Assert.Equal("Evening film", File.ReadAllLines(DayFile("filmname2.txt"))(0))
         Dim film As Filmscreen = StartFilm("2")
         Assert.Equal(a, film.AxWindowsMediaPlayer3.URL)
         Assert.Equal("Evening film", film.ListBox5.Text)
@@ -56,8 +56,8 @@ Public Class FilmTests
 
     <Fact>
     Public Sub FilmDate1LoadsTheDayWhenLabel9Changes()
-        File.WriteAllLines(Today("Playlist3.txt"), {"x.wav", "y.wav"})
-        File.WriteAllLines(Today("filmname3.txt"), {"Night film"})
+        File.WriteAllLines(DayFile("Playlist3.txt"), {"x.wav", "y.wav"})
+        File.WriteAllLines(DayFile("filmname3.txt"), {"Night film"})
         Dim dates As FilmDate1 = Forms.FilmDate1
         dates.Show()
         dates.ComboBox1.SelectedIndex = 2
@@ -69,7 +69,7 @@ Public Class FilmTests
     <Fact>
     Public Sub SchedulescreenStartsTheSlotOnFilmscreen()
         Dim a As String = Wave("a.wav", 2)
-        File.WriteAllLines(Today("Playlist2.txt"), {a})
+        File.WriteAllLines(DayFile("Playlist2.txt"), {a})
         Dim schedule As schedulescreen = Forms.schedulescreen
         schedule.Show()
         schedule.Label50.Text = "2"
@@ -101,8 +101,8 @@ Public Class FilmTests
     Public Sub FilmscreenPlaysTheSlotThroughAndHandsBackToSongscreen()
         Dim a As String = Wave("a.wav", 1)
         Dim b As String = Wave("b.wav", 1)
-        File.WriteAllLines(Today("Playlist1.txt"), {a, b})
-        File.WriteAllLines(Today("filmname1.txt"), {"Matinee"})
+        File.WriteAllLines(DayFile("Playlist1.txt"), {a, b})
+        File.WriteAllLines(DayFile("filmname1.txt"), {"Matinee"})
         Dim film As Filmscreen = StartFilm("1")
         Assert.Equal(a, film.AxWindowsMediaPlayer3.URL)
 
@@ -128,7 +128,7 @@ Public Class FilmTests
     Public Sub FilmscreenResumesAtTheSavedItemAndPosition()
         Dim a As String = Wave("a.wav", 1)
         Dim b As String = Wave("b.wav", 2)
-        File.WriteAllLines(Today("Playlist3.txt"), {a, b})
+        File.WriteAllLines(DayFile("Playlist3.txt"), {a, b})
         File.WriteAllLines(Data("film prev position\Llname.txt"), {"3"})
         File.WriteAllLines(Data("film prev position\Lfileno.txt"), {"1"})
         File.WriteAllLines(Data("film prev position\Ltpos.txt"), {"1.5"})
@@ -159,8 +159,8 @@ Public Class FilmTests
 
     <Fact>
     Public Sub TitlebandShowsTheFilmOnAirAndTheNextWithItsTime()
-        File.WriteAllLines(Today("filmname1.txt"), {"Matinee"})
-        File.WriteAllLines(Today("filmname2.txt"), {"Evening film"})
+        File.WriteAllLines(DayFile("filmname1.txt"), {"Matinee"})
+        File.WriteAllLines(DayFile("filmname2.txt"), {"Evening film"})
         File.WriteAllLines(Data("FilmPlaytime\FilmPlaytime2.txt"), {"8:00:00 PM"})
         Dim film As Filmscreen = Forms.Filmscreen
         film.Show()
@@ -180,8 +180,8 @@ Public Class FilmTests
     <Fact>
     Public Sub AnAdMinuteDuringTheFilmSavesAndHandsToTheBreakScreen()
         Dim a As String = Wave("a.wav", 2)
-        File.WriteAllLines(Today("Playlist1.txt"), {a})
-        File.WriteAllLines(Today("filmname1.txt"), {"Matinee"})
+        File.WriteAllLines(DayFile("Playlist1.txt"), {a})
+        File.WriteAllLines(DayFile("filmname1.txt"), {"Matinee"})
         Dim film As Filmscreen = StartFilm("1")
         film.Label27.Text = film.Label26.Text
         Tick(film.Timer5)
