@@ -10,6 +10,10 @@ prepare() {
     mkdir -p "$1/D:"
     [ -e "$1/D:/channelHD" ] || cp -r "$here/data/channelHD" "$1/D:/"
     [ -e "$1/d:" ] || ln -s D: "$1/d:"
+    # Mono's Image.FromFile checks File.Exists, which ignores MONO_IOMAP: the image the code opens by
+    # its fixed Windows path is linked under that spelling too.
+    img='D:\channelHD\Film name display\backimage.jpg'
+    [ -e "$1/$img" ] || ln -s "D:/channelHD/Film name display/backimage.jpg" "$1/$img"
     for db in AddressBook crawl2 crawl3 crawl4; do
         [ -e "$1/D:/channelHD/Data/$db.mdb" ] || python3 -c 'import sqlite3, sys; sqlite3.connect(sys.argv[1]).executescript(open(sys.argv[2]).read())' "$1/D:/channelHD/Data/$db.mdb" "$here/data/schema.sql"
     done
