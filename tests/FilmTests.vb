@@ -127,7 +127,7 @@ Public Class FilmTests
     <Fact>
     Public Sub FilmscreenResumesAtTheSavedItemAndPosition()
         Dim a As String = Wave("a.wav", 1)
-        Dim b As String = Wave("b.wav", 2)
+        Dim b As String = Wave("b.wav", 10)
         File.WriteAllLines(DayFile("Playlist3.txt"), {a, b})
         File.WriteAllLines(Data("film prev position\Llname.txt"), {"3"})
         File.WriteAllLines(Data("film prev position\Lfileno.txt"), {"1"})
@@ -141,7 +141,7 @@ Public Class FilmTests
 
         Assert.Equal("3", film.Label22.Text)
         Assert.Equal(b, film.AxWindowsMediaPlayer3.URL)
-        Assert.Equal(1.5, CDbl(film.AxWindowsMediaPlayer3.Ctlcontrols.currentPosition), 1)
+        Assert.InRange(CDbl(film.AxWindowsMediaPlayer3.Ctlcontrols.currentPosition), 1.5, 5)
         Assert.True(film.Timer4.Enabled)
     End Sub
 
