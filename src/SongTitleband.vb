@@ -24,14 +24,14 @@ Public Class SongTitleband
         ListBox1.SelectedIndex = "0"
 
 
-        Dim objreader2 As New System.IO.StreamReader("  D:\channelHD\Film name display\positionT.txt")
+        Dim objreader2 As New System.IO.StreamReader("D:\channelHD\Film name display\positionT.txt")
         Do While objreader2.Peek() > -1
             ListBox2.Items.Add(objreader2.ReadLine())
         Loop
         objreader2.Close()
         ListBox2.SelectedIndex = "0"
 
-        Dim objreader3 As New System.IO.StreamReader("  D:\channelHD\Film name display\positionL.txt")
+        Dim objreader3 As New System.IO.StreamReader("D:\channelHD\Film name display\positionL.txt")
         Do While objreader3.Peek() > -1
             ListBox3.Items.Add(objreader3.ReadLine())
         Loop

@@ -111,6 +111,7 @@ Partial Public Class Songscreen
         ' Timer6 turns itself off, so the stored song resumes only once per enable.
         Timer6.Enabled = False
         Timer4.Start()
+        Timer19.Enabled = True
 
         SongTitleband.Show()
         SongTitleband.Timer6.Enabled = True

@@ -976,7 +976,6 @@ Partial Class Songscreen
         '
         'Timer19
         '
-        Me.Timer19.Enabled = True
         Me.Timer19.Interval = 30000
         '
         'Button19

@@ -268,6 +268,9 @@ Partial Public Class Songscreen
         Timer3.Enabled = False
         Timer4.Enabled = True
         Timer4.Start()
+        ' Timer19 saves the position only from the start of playback, so an instance that never
+        ' played leaves the saved position alone.
+        Timer19.Enabled = True
         ' The title band and the crawl are shown and their timers started only once playback
         ' begins.
         SongTitleband.Show()

@@ -132,9 +132,6 @@ Partial Public Class Songscreen
                 ListBox1.Items.Add(dates6.ReadLine())
             Loop
             dates6.Close()
-            ' Only days 06 and 24 preselect the first playlist entry. If Playlist1.txt is empty
-            ' this throws ArgumentOutOfRangeException, and Timer6 is never enabled.
-            ListBox1.SelectedIndex = 0
 
             Dim songs6 As System.IO.StreamReader
             songs6 = New System.IO.StreamReader("D:\channelHD\Songlist\Date6\songname1.txt")
@@ -478,9 +475,6 @@ Partial Public Class Songscreen
                 ListBox1.Items.Add(dates24.ReadLine())
             Loop
             dates24.Close()
-            ' Same preselection as day 06. An empty Playlist1.txt for day 24 throws
-            ' ArgumentOutOfRangeException before the song names are loaded.
-            ListBox1.SelectedIndex = 0
 
             Dim songs24 As System.IO.StreamReader
             songs24 = New System.IO.StreamReader("D:\channelHD\Songlist\Date24\songname1.txt")
