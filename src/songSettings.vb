@@ -13,7 +13,9 @@ Public Class songSettings
         Try
             Dim w As New StreamReader("D:\channelHD\Songlist\Date" & Label9.Text & "\Playlist1.txt")
             Do While w.Peek > -1
-                ListBox1.Items.Add(w.ReadLine)
+                ' The shipped lists hold one blank line, which is no medium.
+                Dim line As String = w.ReadLine
+                If line <> "" Then ListBox1.Items.Add(line)
             Loop
             w.Close()
             Dim sr As New StreamReader("D:\channelHD\Songlist\Date" & Label9.Text & "\songname1.txt")

@@ -2,7 +2,10 @@ Public Class SongTests
     Inherits Harness
 
     ' Songscreen as it stands before a start: its clock timer off, so the day the test sets stays.
+    ' Image.FromFile checks the file with File.Exists, which MONO_IOMAP does not map, so the title
+    ' band's background (loaded as the playout starts) is also laid under its Windows name.
     Private Function Screen(ByVal day As String) As Songscreen
+        Process.Start(New ProcessStartInfo("ln", "-sf ""D:/channelHD/Film name display/backimage.jpg"" ""D:\channelHD\Film name display\backimage.jpg""") With {.WorkingDirectory = Work, .UseShellExecute = False}).WaitForExit()
         Dim s As Songscreen = Forms.Songscreen
         s.Show()
         s.Timer2.Enabled = False
@@ -91,9 +94,6 @@ Public Class SongTests
         File.WriteAllText(Data("Songlist\Date5\songname1.txt"), "Morning songs" & vbCrLf)
         File.WriteAllText(Data("Film name display\positionT.txt"), "120" & vbCrLf)
         File.WriteAllText(Data("Film name display\positionL.txt"), "40" & vbCrLf)
-        ' Image.FromFile checks the file with File.Exists, which MONO_IOMAP does not map, so the
-        ' band's background is also laid under its Windows name.
-        Process.Start(New ProcessStartInfo("ln", "-s ""D:/channelHD/Film name display/backimage.jpg"" ""D:\channelHD\Film name display\backimage.jpg""") With {.WorkingDirectory = Work, .UseShellExecute = False}).WaitForExit()
         Dim s As Songscreen = Screen("05")
         Tick(s.Timer12)
         Dim band As SongTitleband = Forms.SongTitleband
