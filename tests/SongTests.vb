@@ -90,6 +90,30 @@ Public Class SongTests
     End Sub
 
     <Fact>
+    Public Sub ABreakMinuteSavesThePositionAndHandsToTheBreakScreen()
+        File.WriteAllText(Data("Songlist\Date5\Playlist1.txt"), Wave("a.wav", 2) & vbCrLf)
+        File.WriteAllText(Data("Songlist\Date5\songname1.txt"), "Morning songs" & vbCrLf)
+        File.WriteAllText(Data("Videoad\time1.txt"), "07" & vbCrLf)
+        Dim s As Songscreen = Screen("05")
+        s.Label26.Text = "07"
+        Tick(s.Timer1)
+        Tick(s.Timer3)
+        Threading.Thread.Sleep(300)
+        Tick(s.Timer4)
+        Tick(s.Timer5)
+        Assert.False(s.Timer5.Enabled)
+        Tick(s.Timer8)
+        Assert.True(s.IsDisposed)
+        Assert.Equal({"0"}, File.ReadAllLines(Data("song prev position\Lfileno.txt")))
+        Assert.InRange(CDbl(File.ReadAllLines(Data("song prev position\Ltpos.txt"))(0)), 0.2, 1)
+        Dim breakScreen As BreackScreen = Forms.BreackScreen
+        Assert.Equal("1", breakScreen.Label9.Text)
+        Assert.Equal("Morning songs", breakScreen.Label7.Text)
+        Assert.True(breakScreen.Timer4.Enabled)
+        breakScreen.Timer4.Enabled = False
+    End Sub
+
+    <Fact>
     Public Sub SongTitlebandShowsTheDaysTitle()
         File.WriteAllText(Data("Songlist\Date5\songname1.txt"), "Morning songs" & vbCrLf)
         File.WriteAllText(Data("Film name display\positionT.txt"), "120" & vbCrLf)
