@@ -71,6 +71,7 @@ Partial Class songSettings
         '
         'ListBox1
         '
+        Me.ListBox1.BackColor = System.Drawing.Color.White
         Me.ListBox1.FormattingEnabled = True
         Me.ListBox1.HorizontalScrollbar = True
         Me.ListBox1.Location = New System.Drawing.Point(12, 84)
@@ -80,30 +81,33 @@ Partial Class songSettings
         '
         'Button1
         '
+        Me.Button1.BackColor = System.Drawing.Color.Silver
         Me.Button1.Location = New System.Drawing.Point(12, 386)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(140, 32)
         Me.Button1.TabIndex = 5
         Me.Button1.Text = "Add Media"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button1.UseVisualStyleBackColor = False
         '
         'Button2
         '
+        Me.Button2.BackColor = System.Drawing.Color.Silver
         Me.Button2.Location = New System.Drawing.Point(164, 386)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(140, 32)
         Me.Button2.TabIndex = 6
         Me.Button2.Text = "Remove"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button2.UseVisualStyleBackColor = False
         '
         'Button3
         '
+        Me.Button3.BackColor = System.Drawing.Color.Silver
         Me.Button3.Location = New System.Drawing.Point(316, 386)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(140, 32)
         Me.Button3.TabIndex = 7
         Me.Button3.Text = "Save"
-        Me.Button3.UseVisualStyleBackColor = True
+        Me.Button3.UseVisualStyleBackColor = False
         '
         'Button4
         '
