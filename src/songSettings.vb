@@ -58,8 +58,11 @@ Public Class songSettings
         MsgBox("Song list saved")
     End Sub
 
+    ''' <summary>
+    ''' Back to the calendar, which hid itself and waits for the next day.
+    ''' </summary>
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        frmmain2.Show()
+        Songsettingsdate.Show()
         Me.Close()
     End Sub
 End Class

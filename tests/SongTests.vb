@@ -28,6 +28,8 @@ Public Class SongTests
         settings.ListBox1.Items.Add(b)
         settings.TextBox1.Text = "Morning songs"
         Raise(settings.Button3)
+        Raise(settings.Button4)
+        Assert.True(calendar.Visible)
 
         Dim s As Songscreen = Screen(CStr(day))
         Tick(s.Timer1)
