@@ -49,6 +49,9 @@ Public Class SongTests
         settings.Label9.Text = "3"
         Assert.Equal({"x.mp4", "y.mp4"}, settings.ListBox1.Items.Cast(Of String)())
         Assert.Equal("Evening", settings.TextBox1.Text)
+        settings.ListBox1.SelectedIndex = 0
+        Raise(settings.Button2)
+        Assert.Equal({"y.mp4"}, settings.ListBox1.Items.Cast(Of String)())
         ' The same instance, the next day: a day without a folder starts empty, and Save makes it.
         settings.Label9.Text = "4"
         Assert.Empty(settings.ListBox1.Items)
