@@ -11,7 +11,7 @@ Public Class AzanTitleband
 
         j = 1
         x = 0
-        Me.BackgroundImage = System.Drawing.Image.FromFile("D:\channelHD\Film name display\backimage.jpg")
+        Me.BackgroundImage = System.Drawing.Image.FromStream(System.IO.File.OpenRead("D:\channelHD\Film name display\backimage.jpg"))
         Dim sr As New System.IO.StreamReader("D:\channelHD\Film name display\screen.txt")
         While sr.Peek() > -1
             Me.ListBox1.Items.Add(sr.ReadLine())
@@ -22,7 +22,7 @@ Public Class AzanTitleband
         Me.ListBox1.SelectedIndex = "0"
 
 
-        Dim sr_p As New System.IO.StreamReader("  D:\channelHD\Film name display\positionT.txt")
+        Dim sr_p As New System.IO.StreamReader("D:\channelHD\Film name display\positionT.txt")
         While sr_p.Peek() > -1
             Me.ListBox2.Items.Add(sr_p.ReadLine())
         End While
@@ -31,7 +31,7 @@ Public Class AzanTitleband
         ' the file. The items must be loaded first, and an empty file throws here.
         Me.ListBox2.SelectedIndex = "0"
 
-        Dim sr_l As New System.IO.StreamReader("  D:\channelHD\Film name display\positionL.txt")
+        Dim sr_l As New System.IO.StreamReader("D:\channelHD\Film name display\positionL.txt")
         While sr_l.Peek() > -1
             Me.ListBox3.Items.Add(sr_l.ReadLine())
         End While

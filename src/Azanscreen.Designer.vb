@@ -24,25 +24,45 @@ Partial Class Azanscreen
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.Label55 = New System.Windows.Forms.Label()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'Label55
         '
-        Me.Label55.Location = New System.Drawing.Point(12, 12)
+        Me.Label55.AutoSize = True
+        Me.Label55.Location = New System.Drawing.Point(12, 9)
         Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(0, 13)
         Me.Label55.TabIndex = 0
+        Me.Label55.Visible = False
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1000
+        '
+        'Timer2
+        '
+        Me.Timer2.Interval = 1000
         '
         'Azanscreen
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.BackColor = System.Drawing.Color.Black
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ClientSize = New System.Drawing.Size(1280, 720)
+        Me.ControlBox = False
         Me.Controls.Add(Me.Label55)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Name = "Azanscreen"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Azanscreen"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
     Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
 End Class

@@ -1,0 +1,110 @@
+Public Class BreakTests
+    Inherits Harness
+
+    <Fact>
+    Public Sub VideoadSettingsPartOneSaveWritesPlaylistTimeAndBreakScreenFiles()
+        Dim a As String = Wave("ad1.wav", 1), b As String = Wave("ad2.wav", 2)
+        Dim form As VideoadSettings = Forms.VideoadSettings
+        form.Show()
+        form.ListBox1.Items.Add(a)
+        form.ListBox1.Items.Add(b)
+        form.TextBox5.Text = "05"
+        form.TextBox1.Text = Data("breack screen\screen.jpg")
+        form.TextBox6.Text = "3"
+        Raise(form.Button2)
+        Assert.Equal({a, b}, File.ReadAllLines(Data("Videoad\Playlist1.txt")))
+        Assert.Equal({"05"}, File.ReadAllLines(Data("Videoad\time1.txt")))
+        Assert.Equal({Data("breack screen\screen.jpg")}, File.ReadAllLines(Data("breack screen\screen.txt")))
+        Assert.Equal({"3"}, File.ReadAllLines(Data("breack screen\staytime.txt")))
+        ' Saving steps the preview through the clips; the duration shown is the last one opened.
+        Assert.Equal("00:02", form.Label15.Text)
+        Assert.Contains("Part 1, scrren and stay time  saved", Messages)
+    End Sub
+
+    <Fact>
+    Public Sub VideoadSettingsRemoveDropsTheSelectedClipAndPreviewsTheFirst()
+        Dim a As String = Wave("ad1.wav", 1), b As String = Wave("ad2.wav", 2)
+        File.WriteAllLines(Data("Videoad\Playlist3.txt"), {a, b})
+        Dim form As VideoadSettings = Forms.VideoadSettings
+        form.Show()
+        form.ListBox3.SelectedIndex = 0
+        Assert.Equal("00:01", form.Label24.Text)
+        Raise(form.Button19)
+        Assert.Equal(b, form.AxWindowsMediaPlayer3.URL)
+        Assert.Equal("00:02", form.Label24.Text)
+        Raise(form.Button8)
+        Assert.Equal({b}, File.ReadAllLines(Data("Videoad\Playlist3.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub SongSideBreakPlaysAdPartOneThenReturnsToTheSongResume()
+        Dim a As String = Wave("ad1.wav", 1), b As String = Wave("ad2.wav", 1)
+        File.WriteAllLines(Data("Videoad\Playlist1.txt"), {a, b})
+        File.WriteAllText(Data("breack screen\staytime.txt"), "1" & vbCrLf)
+        Dim brk As BreackScreen = Forms.BreackScreen
+        Dim ad As Advertisescreen = Forms.Advertisescreen
+        ' As Songscreen's Timer8 hands over at the minute of part 1.
+        brk.Show()
+        brk.Label9.Text = "1"
+        brk.Label7.Text = "Morning songs"
+        brk.Timer4.Enabled = True
+        Tick(brk.Timer4)
+        Assert.True(brk.IsDisposed)
+        Assert.True(ad.Visible)
+        Tick(ad.Timer3)
+        Assert.Equal(a, ad.AxWindowsMediaPlayer1.URL)
+        Assert.Equal("Advertisescreen", Forms.PlayControl.Label1.Text)
+        Assert.True(PumpUntil(Function() ad.AxWindowsMediaPlayer1.URL = b))
+        Assert.True(PumpUntil(Function() Application.OpenForms("BreackScreen") IsNot Nothing))
+        Dim back As BreackScreen = Forms.BreackScreen
+        Assert.Equal("Morning songs", back.Label7.Text)
+        Assert.True(back.Timer5.Enabled)
+        Dim songs As Songscreen = Forms.Songscreen
+        Try
+            Tick(back.Timer5)
+            Assert.True(songs.Visible)
+            Assert.True(songs.Timer7.Enabled)
+            Assert.True(songs.Timer13.Enabled)
+            Assert.True(ad.IsDisposed)
+            Assert.True(back.IsDisposed)
+        Finally
+            StopTimers(songs)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AzanSlotShowsAzanscreenWithTheBandTitledForThePrayerThenReturns()
+        File.WriteAllText(Data("breack screen\staytime.txt"), "1" & vbCrLf)
+        File.WriteAllText(Data("Film name display\stay.txt"), "1" & vbCrLf)
+        Dim brk As BreackScreen = Forms.BreackScreen
+        ' As Songscreen's Timer16 hands over at the time of Asr.
+        brk.Show()
+        brk.Label9.Text = "7"
+        brk.Label7.Text = "Morning songs"
+        brk.Label4.Text = "Returning after the Azan of Asr"
+        brk.Timer4.Enabled = True
+        Tick(brk.Timer4)
+        Dim azan As Azanscreen = Forms.Azanscreen
+        Dim band As AzanTitleband = Forms.AzanTitleband
+        Assert.True(azan.Visible)
+        Assert.Equal("3", azan.Label55.Text)
+        Assert.True(band.Visible)
+        Tick(band.Timer6)
+        Assert.Equal("Azan of Asr", band.Label1.Text)
+        Dim songs As Songscreen = Forms.Songscreen
+        Try
+            ' The band opens, stays for stay.txt seconds and closes; then the songs resume.
+            Assert.True(PumpUntil(Function() songs.Visible, 15))
+            Assert.True(band.Timer4.Enabled)
+            Assert.True(songs.Timer7.Enabled)
+        Finally
+            StopTimers(songs)
+        End Try
+    End Sub
+
+    ' Songscreen's designer has no Dispose for its components, so its timers would tick on into
+    ' the next test.
+    Private Shared Sub StopTimers(ByVal form As Form)
+        CType(form.GetType().GetField("components", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form), ComponentModel.IContainer).Dispose()
+    End Sub
+End Class
