@@ -40,7 +40,7 @@ Public Class BreakTests
     Public Sub SongSideBreakPlaysAdPartOneThenReturnsToTheSongResume()
         Dim a As String = Wave("ad1.wav", 1), b As String = Wave("ad2.wav", 1)
         File.WriteAllLines(Data("Videoad\Playlist1.txt"), {a, b})
-        File.WriteAllText(Data("breack screen\staytime.txt"), "1" & vbCrLf)
+        File.WriteAllText(Data("breack screen\staytime.txt"), "2" & vbCrLf)
         Dim brk As BreackScreen = Forms.BreackScreen
         Dim ad As Advertisescreen = Forms.Advertisescreen
         ' As Songscreen's Timer8 hands over at the minute of part 1.
@@ -48,9 +48,14 @@ Public Class BreakTests
         brk.Label9.Text = "1"
         brk.Label7.Text = "Morning songs"
         brk.Timer4.Enabled = True
+        ' The break screen stays for staytime.txt seconds (one tick a second).
+        Tick(brk.Timer4)
+        Assert.False(brk.IsDisposed)
         Tick(brk.Timer4)
         Assert.True(brk.IsDisposed)
         Assert.True(ad.Visible)
+        Assert.Equal("1", ad.Label55.Text)
+        Assert.True(ad.Timer3.Enabled)
         Tick(ad.Timer3)
         Assert.Equal(a, ad.AxWindowsMediaPlayer1.URL)
         Assert.Equal("Advertisescreen", Forms.PlayControl.Label1.Text)
@@ -61,6 +66,7 @@ Public Class BreakTests
         Assert.True(back.Timer5.Enabled)
         Dim songs As Songscreen = Forms.Songscreen
         Try
+            Tick(back.Timer5)
             Tick(back.Timer5)
             Assert.True(songs.Visible)
             Assert.True(songs.Timer7.Enabled)
@@ -73,9 +79,40 @@ Public Class BreakTests
     End Sub
 
     <Fact>
+    Public Sub FilmSideBreakPlaysItsPartThenReturnsToTheFilmResume()
+        Dim a As String = Wave("ad1.wav", 1)
+        File.WriteAllLines(Data("Videoad\Playlist2.txt"), {a})
+        File.WriteAllText(Data("breack screen\staytime.txt"), "1" & vbCrLf)
+        Dim brk As BreackScreen = Forms.BreackScreen
+        Dim ad As Advertisescreen = Forms.Advertisescreen
+        ' As Filmscreen's Timer9 hands over at the minute of part 2.
+        brk.Show()
+        brk.Label9.Text = "2"
+        brk.Label7.Text = "The film"
+        brk.Timer2.Enabled = True
+        Tick(brk.Timer2)
+        Assert.Equal("2", ad.Label55.Text)
+        Assert.True(ad.Timer1.Enabled)
+        Tick(ad.Timer1)
+        Assert.Equal(a, ad.AxWindowsMediaPlayer1.URL)
+        Assert.True(PumpUntil(Function() Application.OpenForms("BreackScreen") IsNot Nothing))
+        Dim back As BreackScreen = Forms.BreackScreen
+        Assert.Equal("The film", back.Label7.Text)
+        Assert.True(back.Timer3.Enabled)
+        Dim film As Filmscreen = Forms.Filmscreen
+        Try
+            Tick(back.Timer3)
+            Assert.True(film.Visible)
+            Assert.True(film.Timer7.Enabled)
+            Assert.True(ad.IsDisposed)
+        Finally
+            StopTimers(film)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub AzanSlotShowsAzanscreenWithTheBandTitledForThePrayerThenReturns()
         File.WriteAllText(Data("breack screen\staytime.txt"), "1" & vbCrLf)
-        File.WriteAllText(Data("Film name display\stay.txt"), "1" & vbCrLf)
         Dim brk As BreackScreen = Forms.BreackScreen
         ' As Songscreen's Timer16 hands over at the time of Asr.
         brk.Show()
@@ -89,13 +126,22 @@ Public Class BreakTests
         Assert.True(azan.Visible)
         Assert.Equal("3", azan.Label55.Text)
         Assert.True(band.Visible)
+        Assert.True(band.Timer6.Enabled)
         Tick(band.Timer6)
         Assert.Equal("Azan of Asr", band.Label1.Text)
         Dim songs As Songscreen = Forms.Songscreen
         Try
-            ' The band opens, stays for stay.txt seconds and closes; then the songs resume.
-            Assert.True(PumpUntil(Function() songs.Visible, 15))
+            ' The band opens, stays for stay.txt seconds and closes (its timers ticked here as the
+            ' clock would); the next tick of Azanscreen resumes the songs.
+            For n As Integer = 1 To 300
+                If band.Timer1.Enabled Then Tick(band.Timer1)
+                If band.Timer2.Enabled Then Tick(band.Timer2)
+                If band.Timer3.Enabled Then Tick(band.Timer3)
+            Next
+            Assert.False(songs.Visible)
             Assert.True(band.Timer4.Enabled)
+            Tick(azan.Timer2)
+            Assert.True(songs.Visible)
             Assert.True(songs.Timer7.Enabled)
         Finally
             StopTimers(songs)
