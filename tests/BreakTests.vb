@@ -64,18 +64,13 @@ Public Class BreakTests
         Dim back As BreackScreen = Forms.BreackScreen
         Assert.Equal("Morning songs", back.Label7.Text)
         Assert.True(back.Timer5.Enabled)
-        Dim songs As Songscreen = Forms.Songscreen
-        Try
-            Tick(back.Timer5)
-            Tick(back.Timer5)
-            Assert.True(songs.Visible)
-            Assert.True(songs.Timer7.Enabled)
-            Assert.True(songs.Timer13.Enabled)
-            Assert.True(ad.IsDisposed)
-            Assert.True(back.IsDisposed)
-        Finally
-            StopTimers(songs)
-        End Try
+        Tick(back.Timer5)
+        Tick(back.Timer5)
+        Assert.True(Forms.Songscreen.Visible)
+        Assert.True(Forms.Songscreen.Timer7.Enabled)
+        Assert.True(Forms.Songscreen.Timer13.Enabled)
+        Assert.True(ad.IsDisposed)
+        Assert.True(back.IsDisposed)
     End Sub
 
     <Fact>
@@ -130,26 +125,22 @@ Public Class BreakTests
         Tick(band.Timer6)
         Assert.Equal("Azan of Asr", band.Label1.Text)
         Dim songs As Songscreen = Forms.Songscreen
-        Try
-            ' The band opens, stays for stay.txt seconds and closes (its timers ticked here as the
-            ' clock would); the next tick of Azanscreen resumes the songs.
-            For n As Integer = 1 To 300
-                If band.Timer1.Enabled Then Tick(band.Timer1)
-                If band.Timer2.Enabled Then Tick(band.Timer2)
-                If band.Timer3.Enabled Then Tick(band.Timer3)
-            Next
-            Assert.False(songs.Visible)
-            Assert.True(band.Timer4.Enabled)
-            Tick(azan.Timer2)
-            Assert.True(songs.Visible)
-            Assert.True(songs.Timer7.Enabled)
-        Finally
-            StopTimers(songs)
-        End Try
+        ' The band opens, stays for stay.txt seconds and closes (its timers ticked here as the
+        ' clock would); the next tick of Azanscreen resumes the songs.
+        For n As Integer = 1 To 300
+            If band.Timer1.Enabled Then Tick(band.Timer1)
+            If band.Timer2.Enabled Then Tick(band.Timer2)
+            If band.Timer3.Enabled Then Tick(band.Timer3)
+        Next
+        Assert.False(songs.Visible)
+        Assert.True(band.Timer4.Enabled)
+        Tick(azan.Timer2)
+        Assert.True(songs.Visible)
+        Assert.True(songs.Timer7.Enabled)
     End Sub
 
-    ' Songscreen's designer has no Dispose for its components, so its timers would tick on into
-    ' the next test.
+    ' Filmscreen's timers would tick on into the next test where its designer does not dispose
+    ' them with the screen.
     Private Shared Sub StopTimers(ByVal form As Form)
         CType(form.GetType().GetField("components", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form), ComponentModel.IContainer).Dispose()
     End Sub
