@@ -24,14 +24,14 @@ Public Class SongTitleband
         ListBox1.SelectedIndex = "0"
 
 
-        Dim objreader2 As New System.IO.StreamReader("  D:\channelHD\Film name display\positionT.txt")
+        Dim objreader2 As New System.IO.StreamReader("D:\channelHD\Film name display\positionT.txt")
         Do While objreader2.Peek() > -1
             ListBox2.Items.Add(objreader2.ReadLine())
         Loop
         objreader2.Close()
         ListBox2.SelectedIndex = "0"
 
-        Dim objreader3 As New System.IO.StreamReader("  D:\channelHD\Film name display\positionL.txt")
+        Dim objreader3 As New System.IO.StreamReader("D:\channelHD\Film name display\positionL.txt")
         Do While objreader3.Peek() > -1
             ListBox3.Items.Add(objreader3.ReadLine())
         Loop
@@ -154,7 +154,11 @@ Public Class SongTitleband
 
     End Sub
 
-    Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
+    ''' <summary>
+    ''' Titleband, the film screen's band, inherits this form and overrides only this handler, which
+    ''' is where the band's texts come from.
+    ''' </summary>
+    Protected Overridable Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
 
 
         ' ListBox25 on Songscreen picks the slot. An empty value starts the Timer7 rotation, "1"
