@@ -79,9 +79,6 @@ Public Class OnAirTests
         Dim a As String = Wave("a.wav", 0.3), b As String = Wave("b.wav", 5), em As String = Wave("em.wav", 0.3)
         File.WriteAllLines(Data("Songlist\Date" & Today.Day & "\Playlist1.txt"), {a, b})
         File.WriteAllLines(Data("Songlist\Date" & Today.Day & "\songname1.txt"), {"Morning songs"})
-        ' Image.FromFile checks the file with File.Exists, which MONO_IOMAP does not map, so the song
-        ' title band's background is also laid under its Windows name.
-        Process.Start(New ProcessStartInfo("ln", "-sf ""D:/channelHD/Film name display/backimage.jpg"" ""D:\channelHD\Film name display\backimage.jpg""") With {.WorkingDirectory = Work, .UseShellExecute = False}).WaitForExit()
         Dim control As PlayControl = Forms.PlayControl
         Raise(control.Button1)
         Dim song As Songscreen = Forms.Songscreen
