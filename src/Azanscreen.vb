@@ -12,7 +12,7 @@ Public Class Azanscreen
         Me.Left = pos.ReadLine()
         pos.Close()
         Dim sr As New System.IO.StreamReader("D:\channelHD\breack screen\screen.txt")
-        Me.BackgroundImage = System.Drawing.Image.FromStream(System.IO.File.OpenRead(sr.ReadLine()))
+        Me.BackgroundImage = System.Drawing.Image.FromFile(sr.ReadLine())
         sr.Close()
         ' The band reads Label55 on its Timer6 ticks, after the caller has set it.
         AzanTitleband.Show()

@@ -21,7 +21,7 @@ Public Class BreackScreen
         pos.Close()
         ' screen.txt holds the path of the background picture that VideoadSettings saved with part 1.
         Dim sr As New System.IO.StreamReader("D:\channelHD\breack screen\screen.txt")
-        Me.BackgroundImage = System.Drawing.Image.FromStream(System.IO.File.OpenRead(sr.ReadLine()))
+        Me.BackgroundImage = System.Drawing.Image.FromFile(sr.ReadLine())
         sr.Close()
         Dim st As New System.IO.StreamReader("D:\channelHD\breack screen\staytime.txt")
         staytime = st.ReadLine()

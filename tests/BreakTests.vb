@@ -95,14 +95,10 @@ Public Class BreakTests
         Assert.Equal("The film", back.Label7.Text)
         Assert.True(back.Timer3.Enabled)
         Dim film As Filmscreen = Forms.Filmscreen
-        Try
-            Tick(back.Timer3)
-            Assert.True(film.Visible)
-            Assert.True(film.Timer7.Enabled)
-            Assert.True(ad.IsDisposed)
-        Finally
-            StopTimers(film)
-        End Try
+        Tick(back.Timer3)
+        Assert.True(film.Visible)
+        Assert.True(film.Timer7.Enabled)
+        Assert.True(ad.IsDisposed)
     End Sub
 
     <Fact>
@@ -137,11 +133,5 @@ Public Class BreakTests
         Tick(azan.Timer2)
         Assert.True(songs.Visible)
         Assert.True(songs.Timer7.Enabled)
-    End Sub
-
-    ' Filmscreen's timers would tick on into the next test where its designer does not dispose
-    ' them with the screen.
-    Private Shared Sub StopTimers(ByVal form As Form)
-        CType(form.GetType().GetField("components", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form), ComponentModel.IContainer).Dispose()
     End Sub
 End Class

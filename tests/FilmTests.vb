@@ -1,19 +1,6 @@
 Public Class FilmTests
     Inherits Harness
 
-    Public Sub New()
-        ' Under Mono, MONO_IOMAP maps D:\ paths for file streams only, not for Image.FromFile: the
-        ' title band's fixed background path (SongTitleband's Load) is given here as that file name.
-        Process.Start(New ProcessStartInfo("ln", "-sf ""D:/channelHD/Film name display/backimage.jpg"" ""D:\channelHD\Film name display\backimage.jpg""") With {.UseShellExecute = False, .WorkingDirectory = Work}).WaitForExit()
-    End Sub
-
-    ' Songscreen has no Dispose that stops its timers, so the resume a hand-back starts is stopped here.
-    Private Shared Sub StopSongscreen()
-        Forms.Songscreen.Timer7.Enabled = False
-        Forms.Songscreen.Timer13.Enabled = False
-        Forms.Songscreen.Timer2.Enabled = False
-    End Sub
-
     ' Today's film list folder, as Filmscreen reads it (Date<day of month>).
     Private Function DayFile(ByVal file As String) As String
         Return Data("Filmlist\Date" & Now.Day & "\" & file)
@@ -121,7 +108,6 @@ Public Class FilmTests
         Assert.Equal("-1", File.ReadAllLines(Data("film prev position\Lfileno.txt"))(0))
         Assert.Equal("Matinee", File.ReadAllLines(Data("film prev position\Lfname.txt"))(0))
         Assert.Single(File.ReadAllLines(Data("film prev position\Ltpos.txt")))
-        StopSongscreen()
     End Sub
 
     <Fact>
@@ -154,7 +140,6 @@ Public Class FilmTests
         Tick(film.Timer7)
         Assert.True(Forms.Songscreen.Timer7.Enabled)
         Assert.True(film.IsDisposed)
-        StopSongscreen()
     End Sub
 
     <Fact>

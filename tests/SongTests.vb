@@ -2,10 +2,7 @@ Public Class SongTests
     Inherits Harness
 
     ' Songscreen as it stands before a start: its clock timer off, so the day the test sets stays.
-    ' Image.FromFile checks the file with File.Exists, which MONO_IOMAP does not map, so the title
-    ' band's background (loaded as the playout starts) is also laid under its Windows name.
     Private Function Screen(ByVal day As String) As Songscreen
-        Process.Start(New ProcessStartInfo("ln", "-sf ""D:/channelHD/Film name display/backimage.jpg"" ""D:\channelHD\Film name display\backimage.jpg""") With {.WorkingDirectory = Work, .UseShellExecute = False}).WaitForExit()
         Dim s As Songscreen = Forms.Songscreen
         s.Show()
         s.Timer2.Enabled = False
