@@ -63,8 +63,9 @@ Public Class OnAirTests
         File.WriteAllText(Data("spotad1\spotad1width.txt"), "320") : File.WriteAllText(Data("spotad1\spotad1height.txt"), "240")
         File.WriteAllText(Data("spotad1\LPosspotad1.txt"), "20") : File.WriteAllText(Data("spotad1\Tposspotad1.txt"), "30")
         File.WriteAllText(Data("spotad1\trans.txt"), "0.8") : File.WriteAllText(Data("spotad1\sound.txt"), "1")
+        Forms.PlayControl.CheckBox6.Checked = True
         Dim f As spotad1 = Forms.spotad1
-        f.Show()
+        Assert.True(f.Visible)
         Assert.True(PumpUntil(Function() Not f.Timer1.Enabled, 2))
         Assert.Equal(New Rectangle(20, 30, 320, 240), f.Bounds)
         Assert.Equal(0.8, f.Opacity, 2)
