@@ -14,6 +14,9 @@ Public Class Azanscreen
         Dim sr As New System.IO.StreamReader("D:\channelHD\breack screen\screen.txt")
         Me.BackgroundImage = System.Drawing.Image.FromFile(sr.ReadLine())
         sr.Close()
+        ' The screen on air, as the other playout screens write it: emerVideoSettings and crawl3 act
+        ' on the screen this label names, which is closed during the break.
+        PlayControl.Label1.Text = Me.Name
         ' The band reads Label55 on its Timer6 ticks, after the caller has set it.
         AzanTitleband.Show()
         AzanTitleband.Timer6.Enabled = True

@@ -27,6 +27,9 @@ Public Class BreackScreen
         staytime = st.ReadLine()
         st.Close()
         i = 0
+        ' The screen on air, as the other playout screens write it: emerVideoSettings and crawl3 act
+        ' on the screen this label names, which is closed during the break.
+        PlayControl.Label1.Text = Me.Name
     End Sub
 
     ''' <summary>

@@ -107,6 +107,9 @@ Partial Public Class Songscreen
         ' The position is set after the URL so it applies to the newly loaded file. ListBox12's
         ' text is the saved position, in seconds.
         AxWindowsMediaPlayer1.Ctlcontrols.currentPosition = ListBox12.Text
+        ' A save before Timer4's first reading (a break at once, or the item ending at once) writes
+        ' the resumed position back, not the label's "date".
+        Label21.Text = ListBox12.Text
         Timer4.Enabled = True
         ' Timer6 turns itself off, so the stored song resumes only once per enable.
         Timer6.Enabled = False

@@ -134,4 +134,22 @@ Public Class BreakTests
         Assert.True(songs.Visible)
         Assert.True(songs.Timer7.Enabled)
     End Sub
+
+    ' The break screen names itself on air, so the emergency video's View Online does not save a
+    ' closed Songscreen over the position the break will resume.
+    <Fact>
+    Public Sub EmergencyViewOnlineDuringABreakLeavesTheSongPositionAlone()
+        File.WriteAllText(Data("song prev position\Lfileno.txt"), "1" & vbCrLf)
+        File.WriteAllText(Data("song prev position\Ltpos.txt"), "0.5" & vbCrLf)
+        Dim control As PlayControl = Forms.PlayControl
+        control.Label1.Text = "Songscreen"
+        Dim brk As BreackScreen = Forms.BreackScreen
+        brk.Show()
+        brk.Label9.Text = "1"
+        Raise(control.Button11)
+        Raise(Forms.emerVideoSettings.Button21)
+        Assert.Equal({"1"}, File.ReadAllLines(Data("song prev position\Lfileno.txt")))
+        Assert.Equal({"0.5"}, File.ReadAllLines(Data("song prev position\Ltpos.txt")))
+        Assert.Null(Application.OpenForms("EmerVideoScreen"))
+    End Sub
 End Class

@@ -115,6 +115,25 @@ Public Class SongTests
         breakScreen.Timer4.Enabled = False
     End Sub
 
+    ' A break at once on a resume, before the player is first read, saves the resumed position.
+    <Fact>
+    Public Sub ABreakRightAtAResumeSavesTheResumedPosition()
+        File.WriteAllText(Data("Songlist\Date5\Playlist1.txt"), Wave("a.wav", 2) & vbCrLf)
+        File.WriteAllText(Data("Songlist\Date5\songname1.txt"), "Morning songs" & vbCrLf)
+        File.WriteAllText(Data("song prev position\Lfileno.txt"), "0" & vbCrLf)
+        File.WriteAllText(Data("song prev position\Ltpos.txt"), "0.5" & vbCrLf)
+        File.WriteAllText(Data("Videoad\time1.txt"), "07" & vbCrLf)
+        Dim s As Songscreen = Screen("05")
+        s.Label26.Text = "07"
+        Tick(s.Timer7)
+        Tick(s.Timer6)
+        Tick(s.Timer5)
+        Tick(s.Timer8)
+        Assert.True(s.IsDisposed)
+        Assert.Equal({"0.5"}, File.ReadAllLines(Data("song prev position\Ltpos.txt")))
+        Forms.BreackScreen.Timer4.Enabled = False
+    End Sub
+
     <Fact>
     Public Sub SongTitlebandShowsTheDaysTitle()
         File.WriteAllText(Data("Songlist\Date5\songname1.txt"), "Morning songs" & vbCrLf)
