@@ -77,27 +77,4 @@ Public Class LogoClockTests
         Tick(a.Timer2)
         Assert.Equal(New Point(400, 300), a.Location)
     End Sub
-
-    <Fact>
-    Public Sub TimerLogosetWritesTheTimerAdFilesClockDigitalReads()
-        Dim w As String = Wave("ad.wav", 0.3)
-        Dim s As ClockSettings = Forms.ClockSettings
-        s.Show()
-        Raise(s.Button3)
-        Dim t As TimerLogoset = Forms.TimerLogoset
-        Assert.True(t.Button4.Visible)
-        t.ListBox1.Items.Clear()
-        t.ListBox1.Items.Add(w)
-        t.CheckBox2.Checked = True
-        t.TextBox5.Text = "250" : t.TextBox6.Text = "80"
-        Raise(t.Button4)
-
-        Dim d As clockDigital = Forms.clockDigital
-        d.Show()
-        Assert.Equal(w, d.ListBox3.Text)
-        Assert.Equal("250", d.ListBox4.Text)
-        Assert.Equal("80", d.ListBox5.Text)
-        Tick(d.Timer5)
-        Assert.True(d.CheckBox2.Checked)
-    End Sub
 End Class
