@@ -36,14 +36,14 @@ Public Class ChLogo
 
     ''' <summary>
     ''' Runs once, 200 ms after start, and then disables itself. List box text is converted
-    ''' implicitly, so a non-numeric line throws here.
+    ''' implicitly; a width or height that is not a number leaves that size as it was.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        AxWindowsMediaPlayer1.Width = Me.ListBox5.Text ''tv channel
-        AxWindowsMediaPlayer1.Height = Me.ListBox6.Text
+        If IsNumeric(Me.ListBox5.Text) Then AxWindowsMediaPlayer1.Width = Me.ListBox5.Text ''tv channel
+        If IsNumeric(Me.ListBox6.Text) Then AxWindowsMediaPlayer1.Height = Me.ListBox6.Text
 
-        Me.PictureBox2.Width = Me.ListBox5.Text
-        Me.PictureBox2.Height = Me.ListBox6.Text
+        If IsNumeric(Me.ListBox5.Text) Then Me.PictureBox2.Width = Me.ListBox5.Text
+        If IsNumeric(Me.ListBox6.Text) Then Me.PictureBox2.Height = Me.ListBox6.Text
         Me.Height = Me.AxWindowsMediaPlayer1.Height ''tv channel
         Me.Width = Me.AxWindowsMediaPlayer1.Width
 
@@ -162,8 +162,8 @@ Public Class ChLogo
     End Sub
 
     ''' <summary>
-    ''' Every settings file must exist and hold at least one line. A missing file throws out of
-    ''' Load, and an empty one makes SelectedIndex = 0 throw.
+    ''' Every settings file must exist and, apart from the clip list, hold at least one line. A
+    ''' missing file throws out of Load, and an empty one makes SelectedIndex = 0 throw.
     ''' </summary>
     Private Sub ChanelLogoset_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim File1 As New System.IO.StreamReader("D:\channelHD\Channel Logo\Chlogo.txt")
@@ -171,7 +171,7 @@ Public Class ChLogo
             Me.ListBox1.Items.Add(File1.ReadLine)
         End While
         File1.Close()
-        Me.ListBox1.SelectedIndex = "0"
+        If Me.ListBox1.Items.Count > 0 Then Me.ListBox1.SelectedIndex = "0"
 
 
         Dim File9 As New System.IO.StreamReader("D:\channelHD\Channel Logo\image\Chlogo.txt") ''image
@@ -305,8 +305,8 @@ Public Class ChLogo
                 Me.AxWindowsMediaPlayer1.URL = Me.ListBox1.SelectedItem
             Else
 
-                Me.AxWindowsMediaPlayer1.URL = ""
                 Me.ListBox1.SelectedIndex = "0"
+                Me.AxWindowsMediaPlayer1.URL = ""
 
             End If
         End Try
