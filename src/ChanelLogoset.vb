@@ -223,8 +223,8 @@ Public Class ChanelLogoset
         MsgBox("Channel Logo saved")
         'chlogowidth
         'chlogoheight
-        AxWindowsMediaPlayer1.Width = ListBox5.Text
-        AxWindowsMediaPlayer1.Height = ListBox6.Text
+        If IsNumeric(ListBox5.Text) Then AxWindowsMediaPlayer1.Width = ListBox5.Text
+        If IsNumeric(ListBox6.Text) Then AxWindowsMediaPlayer1.Height = ListBox6.Text
 
     End Sub
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
@@ -344,7 +344,9 @@ Public Class ChanelLogoset
 
         End Try
 
-        ListBox1.SelectedIndex = CInt("0")
+        If ListBox1.Items.Count > 0 Then
+            ListBox1.SelectedIndex = CInt("0")
+        End If
         '*************************************
         ListBox5.Items.Clear()
         ListBox5.Items.Add(TextBox5.Text)
@@ -472,8 +474,8 @@ Public Class ChanelLogoset
         ' window already open, so it picks up the files just written.
         ChLogo.Close()
         ChLogo.Show()
-        ChLogo.AxWindowsMediaPlayer1.Width = ListBox5.Text
-        ChLogo.AxWindowsMediaPlayer1.Height = ListBox6.Text
+        If IsNumeric(ListBox5.Text) Then ChLogo.AxWindowsMediaPlayer1.Width = ListBox5.Text
+        If IsNumeric(ListBox6.Text) Then ChLogo.AxWindowsMediaPlayer1.Height = ListBox6.Text
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Stops the preview and Timer2 before handing back to PlayControl and closing this form.
@@ -526,9 +528,9 @@ Public Class ChanelLogoset
 
         ' Runs on every tick (the default 100 ms interval). The preview size follows ListBox5 and
         ' ListBox6, which change only on Load and Save, so an edited size shows only after saving.
-        ' The text must convert to an Integer, or every tick throws outside the Try.
-        AxWindowsMediaPlayer1.Width = ListBox5.Text
-        AxWindowsMediaPlayer1.Height = ListBox6.Text
+        ' Text that does not convert to a number is skipped, leaving the current size.
+        If IsNumeric(ListBox5.Text) Then AxWindowsMediaPlayer1.Width = ListBox5.Text
+        If IsNumeric(ListBox6.Text) Then AxWindowsMediaPlayer1.Height = ListBox6.Text
         ' Mute is pushed to the player on every tick, so toggling CheckBox2 applies within one
         ' tick.
         If CheckBox2.Checked Then
@@ -557,8 +559,8 @@ Public Class ChanelLogoset
                 AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
             Else
                 ' With looping off, the player is cleared and only the selection goes back to 0.
-                AxWindowsMediaPlayer1.URL = ""
                 ListBox1.SelectedIndex = CInt("0")
+                AxWindowsMediaPlayer1.URL = ""
             End If
 
         End Try
