@@ -95,15 +95,16 @@ Public Class ClockSettings
             ListBox3.SelectedIndex = "0"
             PlayControl.ListBox3.SelectedIndex = "0"
 
-            ' The text is converted to a number for this comparison, so a non-numeric entry throws
-            ' here. Below 1, the clock gets a blue transparency key and that opacity; for example,
+            ' The text is parsed as a number for this comparison; an empty or non-numeric entry
+            ' is treated like 1 or more. Below 1, the clock gets a blue transparency key and that opacity; for example,
             ' "0.5" sets Opacity to 0.5. At 1 or more, only a black key is set and Opacity is left
             ' as it was.
-            If TextBox5.Text < 1 Then
+            Dim opacityValue As Double
+            If Double.TryParse(TextBox5.Text, opacityValue) AndAlso opacityValue < 1 Then
                 clock.Show()
                 clockDigital.Close()
                 clock.TransparencyKey = Color.Blue
-                clock.Opacity = TextBox5.Text
+                clock.Opacity = opacityValue
             Else
                 clock.Show()
                 clockDigital.Close()
@@ -188,11 +189,12 @@ Public Class ClockSettings
             ListBox3.SelectedIndex = "0"
             PlayControl.ListBox3.SelectedIndex = "0"
 
-            If TextBox5.Text < 1 Then
+            Dim opacityValue As Double
+            If Double.TryParse(TextBox5.Text, opacityValue) AndAlso opacityValue < 1 Then
                 clockDigital.Show()
                 clock.Close()
                 clockDigital.TransparencyKey = Color.Blue
-                clockDigital.Opacity = TextBox5.Text
+                clockDigital.Opacity = opacityValue
             Else
                 clockDigital.Show()
                 clock.Close()
@@ -320,11 +322,12 @@ Public Class ClockSettings
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 
-        If TextBox5.Text < 1 Then
+        Dim opacityValue As Double
+        If Double.TryParse(TextBox5.Text, opacityValue) AndAlso opacityValue < 1 Then
             clockDigital.TransparencyKey = Color.Blue
             clock.TransparencyKey = Color.Blue
-            clockDigital.Opacity = TextBox5.Text
-            clock.Opacity = TextBox5.Text
+            clockDigital.Opacity = opacityValue
+            clock.Opacity = opacityValue
             Timer2.Enabled = False
         Else
             clockDigital.TransparencyKey = Color.Black
