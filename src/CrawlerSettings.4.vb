@@ -200,9 +200,10 @@ Partial Public Class Crawlersettings
 
         Else
             ' Wraps back to the first record so the preview loops.
-            If inc <> 0 Then
+            If inc <> 0 Or MaxRows = 1 Then
                 inc = 0
                 NavigateRecords()
+                If MaxRows = 1 Then txtbn_TextChanged_1(txtbn, EventArgs.Empty)
                 Label9.Text = inc + 1
 
                 Timer7.Enabled = False
@@ -226,6 +227,9 @@ Partial Public Class Crawlersettings
         Timer5.Enabled = False
         Timer6.Enabled = False
         Timer7.Enabled = False
+        Timer10.Enabled = False
+        Timer11.Enabled = False
+        If Me.Left < 0 Then Me.Left = 0
         btnAddNew1.Enabled = True
         btnedit.Enabled = True
         btnDelete.Enabled = True
@@ -395,6 +399,7 @@ Partial Public Class Crawlersettings
             ' The count comes from the in-memory table, so it already includes the row just added
             ' without a new query.
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             ' The new row is appended last, so its 1-based position equals the row count.
             Label9.Text = MaxRows
@@ -456,6 +461,7 @@ Partial Public Class Crawlersettings
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
