@@ -86,27 +86,26 @@ Partial Public Class Crawlersettings
         Else
 
             'binding data in the textboxes
-            txtbn.Text = ds.Tables("AddressBook").Rows(inc).Item(1)
-            ' Each shown column must hold a value. A null field cannot convert to text, and the
-            ' assignment throws.
-            bnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(2)
-            txtcn.Text = ds.Tables("AddressBook").Rows(inc).Item(3)
-            cnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(4)
-            txtsc.Text = ds.Tables("AddressBook").Rows(inc).Item(5)
-            scpos.Text = ds.Tables("AddressBook").Rows(inc).Item(6)
-            txtlg1.Text = ds.Tables("AddressBook").Rows(inc).Item(7)
-            lg1pos.Text = ds.Tables("AddressBook").Rows(inc).Item(8)
-            txtlg2.Text = ds.Tables("AddressBook").Rows(inc).Item(10)
-            lg2pos.Text = ds.Tables("AddressBook").Rows(inc).Item(11)
-            txtcsw.Text = ds.Tables("AddressBook").Rows(inc).Item(12)
-            txtcsh.Text = ds.Tables("AddressBook").Rows(inc).Item(13)
-            txtcsa.Text = ds.Tables("AddressBook").Rows(inc).Item(14)
-            speed.Text = ds.Tables("AddressBook").Rows(inc).Item(15)
-            bnpos1.Text = ds.Tables("AddressBook").Rows(inc).Item(16)
-            autopos.Text = ds.Tables("AddressBook").Rows(inc).Item(17)
-            bit.Text = ds.Tables("AddressBook").Rows(inc).Item(18)
-            txtmstyle.Text = ds.Tables("AddressBook").Rows(inc).Item(19)
-            txttrans.Text = ds.Tables("AddressBook").Rows(inc).Item(20)
+            txtbn.Text = ds.Tables("AddressBook").Rows(inc).Item(1) & ""
+            ' A null field is shown as empty text.
+            bnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(2) & ""
+            txtcn.Text = ds.Tables("AddressBook").Rows(inc).Item(3) & ""
+            cnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(4) & ""
+            txtsc.Text = ds.Tables("AddressBook").Rows(inc).Item(5) & ""
+            scpos.Text = ds.Tables("AddressBook").Rows(inc).Item(6) & ""
+            txtlg1.Text = ds.Tables("AddressBook").Rows(inc).Item(7) & ""
+            lg1pos.Text = ds.Tables("AddressBook").Rows(inc).Item(8) & ""
+            txtlg2.Text = ds.Tables("AddressBook").Rows(inc).Item(10) & ""
+            lg2pos.Text = ds.Tables("AddressBook").Rows(inc).Item(11) & ""
+            txtcsw.Text = ds.Tables("AddressBook").Rows(inc).Item(12) & ""
+            txtcsh.Text = ds.Tables("AddressBook").Rows(inc).Item(13) & ""
+            txtcsa.Text = ds.Tables("AddressBook").Rows(inc).Item(14) & ""
+            speed.Text = ds.Tables("AddressBook").Rows(inc).Item(15) & ""
+            bnpos1.Text = ds.Tables("AddressBook").Rows(inc).Item(16) & ""
+            autopos.Text = ds.Tables("AddressBook").Rows(inc).Item(17) & ""
+            bit.Text = ds.Tables("AddressBook").Rows(inc).Item(18) & ""
+            txtmstyle.Text = ds.Tables("AddressBook").Rows(inc).Item(19) & ""
+            txttrans.Text = ds.Tables("AddressBook").Rows(inc).Item(20) & ""
 
         End If
 
@@ -150,6 +149,7 @@ Partial Public Class Crawlersettings
         If inc <> MaxRows - 1 Then
             inc = MaxRows - 1
             NavigateRecords()
+            Label9.Text = (inc + 1)
         End If
 
     End Sub
@@ -159,6 +159,7 @@ Partial Public Class Crawlersettings
         If inc <> 0 Then
             inc = 0
             NavigateRecords()
+            Label9.Text = (inc + 1)
         End If
 
     End Sub
@@ -222,6 +223,7 @@ Partial Public Class Crawlersettings
             ' The count comes from the DataSet, which now holds the added row, e.g. 4 rows become
             ' 5.
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
 
             Label2.Text = MaxRows
             con.Close()
@@ -391,7 +393,7 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.No
 
         If MaxRows = "0" Then
             MsgBox("No file")
-            If inc <> MaxRows - 1 Then
+            If inc < MaxRows - 1 Then
 
                 inc = inc + 1
                 NavigateRecords()
@@ -490,12 +492,14 @@ MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.No
             Label10.Text = MaxRows
             ' Example: with 3 rows, one delete leaves MaxRows at 2, so inc goes from 0 to 1 and
             ' Label9 shows "2". With one row left, inc stays 0.
-            If inc <> MaxRows - 1 Then
+            If inc < MaxRows - 1 Then
 
                 inc = inc + 1
                 NavigateRecords()
                 Label9.Text = (inc + 1)
 
+            Else
+                Label9.Text = (inc + 1)
             End If
         End If
 
