@@ -67,6 +67,7 @@ Partial Public Class Crawlersettings
             ' The count comes from the in-memory table, which already includes the row just added,
             ' not from a query on con.
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = (MaxRows)
             Label9.Text = (MaxRows)
             con.Close()
@@ -130,6 +131,7 @@ Partial Public Class Crawlersettings
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = (MaxRows)
             Label9.Text = (MaxRows)
             con.Close()
@@ -157,9 +159,9 @@ Partial Public Class Crawlersettings
         Else
             banner.Visible = True
             banner.Movie = txtbn.Text
-            ' Top and Left come from text boxes through implicit conversion. Empty or non-numeric
-            ' text throws InvalidCastException here.
-            banner.Top = bnpos.Text
+            ' Top is pinned to the top edge; Left comes from a text box through implicit conversion.
+            ' Empty or non-numeric text throws InvalidCastException here.
+            banner.Top = 0
 
             banner.Left = bnpos1.Text
         End If
@@ -269,6 +271,7 @@ Partial Public Class Crawlersettings
 
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = (MaxRows)
             Label9.Text = (MaxRows)
             con.Close()
@@ -333,6 +336,7 @@ Partial Public Class Crawlersettings
 
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = (MaxRows)
             Label9.Text = (MaxRows)
             con.Close()
@@ -436,6 +440,7 @@ Partial Public Class Crawlersettings
         ' TrackBar.Value throws ArgumentOutOfRangeException when the typed number is outside the
         ' slider's Minimum..Maximum. Setting Value from code raises ValueChanged, not Scroll, so
         ' the slider handlers do not fire again.
+        If txtcsa.Text = "" Then Exit Sub
         TrackBar15.Value = txtcsa.Text
         PictureBox9.Left = txtcsa.Text
         banner.Left = txtcsa.Text
@@ -659,6 +664,7 @@ Partial Public Class Crawlersettings
 
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = (MaxRows)
             Label9.Text = (MaxRows)
             con.Close()
@@ -722,6 +728,7 @@ Partial Public Class Crawlersettings
 
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = (MaxRows)
             Label9.Text = (MaxRows)
             con.Close()
