@@ -41,7 +41,7 @@ Partial Public Class Crawlsettings1
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         If MaxRows = "0" Then
             MsgBox("No file")
-            If inc <> MaxRows - 1 Then
+            If inc < MaxRows - 1 Then
                 inc = inc + 1
                 NavigateRecords()
                 Label9.Text = inc + 1
@@ -134,9 +134,11 @@ Partial Public Class Crawlsettings1
             Label10.Text = MaxRows
             ' After the reset to 0, the view moves to index 1 whenever more than one row remains,
             ' so Label9 reads 2. With one row left it stays on the first.
-            If inc <> MaxRows - 1 Then
+            If inc < MaxRows - 1 Then
                 inc = inc + 1
                 NavigateRecords()
+                Label9.Text = inc + 1
+            Else
                 Label9.Text = inc + 1
             End If
             
@@ -187,6 +189,7 @@ Partial Public Class Crawlsettings1
             ' The count comes from the in-memory table after the add. The new row sits last, so
             ' both labels show its one-based position, for example 5 after adding to 4 rows.
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -249,6 +252,7 @@ Partial Public Class Crawlsettings1
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -283,9 +287,9 @@ Partial Public Class Crawlsettings1
             banner.Height = 140
             banner.Width = 1280
             banner.URL = txtbn.Text
-            ' bnpos and bnpos1 must hold whole numbers. Top and Left take them by implicit
-            ' conversion, which throws on empty or non-numeric text.
-            banner.Top = bnpos.Text
+            ' Top is pinned to the top edge; Left comes from bnpos1 through implicit conversion.
+            ' Empty or non-numeric text throws InvalidCastException here.
+            banner.Top = 0
             banner.Left = bnpos1.Text
         End If
     End Sub
@@ -313,8 +317,8 @@ Partial Public Class Crawlsettings1
 
             AxWindowsMediaPlayer3.Visible = False
             ' When the path differs from the current text, setting txtbn.Text raises
-            ' txtbn_TextChanged. That handler resizes the banner to 1280 by 140 and applies bnpos
-            ' and bnpos1.
+            ' txtbn_TextChanged. That handler resizes the banner to 1280 by 140, puts it at the top
+            ' and applies bnpos1.
             banner.URL = openFD.FileName
             txtbn.Text = openFD.FileName
 
@@ -423,6 +427,7 @@ Partial Public Class Crawlsettings1
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -486,6 +491,7 @@ Partial Public Class Crawlsettings1
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -602,6 +608,7 @@ Partial Public Class Crawlsettings1
     Private Sub txtcsa_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtcsa.TextChanged
         ' The text must be a whole number within TrackBar15's Minimum to Maximum. Anything else
         ' throws when Value is set.
+        If txtcsa.Text = "" Then Exit Sub
         TrackBar15.Value = txtcsa.Text
         PictureBox9.Left = txtcsa.Text
     End Sub
