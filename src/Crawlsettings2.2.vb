@@ -39,6 +39,7 @@ Partial Public Class Crawlsettings2
     Private Sub Button9_Click( ByVal sender As System.Object,  ByVal e As System.EventArgs) Handles Button9.Click
         If MaxRows = "0" Then
             MsgBox("No file")
+            Exit Sub
 
             If inc <> MaxRows - 1 Then
                 inc += 1
@@ -150,9 +151,11 @@ Partial Public Class Crawlsettings2
             Me.NavigateRecords()
             Label10.Text = MaxRows
 
-            If inc <> MaxRows - 1 Then 'don't go beyond last record
+            If inc < MaxRows - 1 Then 'don't go beyond last record
                 inc += 1
                 Me.NavigateRecords()
+                Label9.Text = inc + 1
+            Else
                 Label9.Text = inc + 1
             End If
         End If
@@ -213,6 +216,7 @@ Partial Public Class Crawlsettings2
             ' The count comes from the in-memory DataSet after Update, so it includes the row just
             ' added. The new row is appended last, so its position equals the count.
             MaxRows = ds.Tables("crawl2").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -279,6 +283,7 @@ Partial Public Class Crawlsettings2
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl2").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -319,9 +324,9 @@ Partial Public Class Crawlsettings2
             banner.Height = 140
             banner.Width = 1280
             banner.URL = txtbn.Text
-            ' bnpos is read here as the banner's Top, while bnpos_TextChanged_1 reads it as the
-            ' banner height and sets Top to 0.
-            banner.Top = bnpos.Text
+            ' bnpos holds the banner height, so the banner stays at Top 0 as in
+            ' bnpos_TextChanged_1.
+            banner.Top = 0
             banner.Left = bnpos1.Text
         End If
     End Sub
@@ -458,6 +463,7 @@ Partial Public Class Crawlsettings2
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl2").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -526,6 +532,7 @@ Partial Public Class Crawlsettings2
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl2").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
