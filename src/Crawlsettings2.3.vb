@@ -129,6 +129,7 @@ Partial Public Class Crawlsettings2
     Private Sub scpos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles scpos.TextChanged
         ' Setting Text fires this handler. The text must be numeric and within the trackbar's
         ' Minimum..Maximum, or the assignment throws.
+        If scpos.Text = "" Then Return
         TrackBar4.Value = scpos.Text
         Pic.Top = scpos.Text
     End Sub
@@ -206,6 +207,7 @@ Partial Public Class Crawlsettings2
             ' The count comes from the in-memory table, which already holds the new row. For
             ' example, 4 rows before saving gives 5, shown in both labels.
             MaxRows = ds.Tables("crawl2").Rows.Count()
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -269,6 +271,7 @@ Partial Public Class Crawlsettings2
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl2").Rows.Count()
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -493,8 +496,8 @@ Partial Public Class Crawlsettings2
         ListBox1.Items.Remove(ListBox1.SelectedItem)
         datapos1.Text = Label9.Text
 
-        ' If nothing is selected after the removal, "1" is added instead of the record number.
-        If ListBox1.Text = "" Then
+        ' If there is no record number, "1" is added instead.
+        If datapos1.Text = "" Then
             ListBox1.Items.Add("1")
             ListBox1.SelectedIndex = "0"
         Else
@@ -579,9 +582,10 @@ Partial Public Class Crawlsettings2
         Else
             ' With rows present this wraps to the first record, inc 0, and restarts through
             ' Timer5.
-            If inc <> 0 Then
+            If MaxRows > 0 Then
                 inc = 0
                 NavigateRecords()
+                If MaxRows = 1 Then txtbn_TextChanged_1(txtbn, EventArgs.Empty)
                 Label9.Text = inc + 1
                 Timer7.Enabled = False
                 Timer5.Enabled = True
@@ -590,14 +594,17 @@ Partial Public Class Crawlsettings2
     End Sub
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
-        ' Stops Timer2 to Timer7 so no later tick resumes playback. The strip and the players are
-        ' left in their current state.
+        ' Stops Timer2 to Timer7 and the slide timers so no later tick resumes playback. The strip
+        ' and the players are left in their current state.
         Timer2.Enabled = False
         Timer3.Enabled = False
         Timer4.Enabled = False
         Timer5.Enabled = False
         Timer6.Enabled = False
         Timer7.Enabled = False
+        Timer10.Enabled = False
+        Timer11.Enabled = False
+        If Me.Left < 0 Then Me.Left = 0
         btnAddNew1.Enabled = True
         btnedit.Enabled = True
         btnDelete.Enabled = True
