@@ -117,6 +117,7 @@ Partial Public Class Crawlsettings3
                     Label9.Text = inc + 1
 
                 Else
+                    Label9.Text = inc + 1
                     Exit Sub
                 End If
 
@@ -176,6 +177,7 @@ Partial Public Class Crawlsettings3
             ' The new row is the last one, so the count is also its 1-based position. Example: 4
             ' rows after the add means both labels show 4.
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -237,6 +239,7 @@ Partial Public Class Crawlsettings3
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
                 MaxRows = ds.Tables("crawl3").Rows.Count
+                inc = MaxRows - 1
                 Label10.Text = MaxRows
                 Label9.Text = MaxRows
                 con.Close()
@@ -304,8 +307,8 @@ Partial Public Class Crawlsettings3
         Else
             banner.Visible = True
             banner.URL = txtbn.Text
-            ' Top and Left take text that VB converts, so empty or non-numeric text throws here.
-            banner.Top = bnpos.Text
+            ' Left takes text that VB converts, so empty or non-numeric text throws here.
+            banner.Top = 0
             banner.Left = bnpos1.Text
         End If
 
@@ -439,6 +442,7 @@ Partial Public Class Crawlsettings3
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -500,6 +504,7 @@ Partial Public Class Crawlsettings3
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
                 MaxRows = ds.Tables("crawl3").Rows.Count
+                inc = MaxRows - 1
                 Label10.Text = MaxRows
                 Label9.Text = MaxRows
                 con.Close()
