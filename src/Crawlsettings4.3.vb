@@ -148,6 +148,7 @@ Partial Public Class Crawlsettings4
 
     Private Sub scpos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles scpos.TextChanged
         ' Change trackbar postion if the textbox value is changed
+        If scpos.Text = "" Then Return
         TrackBar4.Value = scpos.Text
 
         Pic.Top = scpos.Text
@@ -159,8 +160,10 @@ Partial Public Class Crawlsettings4
 
     Private Sub lg1pos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lg1pos.TextChanged
         ' Change trackbar postion if the textbox value is changed
-        TrackBar6.Value = lg1pos.Text
-        AxWindowsMediaPlayer2.Left = lg1pos.Text
+        Dim v As Integer
+        If Not Integer.TryParse(lg1pos.Text, v) OrElse v < TrackBar6.Minimum OrElse v > TrackBar6.Maximum Then Return
+        TrackBar6.Value = v
+        AxWindowsMediaPlayer2.Left = v
     End Sub
 
     Private Sub cnpos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cnpos.TextChanged
@@ -236,6 +239,7 @@ Partial Public Class Crawlsettings4
             ' The count comes from the in-memory table, which already includes the new row. For
             ' example, adding a fifth record makes both labels show 5.
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -307,6 +311,7 @@ Partial Public Class Crawlsettings4
                 con.Open()
                 'recalculate total no. of rows in DB
                 MaxRows = ds.Tables("crawl4").Rows.Count
+                inc = MaxRows - 1
 
                 Label10.Text = MaxRows
                 Label9.Text = MaxRows
@@ -509,7 +514,7 @@ Partial Public Class Crawlsettings4
         '  populate list box with Duration of slide
         ListBox1.Items.Remove(ListBox1.SelectedItem)
         datapos1.Text = Label9.Text
-        If ListBox1.Text = "" Then
+        If datapos1.Text = "" Then
             ListBox1.Items.Add("1")
             ListBox1.SelectedIndex = "0"
         Else
@@ -567,11 +572,12 @@ Partial Public Class Crawlsettings4
                 Timer5.Enabled = True
             End If
         Else
-            ' This wraps to the first record. With a single record inc is already 0, so nothing
-            ' happens and Timer7 stays enabled.
-            If inc <> 0 Then
+            ' This wraps to the first record. With a single record inc is already 0, and that
+            ' record is reloaded and played again.
+            If inc <> 0 Or MaxRows = 1 Then
                 inc = "0"
                 NavigateRecords()
+                If MaxRows = 1 Then txtbn_TextChanged_1(txtbn, EventArgs.Empty)
                 Label9.Text = inc + 1
                 Timer7.Enabled = False
                 Timer5.Enabled = True
@@ -580,13 +586,17 @@ Partial Public Class Crawlsettings4
     End Sub
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
-        ' This stops timers 2 to 7. Timer8, Timer10 and Timer12 are left as they are.
+        ' This stops timers 2 to 7 and the slide timers 10 and 11. Timer8 and Timer12 are left as
+        ' they are.
         Timer2.Enabled = False
         Timer3.Enabled = False
         Timer4.Enabled = False
         Timer5.Enabled = False
         Timer6.Enabled = False
         Timer7.Enabled = False
+        Timer10.Enabled = False
+        Timer11.Enabled = False
+        If Me.Left < 0 Then Me.Left = 0
         btnAddNew1.Enabled = True
         btnedit.Enabled = True
         btnDelete.Enabled = True
