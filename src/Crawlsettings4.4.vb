@@ -5,7 +5,7 @@ Partial Public Class Crawlsettings4
     Inherits System.Windows.Forms.Form
 
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
-        ' When the table already has rows and inc is -1, neither branch runs and nothing is saved.
+        ' When the table already has rows, the Else branch saves the record whatever inc holds.
         ' Both branches write the same control-to-column mapping, so change them together.
         If MaxRows = "0" Then 'If Table is empty
             ' Creating the command builder on da lets da.Update generate the INSERT for the new
@@ -53,6 +53,7 @@ Partial Public Class Crawlsettings4
             ' The count comes from the in-memory table, which already holds the added row. For
             ' example, 3 loaded rows plus this one shows 4 in both labels.
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -71,7 +72,7 @@ Partial Public Class Crawlsettings4
             Button19.Enabled = True
 
 
-        ElseIf Not (inc = -1) Then
+        Else
             Dim cb As New OleDbCommandBuilder(da)
             Dim cm As DataRow = ds.Tables("crawl4").NewRow()
             cm.Item("FirstName") = txtbn.Text
@@ -113,6 +114,7 @@ Partial Public Class Crawlsettings4
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
