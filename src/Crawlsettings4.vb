@@ -120,37 +120,41 @@ Partial Public Class Crawlsettings4
 
     ''' <summary>
     ''' Shows row inc by column position, so the column order of tblContacts matters. Columns 0 and
-    ''' 9 are not shown. Every column read here must hold a value, because a null cannot be
-    ''' converted to Text.
+    ''' 9 are not shown. A null column is shown as empty text.
     ''' </summary>
     Private Sub NavigateRecords()
         If MaxRows = 0 Then
             MsgBox("No More Rows")
         Else
-            txtbn.Text = ds.Tables("crawl4").Rows(inc).Item(1)
-            bnpos.Text = ds.Tables("crawl4").Rows(inc).Item(2)
-            txtcn.Text = ds.Tables("crawl4").Rows(inc).Item(3)
-            cnpos.Text = ds.Tables("crawl4").Rows(inc).Item(4)
-            txtsc.Text = ds.Tables("crawl4").Rows(inc).Item(5)
-            scpos.Text = ds.Tables("crawl4").Rows(inc).Item(6)
-            txtlg1.Text = ds.Tables("crawl4").Rows(inc).Item(7)
-            lg1pos.Text = ds.Tables("crawl4").Rows(inc).Item(8)
-            txtlg2.Text = ds.Tables("crawl4").Rows(inc).Item(10)
-            lg2pos.Text = ds.Tables("crawl4").Rows(inc).Item(11)
-            txtcsw.Text = ds.Tables("crawl4").Rows(inc).Item(12)
-            txtcsh.Text = ds.Tables("crawl4").Rows(inc).Item(13)
-            txtcsa.Text = ds.Tables("crawl4").Rows(inc).Item(14)
-            speed.Text = ds.Tables("crawl4").Rows(inc).Item(15)
-            bnpos1.Text = ds.Tables("crawl4").Rows(inc).Item(16)
-            autopos.Text = ds.Tables("crawl4").Rows(inc).Item(17)
-            bit.Text = ds.Tables("crawl4").Rows(inc).Item(18)
-            txtmstyle.Text = ds.Tables("crawl4").Rows(inc).Item(19)
-            txttrans.Text = ds.Tables("crawl4").Rows(inc).Item(20)
+            txtbn.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(1))
+            bnpos.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(2))
+            txtcn.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(3))
+            cnpos.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(4))
+            txtsc.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(5))
+            scpos.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(6))
+            txtlg1.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(7))
+            lg1pos.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(8))
+            txtlg2.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(10))
+            lg2pos.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(11))
+            txtcsw.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(12))
+            txtcsh.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(13))
+            txtcsa.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(14))
+            speed.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(15))
+            bnpos1.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(16))
+            autopos.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(17))
+            bit.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(18))
+            txtmstyle.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(19))
+            txttrans.Text = CellText(ds.Tables("crawl4").Rows(inc).Item(20))
 
 
 
         End If
     End Sub
+
+    Private Function CellText(ByVal value As Object) As String
+        If IsDBNull(value) Then Return ""
+        Return CStr(value)
+    End Function
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         'display next
@@ -179,6 +183,7 @@ Partial Public Class Crawlsettings4
         If Not inc = MaxRows - 1 Then
             inc = MaxRows - 1
             NavigateRecords()
+            Label9.Text = inc + 1
         End If
 
     End Sub
@@ -188,6 +193,7 @@ Partial Public Class Crawlsettings4
         If Not inc = 0 Then
             inc = 0
             NavigateRecords()
+            Label9.Text = inc + 1
         End If
 
     End Sub
