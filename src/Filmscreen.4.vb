@@ -16,8 +16,8 @@ Partial Public Class Filmscreen
     Private Sub Timer5_Tick(sender As System.Object, e As System.EventArgs) Handles Timer5.Tick
         ' Each cue is a plain text equality, so the cue label must use exactly the same format as
         ' Label26. A tick must also fall while the two are equal, or the cue is missed. The checks
-        ' are separate Ifs, not ElseIf, so if two cue labels hold the same text, both blocks run
-        ' in one tick and both next-segment timers are enabled.
+        ' are separate Ifs, not ElseIf, but each matching block leaves the Sub, so only the first
+        ' matching cue runs in a tick and only one next-segment timer is enabled.
         If Label26.Text = Label27.Text Then
             Titleband.Close()
           
@@ -113,9 +113,10 @@ Partial Public Class Filmscreen
 
             ' Stops this timer so the same cue is not matched again on the next tick while the
             ' labels still hold equal text. A repeat match would rewrite the files and re-enable
-            ' Timer8. This does not end the current call, so the remaining If tests below still
-            ' run.
+            ' Timer8. The Exit Sub after it ends the current call, so the remaining If tests below
+            ' do not run.
             Timer5.Enabled = False
+            Exit Sub
         End If
 
         ' This repeats the save-and-close sequence above, and this cue starts Timer9.
@@ -183,6 +184,7 @@ Partial Public Class Filmscreen
             Timer9.Enabled = True
 
             Timer5.Enabled = False
+            Exit Sub
         End If
 
         ' This repeats the save-and-close sequence, and this cue starts Timer10.
@@ -249,6 +251,7 @@ Partial Public Class Filmscreen
             Timer10.Enabled = True
 
             Timer5.Enabled = False
+            Exit Sub
         End If
 
         ' This repeats the save-and-close sequence, and this cue starts Timer11.
@@ -315,6 +318,7 @@ Partial Public Class Filmscreen
             Timer11.Enabled = True
 
             Timer5.Enabled = False
+            Exit Sub
         End If
 
         ' From here the current value is taken from Label55 instead of Label26. The cue labels run
@@ -382,6 +386,7 @@ Partial Public Class Filmscreen
             Timer14.Enabled = True
 
             Timer5.Enabled = False
+            Exit Sub
         End If
 
         If Label55.Text = Label34.Text Then
@@ -447,6 +452,7 @@ Partial Public Class Filmscreen
             Timer15.Enabled = True
 
             Timer5.Enabled = False
+            Exit Sub
         End If
 
         If Label55.Text = Label33.Text Then
@@ -512,6 +518,7 @@ Partial Public Class Filmscreen
             Timer16.Enabled = True
 
             Timer5.Enabled = False
+            Exit Sub
         End If
 
         If Label55.Text = Label32.Text Then
@@ -578,11 +585,12 @@ Partial Public Class Filmscreen
             Timer17.Enabled = True
 
             Timer5.Enabled = False
+            Exit Sub
         End If
 
 
-        ' This is the last check in the tick. If an earlier block already matched, Timer5 is
-        ' disabled, but this test is still evaluated.
+        ' This is the last check in the tick. It is reached only when no earlier block matched,
+        ' since each matching block leaves the Sub.
         If Label55.Text = Label31.Text Then
             Titleband.Close()
           
