@@ -5,8 +5,8 @@ Partial Public Class Filmscreen
     ''' Timer12 tick handler. It loads the schedule for the day held in Label10 into eight list
     ''' boxes. ListBox24 and ListBox25 to ListBox30 get filmname1.txt to filmname7.txt, and
     ''' ListBox31 gets songname1.txt. Every file comes from a DateN folder under D:\channelHD, where
-    ''' N is the day without its leading zero. Timer12 is switched off only inside a block whose day
-    ''' matches. While Label10 holds any other text, each tick does nothing and the timer keeps
+    ''' N is the day without its leading zero. Timer12 is switched off first inside a block whose
+    ''' day matches. While Label10 holds any other text, each tick does nothing and the timer keeps
     ''' firing.
     ''' </summary>
     Private Sub Timer12_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer12.Tick
@@ -15,10 +15,10 @@ Partial Public Class Filmscreen
         ' rather than ElseIf, but each tests a different value, so at most one of them runs per
         ' tick.
         If Label10.Text = "01" Then
+            Timer12.Enabled = False
             ' The path is absolute and fixed. The folder number drops the label's leading zero, so
-            ' "01" reads Date1. If the file does not exist, the constructor throws, the remaining
-            ' files for this day are not read, and Timer12 stays enabled. A later tick with the
-            ' same label then runs this block again from the start.
+            ' "01" reads Date1. If the file does not exist, the constructor throws and the remaining
+            ' files for this day are not read. Timer12 is already off, so the block does not run again.
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date1\filmname1.txt")
             ' Peek returns -1 only at the end of the stream, so every line becomes an item,
             ' including blank ones as empty strings. An empty file adds nothing. Items are
@@ -30,14 +30,12 @@ Partial Public Class Filmscreen
             read.Close()
             ' Implicit conversion turns the string "0" into the Integer 0, which selects the first
             ' item. If ListBox24 has no items, there is no index 0, and this assignment throws.
-            ' That skips the rest of the block and leaves Timer12 running. If the box held items
-            ' before this tick, index 0 is the oldest of them, not the first line of this file.
+            ' If the box held items before this tick, index 0 is the oldest of them, not the first
+            ' line of this file.
             ListBox24.SelectedIndex = "0"
             ' The song list is read second, between the first and second film lists. Its file sits
             ' under Songlist rather than Filmlist, with the same DateN numbering. If this read or
-            ' any later one fails, the boxes filled earlier keep their lines. A rerun of the block
-            ' on a later tick then appends the same lines to them again, so each film appears
-            ' twice.
+            ' any later one fails, the boxes filled earlier keep their lines.
             Dim read2 As New System.IO.StreamReader("D:\channelHD\Songlist\Date1\songname1.txt")
             Do While read2.Peek > -1
                 ListBox31.Items.Add(read2.ReadLine)
@@ -85,14 +83,14 @@ Partial Public Class Filmscreen
             Loop
             read8.Close()
             ListBox30.SelectedIndex = "0"
-            ' Disabling the timer here is what makes the load happen once per start of Timer12. It
-            ' is the last step of the block, so it runs only when all eight files were read and
-            ' every box had at least one item to select. Changing Label10 afterwards loads nothing
+            ' The timer was switched off at the start of the block, so the load happens once per
+            ' start of Timer12, even when a file fails. Changing Label10 afterwards loads nothing
             ' new unless Timer12 is enabled again.
             Timer12.Enabled = False
         End If
         ' Same eight reads and selections as the "01" block, reading from the Date2 folders.
         If Label10.Text = "02" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date2\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -145,6 +143,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date3 folders.
         If Label10.Text = "03" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date3\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -197,6 +196,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date4 folders.
         If Label10.Text = "04" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date4\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -249,6 +249,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date5 folders.
         If Label10.Text = "05" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date5\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -301,6 +302,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date6 folders.
         If Label10.Text = "06" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date6\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -353,6 +355,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date7 folders.
         If Label10.Text = "07" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date7\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -405,6 +408,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date8 folders.
         If Label10.Text = "08" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date8\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -458,6 +462,7 @@ Partial Public Class Filmscreen
         ' Same steps as the "01" block, reading from the Date9 folders. This is the last label
         ' with a leading zero.
         If Label10.Text = "09" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date9\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -510,6 +515,7 @@ Partial Public Class Filmscreen
         End If
         ' From here on, the label and the folder number read the same: "10" reads Date10.
         If Label10.Text = "10" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date10\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -562,6 +568,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date11 folders.
         If Label10.Text = "11" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date11\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -614,6 +621,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date12 folders.
         If Label10.Text = "12" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date12\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -666,6 +674,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date13 folders.
         If Label10.Text = "13" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date13\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -718,6 +727,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date14 folders.
         If Label10.Text = "14" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date14\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -770,6 +780,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date15 folders.
         If Label10.Text = "15" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date15\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -822,6 +833,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date16 folders.
         If Label10.Text = "16" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date16\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -874,6 +886,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date17 folders.
         If Label10.Text = "17" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date17\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -926,6 +939,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date18 folders.
         If Label10.Text = "18" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date18\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -978,6 +992,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date19 folders.
         If Label10.Text = "19" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date19\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1030,6 +1045,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date20 folders.
         If Label10.Text = "20" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date20\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1082,6 +1098,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date21 folders.
         If Label10.Text = "21" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date21\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1134,6 +1151,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date22 folders.
         If Label10.Text = "22" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date22\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1186,6 +1204,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date23 folders.
         If Label10.Text = "23" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date23\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1238,6 +1257,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date24 folders.
         If Label10.Text = "24" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date24\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1290,6 +1310,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date25 folders.
         If Label10.Text = "25" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date25\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1342,6 +1363,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date26 folders.
         If Label10.Text = "26" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date26\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1394,6 +1416,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date27 folders.
         If Label10.Text = "27" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date27\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1446,6 +1469,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date28 folders.
         If Label10.Text = "28" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date28\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1499,6 +1523,7 @@ Partial Public Class Filmscreen
         ' Same steps as the "01" block, reading from the Date29 folders. This block runs only when
         ' Label10 holds "29", so the Date29 files are needed only for such days.
         If Label10.Text = "29" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date29\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1551,6 +1576,7 @@ Partial Public Class Filmscreen
         End If
         ' Same steps as the "01" block, reading from the Date30 folders.
         If Label10.Text = "30" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date30\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
@@ -1605,6 +1631,7 @@ Partial Public Class Filmscreen
         ' tested. Any other text, including "00" or "32", matches no block, so Timer12 keeps
         ' firing without loading anything.
         If Label10.Text = "31" Then
+            Timer12.Enabled = False
             Dim read As New System.IO.StreamReader("D:\channelHD\Filmlist\Date31\filmname1.txt")
             Do While read.Peek > -1
                 ListBox24.Items.Add(read.ReadLine)
