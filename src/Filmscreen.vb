@@ -245,7 +245,7 @@ Partial Public Class Filmscreen
 
         ' With an empty file, "1" becomes the only item, so selecting index 0 cannot fail.
         ' Lfileno.txt and Lfname.txt below follow the same rule.
-        If ListBox3.Text = "" Then
+        If ListBox3.Items.Count = 0 Then
             ListBox3.Items.Add("1")
             ListBox3.SelectedIndex = "0"
 
@@ -261,7 +261,7 @@ Partial Public Class Filmscreen
         End While
         SR12.Close()
 
-        If ListBox4.Text = "" Then
+        If ListBox4.Items.Count = 0 Then
             ListBox4.Items.Add("1")
             ListBox4.SelectedIndex = "0"
 
@@ -276,7 +276,7 @@ Partial Public Class Filmscreen
         End While
         SR13.Close()
 
-        If ListBox5.Text = "" Then
+        If ListBox5.Items.Count = 0 Then
             ListBox5.Items.Add("1")
             ListBox5.SelectedIndex = "0"
 
