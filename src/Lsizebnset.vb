@@ -2,8 +2,7 @@ Public Class Lsizebnset
 
     Private Sub btnbn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbn.Click
 
-        ' Enabled even on cancel, so Button4 may pass an empty or earlier path.
-        Button4.Enabled = True
+        ' Enabled only once a file is chosen, so Button4 passes a chosen path.
         Dim file As New OpenFileDialog
 
         file = New OpenFileDialog
@@ -12,6 +11,7 @@ Public Class Lsizebnset
         file.Filter = "Image Files(*.swf)|*.swf"
         If file.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TextBox1.Text = file.FileName
+            Button4.Enabled = True
         End If
     End Sub
 
