@@ -3,6 +3,7 @@ Public Class ScoreboardSet
     Dim izquierda As Integer
     Dim alto As Integer
     Dim no As Boolean = False
+    Dim crecido As Form
     ''' <summary>
     ''' Records the press point relative to Pic and switches to the move cursor on a left press.
     ''' </summary>
@@ -62,7 +63,7 @@ Public Class ScoreboardSet
         If openFileDialog1.ShowDialog() = DialogResult.OK Then
             TextBox1.Text = openFileDialog1.FileName
 
-            AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
+            AxWindowsMediaPlayer1.URL = openFileDialog1.FileName
             ListBox1.Items.Clear()
             ' ListBox1 is cut down to the one chosen path, which Save then writes as the only line
             ' of ScTitle.txt.
@@ -606,8 +607,11 @@ Public Class ScoreboardSet
         Else
             Scoreboard.TextBox4.BackColor = Color.Chocolate
         End If
-        ' The live scoreboard grows by 50 on every click; two clicks add 100.
-        Scoreboard.Height += 50
+        ' The live scoreboard grows by 50 once for each scoreboard instance.
+        If Not Object.ReferenceEquals(crecido, Scoreboard) Then
+            Scoreboard.Height += 50
+            crecido = Scoreboard
+        End If
 
         Scoreboard.TextBox4.Text = TextBox5.Text
         CheckBox1.Visible = True
@@ -735,8 +739,8 @@ Public Class ScoreboardSet
                 ListBox1.SelectedIndex = "0"
                 AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
             Else
-                AxWindowsMediaPlayer1.URL = ""
                 ListBox1.SelectedIndex = "0"
+                AxWindowsMediaPlayer1.URL = ""
             End If
 
         End Try
