@@ -9,9 +9,9 @@ Partial Public Class Songscreen
     ''' Schedule check that runs on every tick. Each If compares a clock label with one slot label.
     ''' On a match it saves the ticker list to datapos.txt and the two crawl position labels to
     ''' crawlposL1.txt and crawlposT1.txt. It then closes every overlay, enables that slot's own
-    ''' timer and disables Timer5. The blocks are separate Ifs, not ElseIf, and disabling Timer5
-    ''' does not leave the handler. So if one clock text equals several slot labels in the same
-    ''' tick, every matching block runs, the files are rewritten each time and more than one slot
+    ''' timer and disables Timer5. The blocks are separate Ifs, not ElseIf, but each matching
+    ''' block leaves the handler once Timer5 is disabled. So if one clock text equals several
+    ''' slot labels in the same tick, only the first matching block runs and only its slot
     ''' timer is enabled.
     ''' </summary>
     Private Sub Timer5_Tick(sender As System.Object, e As System.EventArgs) Handles Timer5.Tick
@@ -136,6 +136,7 @@ Partial Public Class Songscreen
             Timer8.Enabled = True
             ' Stops further schedule checks. Nothing in this handler enables Timer5 again.
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence as the first block; a match with Label28 starts Timer9.
         If Label26.Text = Label28.Text Then
@@ -212,6 +213,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer9.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label29 starts Timer10.
         If Label26.Text = Label29.Text Then
@@ -288,6 +290,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer10.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label30 starts Timer11. This is the last slot compared
         ' against Label26.
@@ -365,6 +368,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer11.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' From here on the clock text compared is Label10. A match with Label35 starts Timer14.
         ' The next four slots go down from Label34 to Label31 while their timers go up to Timer18,
@@ -443,6 +447,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer14.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label34 starts Timer15.
         If Label10.Text = Label34.Text Then
@@ -519,6 +524,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer15.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label33 starts Timer16.
         If Label10.Text = Label33.Text Then
@@ -595,6 +601,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer16.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label32 starts Timer17.
         If Label10.Text = Label32.Text Then
@@ -671,6 +678,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer17.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label31 starts Timer18.
         If Label10.Text = Label31.Text Then
@@ -747,6 +755,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer18.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence. From here Label2 to Label8 map in order to Timer20 to Timer26; a match
         ' with Label2 starts Timer20.
@@ -824,6 +833,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer20.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label3 starts Timer21.
         If Label10.Text = Label3.Text Then
@@ -900,6 +910,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer21.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label4 starts Timer22.
         If Label10.Text = Label4.Text Then
@@ -978,6 +989,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer22.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label5 starts Timer23.
         If Label10.Text = Label5.Text Then
@@ -1054,6 +1066,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer23.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label6 starts Timer24.
         If Label10.Text = Label6.Text Then
@@ -1130,6 +1143,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer24.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label7 starts Timer25.
         If Label10.Text = Label7.Text Then
@@ -1206,6 +1220,7 @@ Partial Public Class Songscreen
             ChLogo.Close()
             Timer25.Enabled = True
             Timer5.Enabled = False
+            Exit Sub
         End If
         ' Same sequence; a match with Label8 starts Timer26. This is the last slot checked in the
         ' tick.
