@@ -26,6 +26,7 @@ Partial Public Class Songscreen
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Timer8 As System.Windows.Forms.Timer
+    Private _resumePosition As Double
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ListBox12.Items.Clear()
@@ -103,10 +104,12 @@ Partial Public Class Songscreen
         ' must be numeric text within ListBox1's range, or this line throws.
         ListBox1.SelectedIndex = Label25.Text
         ListBox2.SelectedIndex = "0"
-        AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
-        ' The position is set after the URL so it applies to the newly loaded file. ListBox12's
+        ' The position is applied once the newly loaded file starts playing. ListBox12's
         ' text is the saved position, in seconds.
-        AxWindowsMediaPlayer1.Ctlcontrols.currentPosition = ListBox12.Text
+        _resumePosition = ListBox12.Text
+        RemoveHandler AxWindowsMediaPlayer1.PlayStateChange, AddressOf ResumeSavedPosition
+        AddHandler AxWindowsMediaPlayer1.PlayStateChange, AddressOf ResumeSavedPosition
+        AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
         ' A save before Timer4's first reading (a break at once, or the item ending at once) writes
         ' the resumed position back, not the label's "date".
         Label21.Text = ListBox12.Text
@@ -168,6 +171,13 @@ Partial Public Class Songscreen
 
     End Sub
 
+
+    Private Sub ResumeSavedPosition(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent)
+        If e.newState = 3 Then
+            RemoveHandler AxWindowsMediaPlayer1.PlayStateChange, AddressOf ResumeSavedPosition
+            AxWindowsMediaPlayer1.Ctlcontrols.currentPosition = _resumePosition
+        End If
+    End Sub
 
     Private Sub ListBox19_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox19.SelectedIndexChanged
         Label27.Text = ListBox19.Text

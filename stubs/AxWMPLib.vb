@@ -1,5 +1,6 @@
 ' Stand-in for the Windows Media Player ActiveX control (AxWMPLib, WMPLib), which can't be had here.
-' It plays nothing: it keeps a timeline. Setting URL opens the medium and starts it; the medium's length
+' It plays nothing: it keeps a timeline. Setting URL opens the medium and starts it, raising
+' OpenStateChange and PlayStateChange; the medium's length
 ' comes from the file's WAV header, and a file it can't open or read ends at once. playState is Playing
 ' until the end of that length, then Stopped.
 Imports System.ComponentModel
@@ -22,6 +23,13 @@ Namespace Global.AxWMPLib
         End Sub
     End Class
 
+    Public Class _WMPOCXEvents_PlayStateChangeEvent
+        Public newState As Integer
+        Public Sub New(ByVal newState As Integer)
+            Me.newState = newState
+        End Sub
+    End Class
+
     Public Class AxWindowsMediaPlayer
         Inherits Control
         Implements ISupportInitialize
@@ -36,6 +44,7 @@ Namespace Global.AxWMPLib
         Public ReadOnly currentMedia As Media
         Public Property OcxState As AxHost.State
         Public Event OpenStateChange(ByVal sender As Object, ByVal e As _WMPOCXEvents_OpenStateChangeEvent)
+        Public Event PlayStateChange(ByVal sender As Object, ByVal e As _WMPOCXEvents_PlayStateChangeEvent)
 
         Public Sub New()
             Ctlcontrols = New PlayerControls(Me)
@@ -60,6 +69,7 @@ Namespace Global.AxWMPLib
                 mState = WMPLib.WMPPlayState.wmppsPlaying
                 mClock.Start()
                 RaiseEvent OpenStateChange(Me, New _WMPOCXEvents_OpenStateChangeEvent(13))
+                RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent(mState))
             End Set
         End Property
 
