@@ -4,10 +4,10 @@ Partial Public Class Songscreen
 
 
     ''' <summary>
-    ''' Runs on every tick of Timer12 until one of the day branches below finishes. Label9 is
+    ''' Runs on every tick of Timer12 until one of the day branches below is entered. Label9 is
     ''' expected to hold the day of the month as two digits, "01" to "31". The matching branch reads
-    ''' that day's eight schedule files into eight lists. It selects the first entry of each list
-    ''' and then switches the timer off, so a full load happens once each time the timer is enabled.
+    ''' that day's eight schedule files into eight lists. It switches the timer off first and then
+    ''' selects the first entry of each list, so a load runs once each time the timer is enabled.
     ''' Any other text in Label9, such as "1" without the leading zero, matches no branch. In that
     ''' case nothing is read and the timer keeps firing.
     ''' </summary>
@@ -16,10 +16,11 @@ Partial Public Class Songscreen
         ' space stops the match. The days are separate If blocks rather than ElseIf. One Label9
         ' value can equal only one of them, so at most one day is loaded per tick.
         If Label9.Text = "01" Then
+            Timer12.Enabled = False
             ' Folder names drop the leading zero: "01" reads Date1, "09" reads Date9 and "10"
             ' reads Date10. If this file or its folder is missing, the StreamReader constructor
-            ' throws before anything is added. Timer12 is then not switched off, because that
-            ' happens only at the end of the branch.
+            ' throws before anything is added. Timer12 is already switched off at that point,
+            ' because that happens at the start of the branch.
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date1\filmname1.txt")
             ' Peek returns -1 only at the end of the file, so every line is read, blank ones
             ' included. For example, a file holding the lines "A", an empty line and "B" gives
@@ -36,7 +37,7 @@ Partial Public Class Songscreen
             ' The string "0" becomes the Integer 0 through Visual Basic's implicit conversion.
             ' Selecting index 0 needs at least one item. An empty filmname1.txt leaves ListBox13
             ' empty, and this assignment then throws ArgumentOutOfRangeException. The remaining
-            ' lists of the day stay unloaded and Timer12 stays on. When the selection changes,
+            ' lists of the day stay unloaded and Timer12 stays off. When the selection changes,
             ' ListBox13 also raises SelectedIndexChanged here, before the next file is opened.
             ListBox13.SelectedIndex = "0"
 
@@ -99,8 +100,8 @@ Partial Public Class Songscreen
             Loop
             objReader8.Close()
             ListBox24.SelectedIndex = "0"
-            ' The timer is switched off only after all eight files have loaded and every list has
-            ' a selection. Any exception before this point leaves it running. After it is off,
+            ' The timer was already switched off at the start of the branch, so an exception
+            ' before this point does not make it run again. After it is off,
             ' another load needs Timer12 enabled again. That load would append after the current
             ' entries, since the lists are not cleared here.
             Timer12.Enabled = False
@@ -112,6 +113,7 @@ Partial Public Class Songscreen
         ' file names and target lists as day "01". No path or list is shared between branches, so
         ' a path change must be made in each day separately.
         If Label9.Text = "02" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date2\filmname1.txt")
@@ -179,6 +181,7 @@ Partial Public Class Songscreen
         ' Day "03" maps to the Date3 folders. Its blocks run in the same order as day "01": film
         ' lists first, then the song list, then the timer is switched off.
         If Label9.Text = "03" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date3\filmname1.txt")
@@ -244,8 +247,9 @@ Partial Public Class Songscreen
 
         End If
         ' Day "04" maps to the Date4 folders. As in every branch, a missing or empty file stops
-        ' the branch at that file and leaves the timer running.
+        ' the branch at that file and leaves the timer off.
         If Label9.Text = "04" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date4\filmname1.txt")
@@ -312,6 +316,7 @@ Partial Public Class Songscreen
         End If
         ' Day "05" maps to the Date5 folders. The text must be "05"; "5" matches no branch.
         If Label9.Text = "05" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date5\filmname1.txt")
@@ -379,6 +384,7 @@ Partial Public Class Songscreen
         ' Day "06" maps to the Date6 folders, read with the same StreamReader default encoding as
         ' every other day.
         If Label9.Text = "06" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date6\filmname1.txt")
@@ -446,6 +452,7 @@ Partial Public Class Songscreen
         ' Day "07" maps to the Date7 folders. The seventh film file of this day, like every day,
         ' fills ListBox23.
         If Label9.Text = "07" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date7\filmname1.txt")
@@ -512,6 +519,7 @@ Partial Public Class Songscreen
         End If
         ' Day "08" maps to the Date8 folders, again eight files with the song list loaded last.
         If Label9.Text = "08" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date8\filmname1.txt")
@@ -579,6 +587,7 @@ Partial Public Class Songscreen
         ' Day "09" maps to the Date9 folders. This is the last day whose label carries a leading
         ' zero that the folder name drops.
         If Label9.Text = "09" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date9\filmname1.txt")
@@ -646,6 +655,7 @@ Partial Public Class Songscreen
         ' Day "10" is the first whose label and folder number match digit for digit: "10" reads
         ' Date10. From here on the folder suffix is the label text itself.
         If Label9.Text = "10" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date10\filmname1.txt")
@@ -712,6 +722,7 @@ Partial Public Class Songscreen
         End If
         ' Day "11" maps to the Date11 folders with the same eight file names.
         If Label9.Text = "11" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date11\filmname1.txt")
@@ -779,6 +790,7 @@ Partial Public Class Songscreen
         ' Day "12" maps to the Date12 folders. Only the folder part of each path differs from the
         ' other days.
         If Label9.Text = "12" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date12\filmname1.txt")
@@ -846,6 +858,7 @@ Partial Public Class Songscreen
         ' Day "13" maps to the Date13 folders. Each list receives every line of its file, blank
         ' lines included.
         If Label9.Text = "13" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date13\filmname1.txt")
@@ -913,6 +926,7 @@ Partial Public Class Songscreen
         ' Day "14" maps to the Date14 folders. The first line of each file becomes that list's
         ' selected entry.
         If Label9.Text = "14" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date14\filmname1.txt")
@@ -977,9 +991,10 @@ Partial Public Class Songscreen
 
 
         End If
-        ' Day "15" maps to the Date15 folders. The timer is switched off only after its song file
-        ' has loaded.
+        ' Day "15" maps to the Date15 folders. The timer is switched off before its first file
+        ' is read.
         If Label9.Text = "15" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date15\filmname1.txt")
@@ -1047,6 +1062,7 @@ Partial Public Class Songscreen
         ' Day "16" maps to the Date16 folders, filling ListBox13 to ListBox18, ListBox23 and
         ' ListBox24 in that order.
         If Label9.Text = "16" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date16\filmname1.txt")
@@ -1112,8 +1128,9 @@ Partial Public Class Songscreen
 
         End If
         ' Day "17" maps to the Date17 folders. An exception in any of its eight reads leaves the
-        ' earlier lists filled and the timer on.
+        ' earlier lists filled and the timer off.
         If Label9.Text = "17" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date17\filmname1.txt")
@@ -1180,6 +1197,7 @@ Partial Public Class Songscreen
         End If
         ' Day "18" maps to the Date18 folders with the same file-to-list pairing as day "01".
         If Label9.Text = "18" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date18\filmname1.txt")
@@ -1247,6 +1265,7 @@ Partial Public Class Songscreen
         ' Day "19" maps to the Date19 folders. Each reader is closed before the next file is
         ' opened.
         If Label9.Text = "19" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date19\filmname1.txt")
@@ -1314,6 +1333,7 @@ Partial Public Class Songscreen
         ' Day "20" maps to the Date20 folders. Every one of its eight files needs at least one
         ' line for the branch to complete.
         If Label9.Text = "20" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date20\filmname1.txt")
@@ -1380,6 +1400,7 @@ Partial Public Class Songscreen
         End If
         ' Day "21" maps to the Date21 folders. Its song file is read from Songlist\Date21.
         If Label9.Text = "21" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date21\filmname1.txt")
@@ -1447,6 +1468,7 @@ Partial Public Class Songscreen
         ' Day "22" maps to the Date22 folders. The lists keep whatever they already held, and the
         ' new lines follow them.
         If Label9.Text = "22" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date22\filmname1.txt")
@@ -1515,6 +1537,7 @@ Partial Public Class Songscreen
         ' Day "23" maps to the Date23 folders. The match depends only on Label9's text, not on the
         ' system clock.
         If Label9.Text = "23" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date23\filmname1.txt")
@@ -1582,6 +1605,7 @@ Partial Public Class Songscreen
         ' Day "24" maps to the Date24 folders. SelectedIndex is set right after each list fills,
         ' so each list has a selection before the next file is read.
         If Label9.Text = "24" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date24\filmname1.txt")
@@ -1648,6 +1672,7 @@ Partial Public Class Songscreen
         End If
         ' Day "25" maps to the Date25 folders with the same eight file names.
         If Label9.Text = "25" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date25\filmname1.txt")
@@ -1715,6 +1740,7 @@ Partial Public Class Songscreen
         ' Day "26" maps to the Date26 folders. The timer is switched off as the branch's last
         ' statement.
         If Label9.Text = "26" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date26\filmname1.txt")
@@ -1783,6 +1809,7 @@ Partial Public Class Songscreen
 
         ' Day "27" maps to the Date27 folders. This and every lower day occur in every month.
         If Label9.Text = "27" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date27\filmname1.txt")
@@ -1850,6 +1877,7 @@ Partial Public Class Songscreen
         ' Day "28" maps to the Date28 folders. It is the last day present in every month,
         ' including February in common years.
         If Label9.Text = "28" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date28\filmname1.txt")
@@ -1917,6 +1945,7 @@ Partial Public Class Songscreen
         ' Day "29" maps to the Date29 folders. In February it is reached only in leap years; in
         ' other months it is reached every month.
         If Label9.Text = "29" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date29\filmname1.txt")
@@ -1984,6 +2013,7 @@ Partial Public Class Songscreen
         ' Day "30" maps to the Date30 folders. February never reaches it, so the Date30 files are
         ' read only in the other eleven months.
         If Label9.Text = "30" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date30\filmname1.txt")
@@ -2051,6 +2081,7 @@ Partial Public Class Songscreen
         ' Day "31" maps to the Date31 folders. It is reached only in the seven months that have 31
         ' days. Label9 text above "31" matches no branch at all.
         If Label9.Text = "31" Then
+            Timer12.Enabled = False
 
 
             Dim objReader As New System.IO.StreamReader("D:\channelHD\Filmlist\Date31\filmname1.txt")
