@@ -15,8 +15,10 @@ Public Class VideoadSettings
         wb.InitialDirectory = "d:\channelHD\Videoad\"
         wb.Filter = "Video Files(*.mp4)|*.mp4|Video Files(*.dat)|*.dat|Video Files(*.vob)|*.vob|Video Files(*.flv)|*.flv|Video Files(*.3gp)|*.3gp|Video Files(*.rm)|*.rm|Video Files(.mpeg)|.mpeg|Video Files(*.mp3)|*.mp3|Video Files(*.avi)|*.avi|Video Files(*.mpg)|*.mpg|Video Files(*.mov)|*.mov|Video Files(*.mkv)|*.mkv|Video Files(*.webm)|*.webm|All Files(*.*)|*.*"
         If wb.ShowDialog() = DialogResult.OK Then
-            TextBox25.Text = wb.FileName   'File name
-            ListBox1.Items.Add(TextBox25.Text)    'Add to the list
+            For Each f As String In wb.FileNames
+                TextBox25.Text = f   'File name
+                ListBox1.Items.Add(TextBox25.Text)    'Add to the list
+            Next
             ' Moves the selection one step down, or to the first item if none was selected. The
             ' change loads that clip into the preview. It lands on the new item only when the last
             ' item, or nothing in an empty list, was selected before.
@@ -144,7 +146,7 @@ Public Class VideoadSettings
         End While
         Playlist.Close()
         ' A playlist left empty keeps index -1, so no clip is loaded into the preview.
-        If ListBox1.Text = "" Then
+        If ListBox1.Items.Count = 0 Then
 
             ListBox1.SelectedIndex = "-1"
         Else
@@ -190,7 +192,7 @@ Public Class VideoadSettings
             ListBox2.Items.Add(Pl.ReadLine) ' Reads the line of list item from the text file
         End While
         Pl.Close()
-        If ListBox2.Text = "" Then
+        If ListBox2.Items.Count = 0 Then
 
             ListBox2.SelectedIndex = "-1"
         Else
@@ -217,7 +219,7 @@ Public Class VideoadSettings
             ListBox3.Items.Add(Pla.ReadLine) ' Reads the line of list item from the text file
         End While
         Pla.Close()
-        If ListBox3.Text = "" Then
+        If ListBox3.Items.Count = 0 Then
 
             ListBox3.SelectedIndex = "-1"
         Else
@@ -241,7 +243,7 @@ Public Class VideoadSettings
             ListBox4.Items.Add(Play.ReadLine) ' Reads the line of list item from the text file
         End While
         Play.Close()
-        If ListBox4.Text = "" Then
+        If ListBox4.Items.Count = 0 Then
 
             ListBox4.SelectedIndex = "-1"
         Else
@@ -268,8 +270,10 @@ Public Class VideoadSettings
         wb.InitialDirectory = "d:\channelHD\Videoad\"
         wb.Filter = "Video Files(*.mp4)|*.mp4|Video Files(*.dat)|*.dat|Video Files(*.vob)|*.vob|Video Files(*.flv)|*.flv|Video Files(*.3gp)|*.3gp|Video Files(*.rm)|*.rm|Video Files(.mpeg)|.mpeg|Video Files(*.mp3)|*.mp3|Video Files(*.avi)|*.avi|Video Files(*.mpg)|*.mpg|Video Files(*.mov)|*.mov|Video Files(*.mkv)|*.mkv|Video Files(*.webm)|*.webm|All Files(*.*)|*.*"
         If wb.ShowDialog() = DialogResult.OK Then
-            TextBox25.Text = wb.FileName   'File name
-            ListBox3.Items.Add(TextBox25.Text)    'Add to the list
+            For Each f As String In wb.FileNames
+                TextBox25.Text = f   'File name
+                ListBox3.Items.Add(TextBox25.Text)    'Add to the list
+            Next
             ListBox3.SelectedIndex += 1
         End If
     End Sub
@@ -283,8 +287,10 @@ Public Class VideoadSettings
         wb.InitialDirectory = "d:\channelHD\Videoad\"
         wb.Filter = "Video Files(*.mp4)|*.mp4|Video Files(*.dat)|*.dat|Video Files(*.vob)|*.vob|Video Files(*.flv)|*.flv|Video Files(*.3gp)|*.3gp|Video Files(*.rm)|*.rm|Video Files(.mpeg)|.mpeg|Video Files(*.mp3)|*.mp3|Video Files(*.avi)|*.avi|Video Files(*.mpg)|*.mpg|Video Files(*.mov)|*.mov|Video Files(*.mkv)|*.mkv|Video Files(*.webm)|*.webm|All Files(*.*)|*.*"
         If wb.ShowDialog() = DialogResult.OK Then
-            TextBox25.Text = wb.FileName   'File name
-            ListBox2.Items.Add(TextBox25.Text)    'Add to the list
+            For Each f As String In wb.FileNames
+                TextBox25.Text = f   'File name
+                ListBox2.Items.Add(TextBox25.Text)    'Add to the list
+            Next
             ListBox2.SelectedIndex += 1
         End If
     End Sub
@@ -442,8 +448,10 @@ Public Class VideoadSettings
         wb.InitialDirectory = "d:\channelHD\Videoad\"
         wb.Filter = "Video Files(*.mp4)|*.mp4|Video Files(*.dat)|*.dat|Video Files(*.vob)|*.vob|Video Files(*.flv)|*.flv|Video Files(*.3gp)|*.3gp|Video Files(*.rm)|*.rm|Video Files(.mpeg)|.mpeg|Video Files(*.mp3)|*.mp3|Video Files(*.avi)|*.avi|Video Files(*.mpg)|*.mpg|Video Files(*.mov)|*.mov|Video Files(*.mkv)|*.mkv|Video Files(*.webm)|*.webm|All Files(*.*)|*.*"
         If wb.ShowDialog() = DialogResult.OK Then
-            TextBox25.Text = wb.FileName   'File name
-            ListBox4.Items.Add(TextBox25.Text)    'Add to the list
+            For Each f As String In wb.FileNames
+                TextBox25.Text = f   'File name
+                ListBox4.Items.Add(TextBox25.Text)    'Add to the list
+            Next
             ListBox4.SelectedIndex += 1
         End If
     End Sub
