@@ -88,31 +88,31 @@ Partial Public Class crawl1
     ''' <summary>
     ''' Copies the row at inc into the fields by column position, so it depends on the column order
     ''' of tblContacts. Column 9 is never shown. inc must be between 0 and MaxRows - 1. A null cell
-    ''' fails to convert to text.
+    ''' is shown as empty text.
     ''' </summary>
     Private Sub NavigateRecords()
         If MaxRows = "0" Then
             MsgBox("No More Rows")
         Else
-            txtbn.Text = ds.Tables("AddressBook").Rows(inc).Item(1)
-            bnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(2)
-            txtcn.Text = ds.Tables("AddressBook").Rows(inc).Item(3)
-            cnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(4)
-            txtsc.Text = ds.Tables("AddressBook").Rows(inc).Item(5)
-            scpos.Text = ds.Tables("AddressBook").Rows(inc).Item(6)
-            txtlg1.Text = ds.Tables("AddressBook").Rows(inc).Item(7)
-            lg1pos.Text = ds.Tables("AddressBook").Rows(inc).Item(8)
-            txtlg2.Text = ds.Tables("AddressBook").Rows(inc).Item(10)
-            lg2pos.Text = ds.Tables("AddressBook").Rows(inc).Item(11)
-            txtcsw.Text = ds.Tables("AddressBook").Rows(inc).Item(12)
-            txtcsh.Text = ds.Tables("AddressBook").Rows(inc).Item(13)
-            txtcsa.Text = ds.Tables("AddressBook").Rows(inc).Item(14)
-            speed.Text = ds.Tables("AddressBook").Rows(inc).Item(15)
-            bnpos1.Text = ds.Tables("AddressBook").Rows(inc).Item(16)
-            autopos.Text = ds.Tables("AddressBook").Rows(inc).Item(17)
-            bit.Text = ds.Tables("AddressBook").Rows(inc).Item(18)
-            txtmstyle.Text = ds.Tables("AddressBook").Rows(inc).Item(19)
-            txttrans.Text = ds.Tables("AddressBook").Rows(inc).Item(20)
+            txtbn.Text = ds.Tables("AddressBook").Rows(inc).Item(1).ToString()
+            bnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(2).ToString()
+            txtcn.Text = ds.Tables("AddressBook").Rows(inc).Item(3).ToString()
+            cnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(4).ToString()
+            txtsc.Text = ds.Tables("AddressBook").Rows(inc).Item(5).ToString()
+            scpos.Text = ds.Tables("AddressBook").Rows(inc).Item(6).ToString()
+            txtlg1.Text = ds.Tables("AddressBook").Rows(inc).Item(7).ToString()
+            lg1pos.Text = ds.Tables("AddressBook").Rows(inc).Item(8).ToString()
+            txtlg2.Text = ds.Tables("AddressBook").Rows(inc).Item(10).ToString()
+            lg2pos.Text = ds.Tables("AddressBook").Rows(inc).Item(11).ToString()
+            txtcsw.Text = ds.Tables("AddressBook").Rows(inc).Item(12).ToString()
+            txtcsh.Text = ds.Tables("AddressBook").Rows(inc).Item(13).ToString()
+            txtcsa.Text = ds.Tables("AddressBook").Rows(inc).Item(14).ToString()
+            speed.Text = ds.Tables("AddressBook").Rows(inc).Item(15).ToString()
+            bnpos1.Text = ds.Tables("AddressBook").Rows(inc).Item(16).ToString()
+            autopos.Text = ds.Tables("AddressBook").Rows(inc).Item(17).ToString()
+            bit.Text = ds.Tables("AddressBook").Rows(inc).Item(18).ToString()
+            txtmstyle.Text = ds.Tables("AddressBook").Rows(inc).Item(19).ToString()
+            txttrans.Text = ds.Tables("AddressBook").Rows(inc).Item(20).ToString()
 
         End If
 
@@ -255,6 +255,10 @@ Partial Public Class crawl1
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
+        If inc = -1 Then
+            MsgBox("No More Rows")
+            Exit Sub
+        End If
 
         Dim Cb2 As OleDbCommandBuilder = New OleDbCommandBuilder(da)
         ' Overwrites columns 1 and 2 of the row at inc. This needs inc to point at an existing
