@@ -39,9 +39,12 @@ Partial Public Class crawl1
 
     Private Sub scpos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles scpos.TextChanged
         ' TrackBar.Value throws when the text is not a number or falls outside the track bar's
-        ' Minimum..Maximum, so this box must only hold in-range integers.
-        TrackBar4.Value = scpos.Text
-        Pic.Top = (scpos.Text)
+        ' Minimum..Maximum, so only in-range integers from this box are applied.
+        Dim v As Integer
+        If Integer.TryParse(scpos.Text, v) AndAlso v >= TrackBar4.Minimum AndAlso v <= TrackBar4.Maximum Then
+            TrackBar4.Value = v
+            Pic.Top = v
+        End If
     End Sub
 
     Private Sub Button15_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -54,8 +57,11 @@ Partial Public Class crawl1
     End Sub
 
     Private Sub cnpos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cnpos.TextChanged
-        TrackBar8.Value = cnpos.Text
-        compname.Top = cnpos.Text
+        Dim v As Integer
+        If Integer.TryParse(cnpos.Text, v) AndAlso v >= TrackBar8.Minimum AndAlso v <= TrackBar8.Maximum Then
+            TrackBar8.Value = v
+            compname.Top = v
+        End If
     End Sub
 
     Private Sub lg2pos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lg2pos.TextChanged
@@ -119,6 +125,7 @@ Partial Public Class crawl1
             ' MaxRows is taken from the in-memory table after the insert, and both labels show it,
             ' so the counter points at the new last entry.
             MaxRows = (ds.Tables("AddressBook").Rows.Count)
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
 
@@ -193,6 +200,7 @@ Partial Public Class crawl1
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
                 MaxRows = (ds.Tables("AddressBook").Rows.Count)
+                inc = MaxRows - 1
                 Label10.Text = MaxRows
                 Label9.Text = MaxRows
 
@@ -443,7 +451,7 @@ Partial Public Class crawl1
 
         If Pic.Visible = True Then
             Timer15.Enabled = True
-            Pic.Left = Me.Left
+            Pic.Left = Me.Width
             ' "0" in a file field means no media for that slot, and the player stays hidden.
             If txtcn.Text = "0" Then
                 compname.Visible = False
@@ -502,6 +510,11 @@ Partial Public Class crawl1
         Else
             ' Wrapping resets inc to the first record and restarts display through Timer5.
             If inc = 0 Then
+                NavigateRecords()
+                txtbn_TextChanged_1(txtbn, EventArgs.Empty)
+                Label9.Text = inc + 1
+                Timer7.Enabled = False
+                Timer5.Enabled = True
             Else
 
                 inc = 0
@@ -523,6 +536,8 @@ Partial Public Class crawl1
         Timer5.Enabled = False
         Timer6.Enabled = False
         Timer7.Enabled = False
+        Timer10.Enabled = False
+        Timer11.Enabled = False
         btnAddNew1.Enabled = True
         btnedit.Enabled = True
         btnDelete.Enabled = True
