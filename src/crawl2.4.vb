@@ -79,7 +79,7 @@ Partial Public Class crawl2
             Label10.Text = MaxRows
             ' With one row left, inc 0 equals MaxRows - 1 and the view stays on it. With 4 rows
             ' left, inc moves to 1 and Label9 shows 2.
-            If inc = MaxRows - 1 Then
+            If inc >= MaxRows - 1 Then
 
             Else
                 inc += 1
@@ -231,9 +231,9 @@ Partial Public Class crawl2
             banner.Width = 1280
 
             banner.URL = txtbn.Text
-            ' Assigning text to an Integer property converts it at run time, so bnpos and bnpos1
-            ' must hold whole numbers or this throws InvalidCastException.
-            banner.Top = bnpos.Text
+            ' Assigning text to an Integer property converts it at run time, so bnpos1 must hold
+            ' a whole number or this throws InvalidCastException. bnpos is the banner's height.
+            banner.Top = 0
             banner.Left = bnpos1.Text
 
         End If
