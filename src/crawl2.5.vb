@@ -46,6 +46,7 @@ Partial Public Class crawl2
     End Sub
 
     Private Sub lg2pos_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lg2pos.TextChanged
+        If lg2pos.Text = "" Then Exit Sub
         TrackBar10.Value = lg2pos.Text
         AxWindowsMediaPlayer3.Left = lg2pos.Text
     End Sub
@@ -412,7 +413,7 @@ Partial Public Class crawl2
 
         If Pic.Visible = True Then
             Timer15.Enabled = True
-            Pic.Left = Me.Left
+            Pic.Left = Me.Width
 
             ' A field holding "0" means no logo, so that player stays hidden.
             If txtcn.Text = "0" Then
@@ -470,8 +471,8 @@ Partial Public Class crawl2
     End Sub
 
     ''' <summary>
-    ''' With no rows, MaxRows - 1 is -1. Otherwise this wraps to the first record, and only when inc
-    ''' is not already 0.
+    ''' With no rows, MaxRows - 1 is -1. Otherwise this wraps to the first record, navigating only when
+    ''' inc is not already 0, and restarts Timer5.
     ''' </summary>
     Private Sub Timer7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer7.Tick
 
@@ -492,12 +493,16 @@ Partial Public Class crawl2
                 Timer7.Enabled = False
                 Timer5.Enabled = True
 
+            Else
+                txtbn_TextChanged_1(txtbn, EventArgs.Empty)
+                Timer7.Enabled = False
+                Timer5.Enabled = True
             End If
         End If
     End Sub
 
     ''' <summary>
-    ''' Stops the sequencing timers 2 to 7 and re-enables editing.
+    ''' Stops the sequencing timers 2 to 7, 10 and 11 and re-enables editing.
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Timer2.Enabled = False
@@ -506,6 +511,8 @@ Partial Public Class crawl2
         Timer5.Enabled = False
         Timer6.Enabled = False
         Timer7.Enabled = False
+        Timer10.Enabled = False
+        Timer11.Enabled = False
         btnAddNew1.Enabled = True
         btnedit.Enabled = True
         btnDelete.Enabled = True
