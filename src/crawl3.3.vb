@@ -140,6 +140,7 @@ Partial Public Class crawl3
                 ' On the last remaining row the form stays on index 0. Otherwise it moves on to
                 ' index 1.
                 If inc = MaxRows - 1 Then
+                    Label9.Text = (inc + 1)
                 Else
                     ''this is for after deletion, drop to next record... so one does not see blank record !
                     inc = inc + 1
@@ -215,6 +216,7 @@ Partial Public Class crawl3
             ' Rows.Add appends at the end, so the new row's one-based position equals the row
             ' count.
             Label9.Text = MaxRows
+            inc = MaxRows - 1
 
             con.Close()
 
@@ -315,9 +317,9 @@ Partial Public Class crawl3
         Else
             banner.Visible = True
             banner.URL = txtbn.Text
-            ' Implicit conversion: bnpos and bnpos1 must hold numbers here. An empty or
+            ' Implicit conversion: bnpos1 must hold a number here. An empty or
             ' non-numeric box throws InvalidCastException.
-            banner.Top = bnpos.Text
+            banner.Top = 0
             banner.Left = bnpos1.Text
         End If
     End Sub
