@@ -294,7 +294,7 @@ Partial Public Class crawl3
             Timer5.Enabled = False
         End If
         If Pic.Visible = True Then
-            Pic.Left = Me.Left
+            Pic.Left = Me.Width
             Timer3.Enabled = True
             Timer5.Enabled = False
         End If
@@ -325,11 +325,16 @@ Partial Public Class crawl3
                 Timer5.Enabled = True
             End If
         Else
-            ' Restarts the cycle at record 0; if inc is already 0, the timer stays enabled and
-            ' nothing loads.
+            ' Restarts the cycle at record 0; if inc is already 0, record 0 is reloaded.
             If Not (inc = 0) Then
                 inc = 0
                 NavigateRecords()
+                Label9.Text = inc + 1
+                Timer7.Enabled = False
+                Timer5.Enabled = True
+            Else
+                NavigateRecords()
+                txtbn_TextChanged_1(txtbn, EventArgs.Empty)
                 Label9.Text = inc + 1
                 Timer7.Enabled = False
                 Timer5.Enabled = True
