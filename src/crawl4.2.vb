@@ -149,6 +149,7 @@ Partial Public Class crawl4
         If inc <> (MaxRows - 1) Then
             inc = MaxRows - 1
             NavigateRecords()
+            Label9.Text = inc + 1
         End If
 
     End Sub
@@ -157,6 +158,7 @@ Partial Public Class crawl4
         If inc <> 0 Then
             inc = 0
             NavigateRecords()
+            Label9.Text = inc + 1
         End If
 
     End Sub
@@ -243,6 +245,10 @@ Partial Public Class crawl4
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
         ' The builder must exist before da.Update. Only columns 1 and 2 of the current row are
         ' written back.
+        If inc = -1 Then
+            MsgBox("No More Rows")
+            Exit Sub
+        End If
         Dim cb As New OleDb.OleDbCommandBuilder(da)
         ds.Tables("crawl4").Rows(inc).Item(1) = txtbn1.Text
         ds.Tables("crawl4").Rows(inc).Item(2) = txtcn2.Text
@@ -258,6 +264,7 @@ Partial Public Class crawl4
         ' Cancel always returns to the first row. It does not return to the row shown before Add.
         inc = 0
         NavigateRecords()
+        Label9.Text = inc + 1
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete2.Click
