@@ -85,30 +85,30 @@ Partial Public Class Crawlsettings1
         Else
             ' Fields are read by position, not by name, so reordering tblContacts columns changes
             ' which box gets which value. Column 9 is never shown.
-            txtbn.Text = ds.Tables("AddressBook").Rows(inc).Item(1)
-            bnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(2)
+            txtbn.Text = ds.Tables("AddressBook").Rows(inc).Item(1).ToString()
+            bnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(2).ToString()
 
-            txtcn.Text = ds.Tables("AddressBook").Rows(inc).Item(3)
-            cnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(4)
+            txtcn.Text = ds.Tables("AddressBook").Rows(inc).Item(3).ToString()
+            cnpos.Text = ds.Tables("AddressBook").Rows(inc).Item(4).ToString()
 
-            txtsc.Text = ds.Tables("AddressBook").Rows(inc).Item(5)
-            scpos.Text = ds.Tables("AddressBook").Rows(inc).Item(6)
+            txtsc.Text = ds.Tables("AddressBook").Rows(inc).Item(5).ToString()
+            scpos.Text = ds.Tables("AddressBook").Rows(inc).Item(6).ToString()
 
-            txtlg1.Text = ds.Tables("AddressBook").Rows(inc).Item(7)
-            lg1pos.Text = ds.Tables("AddressBook").Rows(inc).Item(8)
+            txtlg1.Text = ds.Tables("AddressBook").Rows(inc).Item(7).ToString()
+            lg1pos.Text = ds.Tables("AddressBook").Rows(inc).Item(8).ToString()
 
-            txtlg2.Text = ds.Tables("AddressBook").Rows(inc).Item(10)
-            lg2pos.Text = ds.Tables("AddressBook").Rows(inc).Item(11)
+            txtlg2.Text = ds.Tables("AddressBook").Rows(inc).Item(10).ToString()
+            lg2pos.Text = ds.Tables("AddressBook").Rows(inc).Item(11).ToString()
 
-            txtcsw.Text = ds.Tables("AddressBook").Rows(inc).Item(12)
-            txtcsh.Text = ds.Tables("AddressBook").Rows(inc).Item(13)
-            txtcsa.Text = ds.Tables("AddressBook").Rows(inc).Item(14)
-            speed.Text = ds.Tables("AddressBook").Rows(inc).Item(15)
-            bnpos1.Text = ds.Tables("AddressBook").Rows(inc).Item(16)
-            autopos.Text = ds.Tables("AddressBook").Rows(inc).Item(17)
-            bit.Text = ds.Tables("AddressBook").Rows(inc).Item(18)
-            txtmstyle.Text = ds.Tables("AddressBook").Rows(inc).Item(19)
-            txttrans.Text = ds.Tables("AddressBook").Rows(inc).Item(20)
+            txtcsw.Text = ds.Tables("AddressBook").Rows(inc).Item(12).ToString()
+            txtcsh.Text = ds.Tables("AddressBook").Rows(inc).Item(13).ToString()
+            txtcsa.Text = ds.Tables("AddressBook").Rows(inc).Item(14).ToString()
+            speed.Text = ds.Tables("AddressBook").Rows(inc).Item(15).ToString()
+            bnpos1.Text = ds.Tables("AddressBook").Rows(inc).Item(16).ToString()
+            autopos.Text = ds.Tables("AddressBook").Rows(inc).Item(17).ToString()
+            bit.Text = ds.Tables("AddressBook").Rows(inc).Item(18).ToString()
+            txtmstyle.Text = ds.Tables("AddressBook").Rows(inc).Item(19).ToString()
+            txttrans.Text = ds.Tables("AddressBook").Rows(inc).Item(20).ToString()
         End If
     End Sub
 
@@ -140,6 +140,7 @@ Partial Public Class Crawlsettings1
         If inc <> MaxRows - 1 Then
             inc = MaxRows - 1
             NavigateRecords()
+            Label9.Text = inc + 1
 
         End If
 
@@ -149,6 +150,7 @@ Partial Public Class Crawlsettings1
         If inc <> 0 Then
             inc = 0
             NavigateRecords()
+            Label9.Text = inc + 1
 
         End If
 
@@ -205,6 +207,7 @@ Partial Public Class Crawlsettings1
             ' The count comes from the in-memory table, which already holds the new row, so it
             ' rises by one without a reload.
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
 
@@ -243,6 +246,10 @@ Partial Public Class Crawlsettings1
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
         Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
+        If inc < 0 OrElse inc >= MaxRows Then
+            MsgBox("No More Rows")
+            Exit Sub
+        End If
         ' inc must point at an existing row; only columns 1 and 2 of that row are written back.
         ds.Tables("AddressBook").Rows(inc).Item(1) = txtbn1.Text
         ds.Tables("AddressBook").Rows(inc).Item(2) = txtcn2.Text
