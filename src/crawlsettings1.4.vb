@@ -95,6 +95,7 @@ Partial Public Class Crawlsettings1
         ' Setting TrackBar4.Value from code does not raise Scroll, so this handler and
         ' TrackBar4_Scroll do not call each other in a loop. The text must be an integer inside
         ' the trackbar's range, or the assignment throws.
+        If scpos.Text = "" Then Return
         TrackBar4.Value = scpos.Text
         Pic.Top = scpos.Text
 
@@ -174,6 +175,7 @@ Partial Public Class Crawlsettings1
             con.Open()
             ' The count comes from the DataSet after Update, so it includes the row just added.
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -228,6 +230,7 @@ Partial Public Class Crawlsettings1
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -438,11 +441,11 @@ Partial Public Class Crawlsettings1
 
     Private Sub Timer5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         ' ListBox1 holds the preview position, and Timer8 reads its text back as a 1-based record
-        ' number. When ListBox1.Text is empty after the removal, "1" is added instead of the
+        ' number. When datapos1.Text is empty, "1" is added instead of the
         ' record number.
         ListBox1.Items.Remove(ListBox1.SelectedItem)
         datapos1.Text = Label9.Text
-        If ListBox1.Text = "" Then
+        If datapos1.Text = "" Then
 
             ListBox1.Items.Add("1")
             ListBox1.SelectedIndex = "0"
@@ -531,10 +534,11 @@ Partial Public Class Crawlsettings1
 
         Else
 
-            ' This wraps back to the first record. When inc is already 0, nothing restarts here.
-            If inc <> 0 Then
+            ' This wraps back to the first record. A single-record list replays that record.
+            If inc <> 0 OrElse MaxRows = 1 Then
                 inc = 0
                 NavigateRecords()
+                If MaxRows = 1 Then txtbn_TextChanged_1(txtbn, EventArgs.Empty)
                 Label9.Text = inc + 1
 
                 Timer7.Enabled = False
@@ -545,7 +549,8 @@ Partial Public Class Crawlsettings1
     End Sub
 
     ''' <summary>
-    ''' Only the chain timers 2 to 7 are stopped here. Timer8, Timer10 and Timer12 keep their state.
+    ''' The chain timers 2 to 7 and the slide timers 10 and 11 are stopped here, and a window slid
+    ''' off to the left comes back. Timer8 and Timer12 keep their state.
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Timer2.Enabled = False
@@ -554,6 +559,9 @@ Partial Public Class Crawlsettings1
         Timer5.Enabled = False
         Timer6.Enabled = False
         Timer7.Enabled = False
+        Timer10.Enabled = False
+        Timer11.Enabled = False
+        If Me.Left < 0 Then Me.Left = 0
 
         btnAddNew1.Enabled = True
         btnedit.Enabled = True
