@@ -172,6 +172,7 @@ Partial Public Class Crawlsettings2
         If Not inc = MaxRows - 1 Then
             inc = MaxRows - 1
             NavigateRecords()
+            Label9.Text = inc + 1
         End If
     End Sub
 
@@ -182,6 +183,7 @@ Partial Public Class Crawlsettings2
         If Not inc = 0 Then
             inc = 0
             NavigateRecords()
+            Label9.Text = inc + 1
         End If
     End Sub
 
@@ -272,6 +274,10 @@ Partial Public Class Crawlsettings2
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
         ' Only columns 1 and 2 of the current row are changed before the adapter writes them back.
+        If MaxRows = "0" Or inc < 0 Then
+            MsgBox("No More Rows")
+            Exit Sub
+        End If
         Dim cb As New OleDbCommandBuilder(da)
         ds.Tables("crawl2").Rows(inc).Item(1) = txtbn1.Text
         ds.Tables("crawl2").Rows(inc).Item(2) = txtcn2.Text
@@ -289,6 +295,7 @@ Partial Public Class Crawlsettings2
         btnDelete2.Enabled = True
         inc = 0
         NavigateRecords()
+        Label9.Text = inc + 1
     End Sub
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete2.Click
@@ -309,6 +316,7 @@ Partial Public Class Crawlsettings2
             inc = 0
             da.Update(ds, "crawl2")
             NavigateRecords()
+            Label9.Text = inc + 1
         End If
     End Sub
 
