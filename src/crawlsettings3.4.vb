@@ -54,6 +54,7 @@ Partial Public Class Crawlsettings3
             ' The count comes from the in-memory table, which already holds the new row, so Label9
             ' and Label10 both show it as the last record.
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -110,6 +111,7 @@ Partial Public Class Crawlsettings3
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -267,9 +269,8 @@ Partial Public Class Crawlsettings3
     Private Sub Timer5_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         ListBox1.Items.Remove(ListBox1.SelectedItem)
         datapos1.Text = Label9.Text
-        ' An empty ListBox1.Text queues "1", the first record; otherwise the position copied from
-        ' Label9 is queued.
-        If ListBox1.Text = "" Then
+        ' An empty record number queues "1", the first record; otherwise the position copied from Label9 is queued.
+        If datapos1.Text = "" Then
             ListBox1.Items.Add("1")
             ListBox1.SelectedIndex = "0"
         Else
@@ -312,8 +313,8 @@ Partial Public Class Crawlsettings3
 
     End Sub
     ''' <summary>
-    ''' With rows present, this jumps back to the first record; it only moves when inc is not
-    ''' already 0.
+    ''' With rows present, this jumps back to the first record; it moves when inc is not
+    ''' already 0 or when the table holds a single row.
     ''' </summary>
     Private Sub Timer7_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer7.Tick
         If MaxRows = "0" Then
@@ -325,9 +326,10 @@ Partial Public Class Crawlsettings3
                 Timer5.Enabled = True
             End If
         Else
-            If inc <> 0 Then
+            If inc <> 0 OrElse MaxRows = 1 Then
                 inc = 0
                 NavigateRecords()
+                If MaxRows = 1 Then txtbn_TextChanged_1(txtbn, EventArgs.Empty)
                 Label9.Text = inc + 1
                 Timer7.Enabled = False
                 Timer5.Enabled = True
@@ -336,7 +338,7 @@ Partial Public Class Crawlsettings3
 
     End Sub
     ''' <summary>
-    ''' Stops Timers 2 to 7 and gives the editing and navigation buttons back.
+    ''' Stops Timers 2 to 7, 10 and 11 and gives the editing and navigation buttons back.
     ''' </summary>
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Timer2.Enabled = False
@@ -345,6 +347,9 @@ Partial Public Class Crawlsettings3
         Timer5.Enabled = False
         Timer6.Enabled = False
         Timer7.Enabled = False
+        Timer10.Enabled = False
+        Timer11.Enabled = False
+        If Me.Left < 0 Then Me.Left = 0
         btnAddNew1.Enabled = True
         btnedit.Enabled = True
         btnDelete.Enabled = True
@@ -492,6 +497,7 @@ Partial Public Class Crawlsettings3
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -548,6 +554,7 @@ Partial Public Class Crawlsettings3
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
