@@ -34,7 +34,7 @@ Public Class filmsettings1
 
     End Sub
 
-    Private Sub MonthCalendar1_DateChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateChanged
+    Private Sub MonthCalendar1_DateChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateSelected
         ' Label4 is a hidden scratch field holding the day of the month as text. Each If below
         ' converts it back to a number, and since a day is always 1 to 31, exactly one branch
         ' runs. Picking the 14th shows FilmDate1 with Label9 set to "14".

@@ -22,7 +22,10 @@ Public Class FilmTests
         Dim a As String = Wave("a.wav", 1)
         Dim calendar As filmsettings1 = Forms.filmsettings1
         calendar.Show()
-        calendar.MonthCalendar1.SetDate(Date.Today.AddYears(1))
+        ' Moving to another month changes the selection but picks no day.
+        calendar.MonthCalendar1.SetDate(Date.Today.AddMonths(1))
+        Assert.True(calendar.Visible)
+        Pick(calendar.MonthCalendar1, Date.Today.AddYears(1))
         Dim dates As FilmDate1 = Forms.FilmDate1
         Assert.Equal(CStr(Now.Day), dates.Label9.Text)
         dates.ComboBox1.SelectedIndex = 1

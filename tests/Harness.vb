@@ -79,6 +79,12 @@ Public MustInherit Class Harness
         target.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing, New Type() {GetType(EventArgs)}, Nothing).Invoke(target, New Object() {EventArgs.Empty})
     End Sub
 
+    ' Picks a day on a calendar as a mouse click does: the selection moves, then DateSelected is raised.
+    Protected Shared Sub Pick(ByVal calendar As MonthCalendar, ByVal day As Date)
+        calendar.SetDate(day)
+        GetType(MonthCalendar).GetMethod("OnDateSelected", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(calendar, New Object() {New DateRangeEventArgs(day, day)})
+    End Sub
+
     Protected Shared Sub Tick(ByVal timer As System.Windows.Forms.Timer)
         Raise(timer, "Tick")
     End Sub
