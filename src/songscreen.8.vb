@@ -12,7 +12,8 @@ Partial Public Class Songscreen
 
     Private Sub Timer13_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer13.Tick
         ' Lines are appended to ListBox25 without clearing it first. The timer disables itself
-        ' below, so each enable loads the file once.
+        ' here, so each enable loads the file once.
+        Timer13.Enabled = False
         Dim objReader As New System.IO.StreamReader("D:\channelHD\film prev position\Llname.txt")
 
         Do While objReader.Peek() > -1
@@ -21,9 +22,8 @@ Partial Public Class Songscreen
 
         objReader.Close()
         ' The string "0" is converted to Integer 0. If the file had no lines the list is empty,
-        ' and this assignment throws before the timer is disabled.
+        ' and this assignment throws.
         ListBox25.SelectedIndex = "0"
-        Timer13.Enabled = False
     End Sub
 
     ''' <summary>
@@ -687,12 +687,13 @@ Partial Public Class Songscreen
     End Sub
 
     Private Sub Button23_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
-        ' The dialog result is not checked, so FileName is read whether or not a file was chosen.
-        OpenFileDialog1.ShowDialog()
+        ' FileName is read only when a file was chosen.
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         With OpenFileDialog1
             TextBox2.Text = .FileName
             ' FromFile only opens the file. Playback is started elsewhere, and this replaces any
             ' earlier video reference.
+            If video IsNot Nothing Then video.Dispose()
             video = Microsoft.DirectX.AudioVideoPlayback.Video.FromFile(TextBox2.Text)
         End With
     End Sub

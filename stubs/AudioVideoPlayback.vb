@@ -2,6 +2,7 @@
 ' It keeps the same timeline as the media player stand-in: the length of a WAV file, played by the clock.
 Namespace Global.Microsoft.DirectX.AudioVideoPlayback
     Public Class Video
+        Implements IDisposable
         Private ReadOnly mPlayer As New AxWMPLib.AxWindowsMediaPlayer()
 
         ' Opens the file without playing it.
@@ -38,5 +39,9 @@ Namespace Global.Microsoft.DirectX.AudioVideoPlayback
                 Return mPlayer.Duration
             End Get
         End Property
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            mPlayer.Dispose()
+        End Sub
     End Class
 End Namespace
