@@ -38,8 +38,9 @@ Partial Public Class Songscreen
         ' "09". A bare "1" matches nothing here and fails every numeric block later, which leaves
         ' Timer1 running.
         If Label9.Text = "01" Then
-            ' A missing folder or file makes this constructor throw before Timer3 is started and
-            ' before Timer1 is turned off.
+            Timer1.Enabled = False
+            ' A missing folder or file makes this constructor throw before Timer3 is started.
+            ' Timer1 is already off, so the block does not run again and double the entries.
             Dim w As New StreamReader("D:\channelHD\Songlist\Date1\Playlist1.txt")
             ' Peek returns -1 once the stream is exhausted, so an empty file adds no items.
             Do While w.Peek > -1
@@ -60,6 +61,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = "02" Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date2\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -74,6 +76,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = "03" Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date3\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -88,6 +91,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = "04" Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date4\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -102,6 +106,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = "05" Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date5\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -116,15 +121,18 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = "06" Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date6\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
             Loop
             w.Close()
             ' "0" is converted to index 0, selecting the first playlist entry. An empty
-            ' Playlist1.txt makes this throw ArgumentOutOfRangeException. Only the day 6 and day
+            ' Playlist1.txt leaves nothing selected. Only the day 6 and day
             ' 24 blocks make this selection.
-            ListBox1.SelectedIndex = "0"
+            If ListBox1.Items.Count > 0 Then
+                ListBox1.SelectedIndex = "0"
+            End If
             Dim sr As New StreamReader("D:\channelHD\Songlist\Date6\songname1.txt")
             Do While sr.Peek > -1
                 ListBox2.Items.Add(sr.ReadLine)
@@ -134,6 +142,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = "07" Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date7\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -148,6 +157,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = "08" Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date8\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -162,6 +172,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = "09" Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date9\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -180,6 +191,7 @@ Partial Public Class Songscreen
         ' first numeric comparison. "01" to "09" convert to 1 to 9 and pass through every numeric
         ' block without matching.
         If Label9.Text = 10 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date10\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -194,6 +206,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 11 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date11\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -208,6 +221,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 12 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date12\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -222,6 +236,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 13 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date13\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -236,6 +251,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 14 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date14\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -250,6 +266,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 15 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date15\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -264,6 +281,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 16 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date16\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -278,6 +296,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 17 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date17\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -292,6 +311,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 18 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date18\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -306,6 +326,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 19 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date19\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -320,6 +341,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 20 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date20\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -334,6 +356,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 21 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date21\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -348,6 +371,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 22 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date22\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -362,6 +386,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 23 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date23\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -376,14 +401,17 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 24 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date24\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
             Loop
             w.Close()
-            ' As in the day 6 block, this selects the first entry and throws if the playlist file
+            ' As in the day 6 block, this selects the first entry and skips it if the playlist file
             ' was empty.
-            ListBox1.SelectedIndex = "0"
+            If ListBox1.Items.Count > 0 Then
+                ListBox1.SelectedIndex = "0"
+            End If
             Dim sr As New StreamReader("D:\channelHD\Songlist\Date24\songname1.txt")
             Do While sr.Peek > -1
                 ListBox2.Items.Add(sr.ReadLine)
@@ -393,6 +421,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 25 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date25\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -408,6 +437,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 26 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date26\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -422,6 +452,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 27 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date27\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -436,6 +467,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 28 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date28\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -450,6 +482,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 29 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date29\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -464,6 +497,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 30 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date30\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
@@ -478,6 +512,7 @@ Partial Public Class Songscreen
             Timer1.Enabled = False
         End If
         If Label9.Text = 31 Then
+            Timer1.Enabled = False
             Dim w As New StreamReader("D:\channelHD\Songlist\Date31\Playlist1.txt")
             Do While w.Peek > -1
                 ListBox1.Items.Add(w.ReadLine)
