@@ -276,8 +276,8 @@ Public Class spotad2
                 ListBox1.SelectedIndex = "0"
                 AxWindowsMediaPlayer1.URL = ListBox1.SelectedItem
             Else
-                AxWindowsMediaPlayer1.URL = ""
                 ListBox1.SelectedIndex = "0"
+                AxWindowsMediaPlayer1.URL = ""
             End If
 
         End Try
