@@ -30,11 +30,11 @@ Public Class Songsettingsdate
     End Sub
 
     ''' <summary>
-    ''' Fires whenever the selected date changes, including arrow-key moves, not only clicks.
+    ''' Fires when the user picks a date with the mouse, not when the month is changed.
     ''' SelectionStart.Day is always 1 to 31, so exactly one branch below runs. Only the day of the
     ''' month is passed on; the month and year are dropped.
     ''' </summary>
-    Private Sub MonthCalendar1_DateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateChanged
+    Private Sub MonthCalendar1_DateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles MonthCalendar1.DateSelected
         ' Label4 is hidden and only carries the day as text. The comparisons below turn that text
         ' back into a number through Visual Basic's implicit conversion.
         Label4.Text = MonthCalendar1.SelectionStart.Day

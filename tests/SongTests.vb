@@ -17,7 +17,7 @@ Public Class SongTests
         Dim day As Integer = If(Now.Day = 12, 13, 12)
         Dim calendar As Songsettingsdate = Forms.Songsettingsdate
         calendar.Show()
-        calendar.MonthCalendar1.SetDate(New Date(Now.Year, Now.Month, day))
+        Pick(calendar.MonthCalendar1, New Date(Now.Year, Now.Month, day))
         Dim settings As songSettings = Forms.songSettings
         Assert.Equal(CStr(day), settings.Label9.Text)
         ' What the file dialog of Add would put in the list.
