@@ -33,10 +33,11 @@ Partial Public Class Filmscreen
         ' separate If statements, not ElseIf, so all 31 comparisons run on every tick. At most one
         ' can match because this handler never assigns Label10.
         If Label10.Text = "01" Then
+            Timer2.Enabled = False
             ' The folder suffix drops the leading zero of the label: "01" reads Date1, while "10"
             ' reads Date10. A missing file or folder makes this constructor throw. Any boxes
-            ' already filled earlier in this block keep their items, Timer2 stays on, and the next
-            ' tick starts the block again from the first file and adds those lines a second time.
+            ' already filled earlier in this block keep their items. Timer2 is already off, so the
+            ' block does not run again and add those lines a second time.
             ' With only a path, StreamReader detects the encoding from a byte order mark and
             ' otherwise reads UTF-8.
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date1\Playlist1.txt")
@@ -169,6 +170,7 @@ Partial Public Class Filmscreen
 
         ' Same fourteen files, boxes and order as the "01" block. "02" reads from folder Date2.
         If Label10.Text = "02" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date2\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -273,6 +275,7 @@ Partial Public Class Filmscreen
 
         ' Same layout as the "01" block. "03" reads from folder Date3.
         If Label10.Text = "03" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date3\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -377,6 +380,7 @@ Partial Public Class Filmscreen
 
         ' Same layout as the "01" block. "04" reads from folder Date4.
         If Label10.Text = "04" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date4\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -481,6 +485,7 @@ Partial Public Class Filmscreen
 
         ' Same layout as the "01" block. "05" reads from folder Date5.
         If Label10.Text = "05" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date5\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -584,6 +589,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "06" reads from folder Date6.
         If Label10.Text = "06" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date6\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -687,6 +693,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "07" reads from folder Date7.
         If Label10.Text = "07" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date7\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -790,6 +797,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "08" reads from folder Date8.
         If Label10.Text = "08" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date8\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -894,6 +902,7 @@ Partial Public Class Filmscreen
         ' Same layout as the "01" block. "09" is the last value whose folder drops the leading
         ' zero; it reads Date9.
         If Label10.Text = "09" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date9\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -998,6 +1007,7 @@ Partial Public Class Filmscreen
         ' From "10" on, the label text and the folder suffix are the same digits: "10" reads
         ' Date10.
         If Label10.Text = "10" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date10\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -1101,6 +1111,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "11" reads from folder Date11.
         If Label10.Text = "11" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date11\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -1204,6 +1215,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "12" reads from folder Date12.
         If Label10.Text = "12" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date12\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -1307,6 +1319,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "13" reads from folder Date13.
         If Label10.Text = "13" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date13\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -1410,6 +1423,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "14" reads from folder Date14.
         If Label10.Text = "14" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date14\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -1513,6 +1527,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "15" reads from folder Date15.
         If Label10.Text = "15" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date15\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -1616,6 +1631,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "16" reads from folder Date16.
         If Label10.Text = "16" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date16\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -1719,6 +1735,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "17" reads from folder Date17.
         If Label10.Text = "17" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date17\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -1822,6 +1839,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "18" reads from folder Date18.
         If Label10.Text = "18" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date18\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -1925,6 +1943,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "19" reads from folder Date19.
         If Label10.Text = "19" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date19\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2028,6 +2047,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "20" reads from folder Date20.
         If Label10.Text = "20" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date20\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2131,6 +2151,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "21" reads from folder Date21.
         If Label10.Text = "21" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date21\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2234,6 +2255,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "22" reads from folder Date22.
         If Label10.Text = "22" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date22\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2337,6 +2359,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "23" reads from folder Date23.
         If Label10.Text = "23" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date23\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2440,6 +2463,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "24" reads from folder Date24.
         If Label10.Text = "24" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date24\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2543,6 +2567,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "25" reads from folder Date25.
         If Label10.Text = "25" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date25\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2646,6 +2671,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "26" reads from folder Date26.
         If Label10.Text = "26" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date26\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2749,6 +2775,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "27" reads from folder Date27.
         If Label10.Text = "27" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date27\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2852,6 +2879,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "28" reads from folder Date28.
         If Label10.Text = "28" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date28\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -2956,6 +2984,7 @@ Partial Public Class Filmscreen
         ' Nothing here compares the value with the length of any month. Date29 is read whenever
         ' Label10 is exactly "29", and Date30 and Date31 work the same way.
         If Label10.Text = "29" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date29\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -3059,6 +3088,7 @@ Partial Public Class Filmscreen
         End If
         ' Same layout as the "01" block. "30" reads from folder Date30.
         If Label10.Text = "30" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date30\Playlist1.txt")
 
             While (reader.Peek() > -1)
@@ -3163,6 +3193,7 @@ Partial Public Class Filmscreen
         ' "31" is the highest value handled. "32" or any other text leaves every block unmatched,
         ' and Timer2 keeps ticking.
         If Label10.Text = "31" Then
+            Timer2.Enabled = False
             Dim reader As New StreamReader("D:\channelHD\Filmlist\Date31\Playlist1.txt")
 
             While (reader.Peek() > -1)

@@ -50,6 +50,7 @@ Partial Public Class Filmscreen
 		' stopped it. The load is then tried again on each tick until Label10 holds a listed
 		' value.
 		If Label10.Text = "01" Then
+			Timer7.Enabled = False
 			' Each of the seven slots is a pair of files, PlaylistN.txt and filmnameN.txt, read
 			' into two lists. Line k of a Playlist file and line k of the matching filmname file
 			' belong together only by position. Nothing checks that both files of a slot have the
@@ -70,9 +71,8 @@ Partial Public Class Filmscreen
 			reader1.Close()
 			' When a file or the DateN folder is absent, the constructor throws
 			' FileNotFoundException or DirectoryNotFoundException. The exception leaves this
-			' handler with the lists read so far kept, Timer6 not started and Timer7 still
-			' enabled. The next tick then reads the same files again and appends their lines a
-			' second time to the lists that were already filled.
+			' handler with the lists read so far kept and Timer6 not started. Timer7 was switched
+			' off at the start of the block, so the files are not read and appended a second time.
 			Dim reader2 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date1\filmname1.txt")
 			' StreamReader decodes as UTF-8 unless a byte order mark names another encoding. Title
 			' files saved in a different code page show wrong characters for anything outside
@@ -164,6 +164,7 @@ Partial Public Class Filmscreen
 		' "02" reads the same fourteen files from Date2 into the same lists, in the same order as
 		' the "01" block.
 		If Label10.Text = "02" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date2\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -239,6 +240,7 @@ Partial Public Class Filmscreen
 		End If
 		' "03" reads from Date3. The lists, order and timer steps are as in the "01" block.
 		If Label10.Text = "03" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date3\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -314,6 +316,7 @@ Partial Public Class Filmscreen
 		End If
 		' "04" reads from Date4, with the same fourteen-file sequence.
 		If Label10.Text = "04" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date4\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -389,6 +392,7 @@ Partial Public Class Filmscreen
 		End If
 		' "05" reads from Date5, with the same fourteen-file sequence.
 		If Label10.Text = "05" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date5\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -464,6 +468,7 @@ Partial Public Class Filmscreen
 		End If
 		' "06" reads from Date6, with the same fourteen-file sequence.
 		If Label10.Text = "06" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date6\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -539,6 +544,7 @@ Partial Public Class Filmscreen
 		End If
 		' "07" reads from Date7, with the same fourteen-file sequence.
 		If Label10.Text = "07" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date7\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -614,6 +620,7 @@ Partial Public Class Filmscreen
 		End If
 		' "08" reads from Date8, with the same fourteen-file sequence.
 		If Label10.Text = "08" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date8\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -690,6 +697,7 @@ Partial Public Class Filmscreen
 		' "09" reads from Date9. This is the last value whose leading zero is dropped in the
 		' folder name.
 		If Label10.Text = "09" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date9\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -765,6 +773,7 @@ Partial Public Class Filmscreen
 		End If
 		' "10" reads from Date10. From here on the folder number is written exactly as in Label10.
 		If Label10.Text = "10" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date10\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -840,6 +849,7 @@ Partial Public Class Filmscreen
 		End If
 		' "11" reads from Date11, with the same fourteen-file sequence.
 		If Label10.Text = "11" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date11\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -915,6 +925,7 @@ Partial Public Class Filmscreen
 		End If
 		' "12" reads from Date12, with the same fourteen-file sequence.
 		If Label10.Text = "12" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date12\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -990,6 +1001,7 @@ Partial Public Class Filmscreen
 		End If
 		' "13" reads from Date13, with the same fourteen-file sequence.
 		If Label10.Text = "13" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date13\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1065,6 +1077,7 @@ Partial Public Class Filmscreen
 		End If
 		' "14" reads from Date14, with the same fourteen-file sequence.
 		If Label10.Text = "14" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date14\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1140,6 +1153,7 @@ Partial Public Class Filmscreen
 		End If
 		' "15" reads from Date15, with the same fourteen-file sequence.
 		If Label10.Text = "15" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date15\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1215,6 +1229,7 @@ Partial Public Class Filmscreen
 		End If
 		' "16" reads from Date16, with the same fourteen-file sequence.
 		If Label10.Text = "16" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date16\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1290,6 +1305,7 @@ Partial Public Class Filmscreen
 		End If
 		' "17" reads from Date17, with the same fourteen-file sequence.
 		If Label10.Text = "17" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date17\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1365,6 +1381,7 @@ Partial Public Class Filmscreen
 		End If
 		' "18" reads from Date18, with the same fourteen-file sequence.
 		If Label10.Text = "18" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date18\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1440,6 +1457,7 @@ Partial Public Class Filmscreen
 		End If
 		' "19" reads from Date19, with the same fourteen-file sequence.
 		If Label10.Text = "19" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date19\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1515,6 +1533,7 @@ Partial Public Class Filmscreen
 		End If
 		' "20" reads from Date20, with the same fourteen-file sequence.
 		If Label10.Text = "20" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date20\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1590,6 +1609,7 @@ Partial Public Class Filmscreen
 		End If
 		' "21" reads from Date21, with the same fourteen-file sequence.
 		If Label10.Text = "21" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date21\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1665,6 +1685,7 @@ Partial Public Class Filmscreen
 		End If
 		' "22" reads from Date22, with the same fourteen-file sequence.
 		If Label10.Text = "22" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date22\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1740,6 +1761,7 @@ Partial Public Class Filmscreen
 		End If
 		' "23" reads from Date23, with the same fourteen-file sequence.
 		If Label10.Text = "23" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date23\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1815,6 +1837,7 @@ Partial Public Class Filmscreen
 		End If
 		' "24" reads from Date24, with the same fourteen-file sequence.
 		If Label10.Text = "24" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date24\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1890,6 +1913,7 @@ Partial Public Class Filmscreen
 		End If
 		' "25" reads from Date25, with the same fourteen-file sequence.
 		If Label10.Text = "25" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date25\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -1965,6 +1989,7 @@ Partial Public Class Filmscreen
 		End If
 		' "26" reads from Date26, with the same fourteen-file sequence.
 		If Label10.Text = "26" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date26\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -2040,6 +2065,7 @@ Partial Public Class Filmscreen
 		End If
 		' "27" reads from Date27, with the same fourteen-file sequence.
 		If Label10.Text = "27" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date27\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -2115,6 +2141,7 @@ Partial Public Class Filmscreen
 		End If
 		' "28" reads from Date28, with the same fourteen-file sequence.
 		If Label10.Text = "28" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date28\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -2191,6 +2218,7 @@ Partial Public Class Filmscreen
 		' "29" reads from Date29. Its folder must exist with all fourteen files like every other,
 		' because this block reads them whenever Label10 holds "29".
 		If Label10.Text = "29" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date29\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -2266,6 +2294,7 @@ Partial Public Class Filmscreen
 		End If
 		' "30" reads from Date30, under the same rule that all fourteen files must be present.
 		If Label10.Text = "30" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date30\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())
@@ -2342,6 +2371,7 @@ Partial Public Class Filmscreen
 		' "31" is the last value handled and reads from Date31. Any other text in Label10,
 		' including "00" or "32", loads nothing.
 		If Label10.Text = "31" Then
+			Timer7.Enabled = False
 			Dim reader1 As New System.IO.StreamReader("D:\channelHD\Filmlist\Date31\Playlist1.txt")
 			While reader1.Peek <> -1
 				ListBox1.Items.Add(reader1.ReadLine())

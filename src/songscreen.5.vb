@@ -21,9 +21,10 @@ Partial Public Class Songscreen
         ' Days 01 to 09 are compared as strings, so Label9 must be zero-padded. A value of "1"
         ' matches none of these branches.
         If Label9.Text = "01" Then
+            Timer7.Enabled = False
             Dim dates1 As System.IO.StreamReader
-            ' StreamReader throws FileNotFoundException if the day's file is missing. Because
-            ' Timer7 is still enabled, the next tick retries.
+            ' StreamReader throws FileNotFoundException if the day's file is missing. Timer7 is
+            ' already off, so the next tick does not retry and append the lines again.
             dates1 = New System.IO.StreamReader("D:\channelHD\Songlist\Date1\Playlist1.txt")
             ' Peek returns -1 at end of file, so an empty file adds no items and the branch still
             ' finishes.
@@ -50,6 +51,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = "02" Then
+            Timer7.Enabled = False
             Dim dates2 As System.IO.StreamReader
             dates2 = New System.IO.StreamReader("D:\channelHD\Songlist\Date2\Playlist1.txt")
             Do While dates2.Peek() > -1
@@ -69,6 +71,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = "03" Then
+            Timer7.Enabled = False
             Dim dates3 As System.IO.StreamReader
             dates3 = New System.IO.StreamReader("D:\channelHD\Songlist\Date3\Playlist1.txt")
             Do While dates3.Peek() > -1
@@ -88,6 +91,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = "04" Then
+            Timer7.Enabled = False
             Dim dates4 As System.IO.StreamReader
             dates4 = New System.IO.StreamReader("D:\channelHD\Songlist\Date4\Playlist1.txt")
             Do While dates4.Peek() > -1
@@ -107,6 +111,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = "05" Then
+            Timer7.Enabled = False
             Dim dates5 As System.IO.StreamReader
             dates5 = New System.IO.StreamReader("D:\channelHD\Songlist\Date5\Playlist1.txt")
             Do While dates5.Peek() > -1
@@ -126,6 +131,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = "06" Then
+            Timer7.Enabled = False
             Dim dates6 As System.IO.StreamReader
             dates6 = New System.IO.StreamReader("D:\channelHD\Songlist\Date6\Playlist1.txt")
             Do While dates6.Peek() > -1
@@ -145,6 +151,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = "07" Then
+            Timer7.Enabled = False
             Dim dates7 As System.IO.StreamReader
             dates7 = New System.IO.StreamReader("D:\channelHD\Songlist\Date7\Playlist1.txt")
             Do While dates7.Peek() > -1
@@ -164,6 +171,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = "08" Then
+            Timer7.Enabled = False
             Dim dates8 As System.IO.StreamReader
             dates8 = New System.IO.StreamReader("D:\channelHD\Songlist\Date8\Playlist1.txt")
             Do While dates8.Peek() > -1
@@ -183,6 +191,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = "09" Then
+            Timer7.Enabled = False
             Dim dates9 As System.IO.StreamReader
             dates9 = New System.IO.StreamReader("D:\channelHD\Songlist\Date9\Playlist1.txt")
             Do While dates9.Peek() > -1
@@ -205,6 +214,7 @@ Partial Public Class Songscreen
         ' number. "10" and "010" both match. Text that is not numeric and not "01" to "09" throws
         ' InvalidCastException here.
         If Label9.Text = 10 Then
+            Timer7.Enabled = False
             Dim dates10 As System.IO.StreamReader
             dates10 = New System.IO.StreamReader("D:\channelHD\Songlist\Date10\Playlist1.txt")
             Do While dates10.Peek() > -1
@@ -224,6 +234,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 11 Then
+            Timer7.Enabled = False
             Dim dates11 As System.IO.StreamReader
             dates11 = New System.IO.StreamReader("D:\channelHD\Songlist\Date11\Playlist1.txt")
             Do While dates11.Peek() > -1
@@ -242,6 +253,7 @@ Partial Public Class Songscreen
             Timer7.Enabled = False
         End If
         If Label9.Text = 12 Then
+            Timer7.Enabled = False
             Dim dates12 As System.IO.StreamReader
             dates12 = New System.IO.StreamReader("D:\channelHD\Songlist\Date12\Playlist1.txt")
             Do While dates12.Peek() > -1
@@ -261,6 +273,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 13 Then
+            Timer7.Enabled = False
             Dim dates13 As System.IO.StreamReader
             dates13 = New System.IO.StreamReader("D:\channelHD\Songlist\Date13\Playlist1.txt")
             Do While dates13.Peek() > -1
@@ -280,6 +293,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 14 Then
+            Timer7.Enabled = False
             Dim dates14 As System.IO.StreamReader
             dates14 = New System.IO.StreamReader("D:\channelHD\Songlist\Date14\Playlist1.txt")
             Do While dates14.Peek() > -1
@@ -298,6 +312,7 @@ Partial Public Class Songscreen
             Timer7.Enabled = False
         End If
         If Label9.Text = 15 Then
+            Timer7.Enabled = False
             Dim dates15 As System.IO.StreamReader
             dates15 = New System.IO.StreamReader("D:\channelHD\Songlist\Date15\Playlist1.txt")
             Do While dates15.Peek() > -1
@@ -317,6 +332,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 16 Then
+            Timer7.Enabled = False
             Dim dates16 As System.IO.StreamReader
             dates16 = New System.IO.StreamReader("D:\channelHD\Songlist\Date16\Playlist1.txt")
             Do While dates16.Peek() > -1
@@ -336,6 +352,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 17 Then
+            Timer7.Enabled = False
             Dim dates17 As System.IO.StreamReader
             dates17 = New System.IO.StreamReader("D:\channelHD\Songlist\Date17\Playlist1.txt")
             Do While dates17.Peek() > -1
@@ -355,6 +372,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 18 Then
+            Timer7.Enabled = False
             Dim dates18 As System.IO.StreamReader
             dates18 = New System.IO.StreamReader("D:\channelHD\Songlist\Date18\Playlist1.txt")
             Do While dates18.Peek() > -1
@@ -374,6 +392,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 19 Then
+            Timer7.Enabled = False
             Dim dates19 As System.IO.StreamReader
             dates19 = New System.IO.StreamReader("D:\channelHD\Songlist\Date19\Playlist1.txt")
             Do While dates19.Peek() > -1
@@ -393,6 +412,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 20 Then
+            Timer7.Enabled = False
             Dim dates20 As System.IO.StreamReader
             dates20 = New System.IO.StreamReader("D:\channelHD\Songlist\Date20\Playlist1.txt")
             Do While dates20.Peek() > -1
@@ -412,6 +432,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 21 Then
+            Timer7.Enabled = False
             Dim dates21 As System.IO.StreamReader
             dates21 = New System.IO.StreamReader("D:\channelHD\Songlist\Date21\Playlist1.txt")
             Do While dates21.Peek() > -1
@@ -431,6 +452,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 22 Then
+            Timer7.Enabled = False
             Dim dates22 As System.IO.StreamReader
             dates22 = New System.IO.StreamReader("D:\channelHD\Songlist\Date22\Playlist1.txt")
             Do While dates22.Peek() > -1
@@ -450,6 +472,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 23 Then
+            Timer7.Enabled = False
             Dim dates23 As System.IO.StreamReader
             dates23 = New System.IO.StreamReader("D:\channelHD\Songlist\Date23\Playlist1.txt")
             Do While dates23.Peek() > -1
@@ -469,6 +492,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 24 Then
+            Timer7.Enabled = False
             Dim dates24 As System.IO.StreamReader
             dates24 = New System.IO.StreamReader("D:\channelHD\Songlist\Date24\Playlist1.txt")
             Do While dates24.Peek() > -1
@@ -488,6 +512,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 25 Then
+            Timer7.Enabled = False
             Dim dates25 As System.IO.StreamReader
             dates25 = New System.IO.StreamReader("D:\channelHD\Songlist\Date25\Playlist1.txt")
             Do While dates25.Peek() > -1
@@ -507,6 +532,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 26 Then
+            Timer7.Enabled = False
             Dim dates26 As System.IO.StreamReader
             dates26 = New System.IO.StreamReader("D:\channelHD\Songlist\Date26\Playlist1.txt")
             Do While dates26.Peek() > -1
@@ -526,6 +552,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 27 Then
+            Timer7.Enabled = False
             Dim dates27 As System.IO.StreamReader
             dates27 = New System.IO.StreamReader("D:\channelHD\Songlist\Date27\Playlist1.txt")
             Do While dates27.Peek() > -1
@@ -545,6 +572,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 28 Then
+            Timer7.Enabled = False
             Dim dates28 As System.IO.StreamReader
             dates28 = New System.IO.StreamReader("D:\channelHD\Songlist\Date28\Playlist1.txt")
             Do While dates28.Peek() > -1
@@ -564,6 +592,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 29 Then
+            Timer7.Enabled = False
             Dim dates29 As System.IO.StreamReader
             dates29 = New System.IO.StreamReader("D:\channelHD\Songlist\Date29\Playlist1.txt")
             Do While dates29.Peek() > -1
@@ -582,6 +611,7 @@ Partial Public Class Songscreen
             Timer7.Enabled = False
         End If
         If Label9.Text = 30 Then
+            Timer7.Enabled = False
             Dim dates30 As System.IO.StreamReader
             dates30 = New System.IO.StreamReader("D:\channelHD\Songlist\Date30\Playlist1.txt")
             Do While dates30.Peek() > -1
@@ -601,6 +631,7 @@ Partial Public Class Songscreen
         End If
 
         If Label9.Text = 31 Then
+            Timer7.Enabled = False
             Dim dates31 As System.IO.StreamReader
             dates31 = New System.IO.StreamReader("D:\channelHD\Songlist\Date31\Playlist1.txt")
             Do While dates31.Peek() > -1
