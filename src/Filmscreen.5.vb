@@ -93,6 +93,21 @@ Partial Public Class Filmscreen
         ListBox5.SelectedIndex = "0"
     End Sub
 
+    Private _resumePosition As Double
+
+    Private Sub ArmResume()
+        _resumePosition = ListBox6.Text
+        RemoveHandler AxWindowsMediaPlayer3.PlayStateChange, AddressOf ResumeSavedPosition
+        AddHandler AxWindowsMediaPlayer3.PlayStateChange, AddressOf ResumeSavedPosition
+    End Sub
+
+    Private Sub ResumeSavedPosition(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent)
+        If e.newState = 3 Then
+            RemoveHandler AxWindowsMediaPlayer3.PlayStateChange, AddressOf ResumeSavedPosition
+            AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = _resumePosition
+        End If
+    End Sub
+
     ''' <summary>
     ''' Runs once per start: each list branch turns Timer6 off. If ListBox3 holds none of "1" to
     ''' "7", Timer6 stays on and the overlay steps below repeat every tick.
@@ -113,11 +128,11 @@ Partial Public Class Filmscreen
 
             ' Index 0 needs the paired list to hold at least one item, or this throws.
             ListBox2.SelectedIndex = "0"
+            ' The stored position in ListBox6, in seconds (for example "90" resumes at 1:30), is
+            ' applied once the new item plays.
+            ArmResume()
             AxWindowsMediaPlayer3.URL = ListBox1.SelectedItem
 
-            ' The URL must be set first, because changing it loads a new media item. The stored
-            ' position in ListBox6 is in seconds, for example "90" resumes at 1:30.
-            AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = ListBox6.Text
             Timer4.Enabled = True
             Timer5.Enabled = True
             Timer4.Start()
@@ -130,9 +145,9 @@ Partial Public Class Filmscreen
             Label22.Text = "2"
             ListBox8.SelectedIndex = Label25.Text
             ListBox7.SelectedIndex = "0"
+            ArmResume()
             AxWindowsMediaPlayer3.URL = ListBox8.SelectedItem
 
-            AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = ListBox6.Text
             Timer4.Enabled = True
             Timer5.Enabled = True
             Timer4.Start()
@@ -145,9 +160,9 @@ Partial Public Class Filmscreen
             Label22.Text = "3"
             ListBox10.SelectedIndex = Label25.Text
             ListBox9.SelectedIndex = "0"
+            ArmResume()
             AxWindowsMediaPlayer3.URL = ListBox10.SelectedItem
 
-            AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = ListBox6.Text
             Timer4.Enabled = True
             Timer5.Enabled = True
             Timer4.Start()
@@ -160,9 +175,9 @@ Partial Public Class Filmscreen
             Label22.Text = "4"
             ListBox12.SelectedIndex = Label25.Text
             ListBox11.SelectedIndex = "0"
+            ArmResume()
             AxWindowsMediaPlayer3.URL = ListBox12.SelectedItem
 
-            AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = ListBox6.Text
             Timer4.Enabled = True
             Timer5.Enabled = True
             Timer4.Start()
@@ -175,9 +190,9 @@ Partial Public Class Filmscreen
             Label22.Text = "5"
             ListBox14.SelectedIndex = Label25.Text
             ListBox13.SelectedIndex = "0"
+            ArmResume()
             AxWindowsMediaPlayer3.URL = ListBox14.SelectedItem
 
-            AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = ListBox6.Text
             Timer4.Enabled = True
             Timer5.Enabled = True
             Timer4.Start()
@@ -190,9 +205,9 @@ Partial Public Class Filmscreen
             Label22.Text = "6"
             ListBox16.SelectedIndex = Label25.Text
             ListBox15.SelectedIndex = "0"
+            ArmResume()
             AxWindowsMediaPlayer3.URL = ListBox16.SelectedItem
 
-            AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = ListBox6.Text
             Timer4.Enabled = True
             Timer5.Enabled = True
             Timer4.Start()
@@ -205,9 +220,9 @@ Partial Public Class Filmscreen
             Label22.Text = "7"
             ListBox18.SelectedIndex = Label25.Text
             ListBox17.SelectedIndex = "0"
+            ArmResume()
             AxWindowsMediaPlayer3.URL = ListBox18.SelectedItem
 
-            AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = ListBox6.Text
             Timer4.Enabled = True
             Timer5.Enabled = True
             Timer4.Start()
@@ -278,9 +293,9 @@ Partial Public Class Filmscreen
             Label22.Text = "1"
             ListBox1.SelectedIndex = Label25.Text
             ListBox2.SelectedIndex = "0"
+            ArmResume()
             AxWindowsMediaPlayer3.URL = ListBox1.SelectedItem
 
-            AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = ListBox6.Text
             Timer3.Enabled = False
             Timer4.Enabled = True
             Timer4.Start()
