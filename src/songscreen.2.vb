@@ -132,7 +132,7 @@ Partial Public Class Songscreen
         readfloor18.Close()
         ' Item 0 stays the file's first line when the file has lines. The added "1" only becomes
         ' item 0 when the file was empty.
-        If ListBox10.Text = "" Then
+        If ListBox10.Items.Count = 0 Then
             ListBox10.Items.Add("1")
             ListBox10.SelectedIndex = "0"
         Else
@@ -145,7 +145,7 @@ Partial Public Class Songscreen
         Loop
         readfloor19.Close()
         readfloor18.Close()
-        If ListBox11.Text = "" Then
+        If ListBox11.Items.Count = 0 Then
             ListBox11.Items.Add("1")
             ListBox11.SelectedIndex = "0"
         Else
@@ -257,9 +257,13 @@ Partial Public Class Songscreen
 
     ''' <summary>
     ''' This handler runs once, because it disables Timer3, and it starts playback from the top of
-    ''' the list. If ListBox1 is empty, selecting index 0 throws here, since nothing catches it.
+    ''' the list. If ListBox1 is empty (the day's playlist has no lines), it stops without playing.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
+        If ListBox1.Items.Count = 0 Then
+            Timer3.Enabled = False
+            Exit Sub
+        End If
         Timer5.Enabled = True
         ' This selection also fires ListBox1_SelectedIndexChanged, so ListBox10 is reset to 0.
         ListBox1.SelectedIndex = "0"
