@@ -197,9 +197,11 @@ Partial Public Class Crawlsettings4
 
         ' After a delete, the view moves to the second row unless only one remains. For example, 3
         ' rows become 2, inc goes from 0 to 1 and Label9 shows "2".
-        If inc <> MaxRows - 1 Then
+        If inc < MaxRows - 1 Then
             inc = inc + 1
             NavigateRecords()
+            Label9.Text = inc + 1
+        Else
             Label9.Text = inc + 1
         End If
 
@@ -254,6 +256,7 @@ Partial Public Class Crawlsettings4
             ' row just added. The new row is last, so both labels show the count: 4 rows become 5
             ' and Label9 reads "5".
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -317,6 +320,7 @@ Partial Public Class Crawlsettings4
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -351,9 +355,9 @@ Partial Public Class Crawlsettings4
         banner.Height = 140
         banner.Width = 1280
         banner.URL = txtbn.Text
-        ' Top and Left convert bnpos and bnpos1 implicitly. Empty or non-numeric text throws
-        ' InvalidCastException, and by then URL is already set.
-        banner.Top = bnpos.Text
+        ' Top is pinned to the top edge; Left converts bnpos1 implicitly. Empty or non-numeric
+        ' text throws InvalidCastException, and by then URL is already set.
+        banner.Top = 0
         banner.Left = bnpos1.Text
     End Sub
 
@@ -480,6 +484,7 @@ Partial Public Class Crawlsettings4
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -543,6 +548,7 @@ Partial Public Class Crawlsettings4
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
