@@ -54,6 +54,7 @@ Partial Public Class Crawlsettings1
             ' Counts rows in the DataSet, which now includes the added row. For example, 3 loaded
             ' rows plus 1 new gives 4.
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()
@@ -113,6 +114,7 @@ Partial Public Class Crawlsettings1
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
             con.Close()

@@ -61,6 +61,7 @@ Partial Public Class Crawlsettings2
             ' The count comes from the in-memory table, which already holds the added row. Opening
             ' the connection does not change it.
             MaxRows = ds.Tables("crawl2").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
 
@@ -124,6 +125,7 @@ Partial Public Class Crawlsettings2
             con.Open()
 
             MaxRows = ds.Tables("crawl2").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = MaxRows
             Label9.Text = MaxRows
 

@@ -64,6 +64,7 @@ Partial Public Class Crawlsettings3
             ' This count comes from the in-memory DataSet, which already includes the row just
             ' added. Opening the connection does not change it.
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = CStr(MaxRows)
             Label9.Text = CStr(MaxRows)
             con.Close()
@@ -136,6 +137,7 @@ Partial Public Class Crawlsettings3
             con.ConnectionString = dbProvider & dbSource
             con.Open()
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
             Label10.Text = CStr(MaxRows)
             Label9.Text = CStr(MaxRows)
             con.Close()
