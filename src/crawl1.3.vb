@@ -314,9 +314,9 @@ Partial Public Class crawl1
 
 
             banner.URL = txtbn.Text
-            ' bnpos and bnpos1 must hold whole numbers. Converting empty or non-numeric text to a
-            ' pixel position throws InvalidCastException.
-            banner.Top = bnpos.Text
+            ' bnpos1 must hold a whole number. Converting empty or non-numeric text to a pixel
+            ' position throws InvalidCastException. bnpos is the banner's height, not its top.
+            banner.Top = 0
             banner.Left = bnpos1.Text
 
         End If

@@ -230,7 +230,7 @@ Partial Public Class crawl4
             banner.Height = 140
             banner.Width = 1280
             banner.URL = txtbn.Text
-            banner.Top = bnpos.Text
+            banner.Top = 0
             banner.Left = bnpos1.Text
         End If
     End Sub
