@@ -417,7 +417,7 @@ Partial Public Class crawl4
         End If
         If Pic.Visible = True Then
             Timer15.Enabled = True
-            Pic.Left = Me.Left
+            Pic.Left = Me.Width
             ' A logo field of "0" means no logo, matching the defaults set by Add New.
             If txtlg1.Text = "0" Then
                 AxWindowsMediaPlayer2.Visible = False
@@ -475,12 +475,12 @@ Partial Public Class crawl4
 
             End If
         Else
-            ' This wraps to record 0. When inc is already 0, nothing changes and Timer7 stays
-            ' enabled.
-            If Not inc = 0 Then
+            ' This wraps to record 0, also when the only record is shown again.
+            If Not inc = 0 Or MaxRows = 1 Then
                 inc = 0
                 ' update Labels
                 Call NavigateRecords()
+                If MaxRows = 1 Then txtbn_TextChanged_1(txtbn, EventArgs.Empty)
                 Label9.Text = inc + 1
 
                 Timer7.Enabled = False
