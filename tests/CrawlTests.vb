@@ -58,6 +58,8 @@ Public Class CrawlTests
         Tick(form.Timer5)
         Assert.Equal(first, form.txtsc.Text)
         Assert.True(form.Timer3.Enabled)
+        ' The picture enters from the right edge of the canvas.
+        Assert.Equal(form.Width, form.Pic.Left)
         Tick(form.Timer15)
         Assert.Equal("1", File.ReadAllText(Data("data\datapos.txt")).Trim())
         Assert.True(Scroll(form.Timer3))
@@ -93,6 +95,25 @@ Public Class CrawlTests
         Assert.Equal(578, form.Top)
         Tick(form.Timer15)
         Assert.Equal("2", File.ReadAllText(Data("data\datapos2.txt")).Trim())
+    End Sub
+
+    <Fact>
+    Public Sub Crawl2PlaysItsOnlyBannerAgain()
+        Dim only As String = Wave("only.wav", 0.3)
+        Insert("crawl2.mdb", New String() {only, "140", "0", "0", "0", "70", "0", "0", "0", "1122", "1280", "140", "0", "6", "0", "0", "10", "0", "1"})
+        Dim form As crawl2 = Forms.crawl2
+        form.Show()
+        Tick(form.Timer8)
+        Tick(form.Timer5)
+        Assert.True(PumpUntil(Function() form.banner.playState = WMPLib.WMPPlayState.wmppsStopped, 5))
+        form.Timer2.Enabled = False
+        Tick(form.Timer2)
+        Tick(form.Timer6)
+        Tick(form.Timer7)
+        Assert.True(form.Timer5.Enabled)
+        Tick(form.Timer5)
+        Assert.Equal(only, form.banner.URL)
+        Assert.True(form.Timer2.Enabled)
     End Sub
 
     <Fact>

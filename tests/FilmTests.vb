@@ -123,6 +123,8 @@ Public Class FilmTests
         File.WriteAllLines(Data("film prev position\Ltpos.txt"), {"1.5"})
         Dim film As Filmscreen = Forms.Filmscreen
         film.Show()
+        ' The saved lists are taken as they are, with no fallback line added.
+        Assert.Equal(New Object() {"3"}, film.ListBox3.Items.Cast(Of Object)().ToArray())
         Tick(film.Timer1)
         Tick(film.Timer7)
         Assert.True(film.Timer6.Enabled)

@@ -44,6 +44,8 @@ Public Class OnAirTests
         Assert.Equal("2 : 1", b.TextBox4.Text)
         Assert.Equal(Color.Chocolate, b.TextBox4.BackColor)
         Assert.Equal(height + 50, b.Height)
+        Raise(s.Button6)
+        Assert.Equal(height + 50, b.Height)
         Assert.Equal("Checked", File.ReadAllText(Data("Scoreboard\Scstate.txt")).Trim())
         Assert.Equal("2 : 1", File.ReadAllText(Data("Scoreboard\Score.txt")).Trim())
 

@@ -96,6 +96,8 @@ Public Class SongTests
         File.WriteAllText(Data("Songlist\Date5\Playlist1.txt"), Wave("a.wav", 2) & vbCrLf)
         File.WriteAllText(Data("Songlist\Date5\songname1.txt"), "Morning songs" & vbCrLf)
         File.WriteAllText(Data("Videoad\time1.txt"), "07" & vbCrLf)
+        ' A second break set to the same minute is not started too.
+        File.WriteAllText(Data("Videoad\time2.txt"), "07" & vbCrLf)
         Dim s As Songscreen = Screen("05")
         s.Label26.Text = "07"
         Tick(s.Timer1)
@@ -104,6 +106,7 @@ Public Class SongTests
         Tick(s.Timer4)
         Tick(s.Timer5)
         Assert.False(s.Timer5.Enabled)
+        Assert.False(s.Timer9.Enabled)
         Tick(s.Timer8)
         Assert.True(s.IsDisposed)
         Assert.Equal({"0"}, File.ReadAllLines(Data("song prev position\Lfileno.txt")))
@@ -113,6 +116,17 @@ Public Class SongTests
         Assert.Equal("Morning songs", breakScreen.Label7.Text)
         Assert.True(breakScreen.Timer4.Enabled)
         breakScreen.Timer4.Enabled = False
+    End Sub
+
+    ' A day whose song title file is missing is read once, so its playlist is not doubled.
+    <Fact>
+    Public Sub ADayFileThatFailsToOpenIsNotReadAgain()
+        File.WriteAllText(Data("Songlist\Date5\Playlist1.txt"), Wave("a.wav", 2) & vbCrLf)
+        File.Delete(Data("Songlist\Date5\songname1.txt"))
+        Dim s As Songscreen = Screen("05")
+        s.Timer1.Enabled = True
+        Assert.ThrowsAny(Of Exception)(Sub() Tick(s.Timer1))
+        Assert.False(s.Timer1.Enabled)
     End Sub
 
     ' A break at once on a resume, before the player is first read, saves the resumed position.
