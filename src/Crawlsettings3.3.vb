@@ -111,7 +111,7 @@ Partial Public Class Crawlsettings3
                 da.Update(ds, "crawl3")
                 NavigateRecords()
                 Label10.Text = MaxRows
-                If inc <> MaxRows - 1 Then
+                If inc < MaxRows - 1 Then
                     inc = inc + 1
                     NavigateRecords()
                     Label9.Text = inc + 1
