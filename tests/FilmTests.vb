@@ -22,7 +22,10 @@ Public Class FilmTests
         Dim a As String = Wave("a.wav", 1)
         Dim calendar As filmsettings1 = Forms.filmsettings1
         calendar.Show()
-        calendar.MonthCalendar1.SetDate(Date.Today.AddYears(1))
+        ' Moving to another month changes the selection but picks no day.
+        calendar.MonthCalendar1.SetDate(Date.Today.AddMonths(1))
+        Assert.True(calendar.Visible)
+        Pick(calendar.MonthCalendar1, Date.Today.AddYears(1))
         Dim dates As FilmDate1 = Forms.FilmDate1
         Assert.Equal(CStr(Now.Day), dates.Label9.Text)
         dates.ComboBox1.SelectedIndex = 1
@@ -120,6 +123,8 @@ Public Class FilmTests
         File.WriteAllLines(Data("film prev position\Ltpos.txt"), {"1.5"})
         Dim film As Filmscreen = Forms.Filmscreen
         film.Show()
+        ' The saved lists are taken as they are, with no fallback line added.
+        Assert.Equal(New Object() {"3"}, film.ListBox3.Items.Cast(Of Object)().ToArray())
         Tick(film.Timer1)
         Tick(film.Timer7)
         Assert.True(film.Timer6.Enabled)
