@@ -102,7 +102,7 @@ Partial Public Class Filmscreen
     End Sub
 
     Private Sub ResumeSavedPosition(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent)
-        If e.newState = 3 Then
+        If e.newState = WMPLib.WMPPlayState.wmppsPlaying Then
             RemoveHandler AxWindowsMediaPlayer3.PlayStateChange, AddressOf ResumeSavedPosition
             AxWindowsMediaPlayer3.Ctlcontrols.currentPosition = _resumePosition
         End If

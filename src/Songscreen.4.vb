@@ -173,7 +173,7 @@ Partial Public Class Songscreen
 
 
     Private Sub ResumeSavedPosition(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_PlayStateChangeEvent)
-        If e.newState = 3 Then
+        If e.newState = WMPLib.WMPPlayState.wmppsPlaying Then
             RemoveHandler AxWindowsMediaPlayer1.PlayStateChange, AddressOf ResumeSavedPosition
             AxWindowsMediaPlayer1.Ctlcontrols.currentPosition = _resumePosition
         End If
