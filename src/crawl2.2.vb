@@ -1,4 +1,0 @@
-Partial Public Class crawl2
-    Inherits System.Windows.Forms.Form
-
-End Class
