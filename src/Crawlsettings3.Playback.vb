@@ -269,7 +269,8 @@ Partial Public Class Crawlsettings3
     Private Sub Timer5_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         ListBox1.Items.Remove(ListBox1.SelectedItem)
         datapos1.Text = Label9.Text
-        ' An empty record number queues "1", the first record; otherwise the position copied from Label9 is queued.
+        ' An empty record number queues "1", the first record; otherwise the position copied from
+        ' Label9 is queued.
         If datapos1.Text = "" Then
             ListBox1.Items.Add("1")
             ListBox1.SelectedIndex = "0"
