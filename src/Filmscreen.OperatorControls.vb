@@ -164,11 +164,11 @@ Partial Public Class Filmscreen
 
     Private Sub Timer20_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer20.Tick
 
-        ' This runs once per Button17 click, because the timer disables itself after seeking.
+        ' This runs once per Button17 click, because the timer disables itself before seeking.
+        Timer20.Enabled = False
         video.Stop()
         video.CurrentPosition = Me.TextBox3.Text
         video.Play()
-        Timer20.Enabled = False
     End Sub
 
     Private Sub Button17_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click

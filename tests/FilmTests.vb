@@ -184,4 +184,12 @@ Public Class FilmTests
         Assert.Equal("1", File.ReadAllLines(Data("film prev position\Llname.txt"))(0))
         Assert.Equal("0", File.ReadAllLines(Data("film prev position\Lfileno.txt"))(0))
     End Sub
+
+    <Fact>
+    Public Sub PlayPrevPosErrsOnceNotOnEveryTick()
+        Dim film As Filmscreen = Forms.Filmscreen
+        Raise(film.Button17)
+        Assert.ThrowsAny(Of Exception)(Sub() Tick(film.Timer20))
+        Assert.False(film.Timer20.Enabled)
+    End Sub
 End Class
