@@ -64,8 +64,10 @@ Partial Public Class Crawlersettings
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
-            ' The count comes from the in-memory table, which already includes the row just added,
-            ' not from a query on con.
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
+            ' The count comes from the table as read again, which includes the row just added with
+            ' its key.
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = (MaxRows)
@@ -130,6 +132,8 @@ Partial Public Class Crawlersettings
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = (MaxRows)
@@ -270,6 +274,8 @@ Partial Public Class Crawlersettings
             con.ConnectionString = dbProvider & dbSource
 
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = (MaxRows)
@@ -335,6 +341,8 @@ Partial Public Class Crawlersettings
             con.ConnectionString = dbProvider & dbSource
 
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = (MaxRows)
@@ -663,6 +671,8 @@ Partial Public Class Crawlersettings
             con.ConnectionString = dbProvider & dbSource
 
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = (MaxRows)
@@ -727,6 +737,8 @@ Partial Public Class Crawlersettings
             con.ConnectionString = dbProvider & dbSource
 
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = (MaxRows)

@@ -191,10 +191,28 @@ Partial Public Class Crawlersettings
             'save new data,display messages after saving and reconnect the database
             Dim cb As New OleDb.OleDbCommandBuilder(da)
             ' The command builder above supplies the INSERT that da.Update runs, so it has to
-            ' exist before that call. Only FirstName is filled, so every other column of the new
-            ' row starts empty.
+            ' exist before that call. The two boxes fill FirstName and Address1, and the shown
+            ' record's fields the other columns.
             Dim dr As DataRow = ds.Tables("AddressBook").NewRow
             dr("FirstName") = txtbn1.Text
+            dr("Surname") = bnpos.Text
+            dr("Address1") = txtcn2.Text
+            dr("Address2") = cnpos.Text
+            dr("Address3") = txtsc.Text
+            dr("Postcode") = scpos.Text
+            dr("Phone") = txtlg1.Text
+            dr("Email") = lg1pos.Text
+            dr("ex1") = txtlg2.Text
+            dr("ex2") = lg2pos.Text
+            dr("ex3") = txtcsw.Text
+            dr("ex4") = txtcsh.Text
+            dr("ex5") = txtcsa.Text
+            dr("ex6") = speed.Text
+            dr("ex7") = bnpos1.Text
+            dr("ex8") = autopos.Text
+            dr("ex9") = bit.Text
+            dr("ex10") = txtmstyle.Text
+            dr("ex11") = txttrans.Text
 
             ds.Tables("AddressBook").Rows.Add(dr)
             da.Update(ds, "AddressBook")
@@ -220,6 +238,8 @@ Partial Public Class Crawlersettings
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             ' The count comes from the DataSet, which now holds the added row, e.g. 4 rows become
             ' 5.
             MaxRows = ds.Tables("AddressBook").Rows.Count
@@ -236,6 +256,24 @@ Partial Public Class Crawlersettings
                 Dim cb As New OleDb.OleDbCommandBuilder(da)
                 Dim dr As DataRow = ds.Tables("AddressBook").NewRow
                 dr("FirstName") = txtbn1.Text
+                dr("Surname") = bnpos.Text
+                dr("Address1") = txtcn2.Text
+                dr("Address2") = cnpos.Text
+                dr("Address3") = txtsc.Text
+                dr("Postcode") = scpos.Text
+                dr("Phone") = txtlg1.Text
+                dr("Email") = lg1pos.Text
+                dr("ex1") = txtlg2.Text
+                dr("ex2") = lg2pos.Text
+                dr("ex3") = txtcsw.Text
+                dr("ex4") = txtcsh.Text
+                dr("ex5") = txtcsa.Text
+                dr("ex6") = speed.Text
+                dr("ex7") = bnpos1.Text
+                dr("ex8") = autopos.Text
+                dr("ex9") = bit.Text
+                dr("ex10") = txtmstyle.Text
+                dr("ex11") = txttrans.Text
                 ds.Tables("AddressBook").Rows.Add(dr)
                 da.Update(ds, "AddressBook")
 
@@ -256,7 +294,10 @@ Partial Public Class Crawlersettings
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
 
+                ds.Tables("AddressBook").Clear()
+                da.Fill(ds, "AddressBook")
                 MaxRows = ds.Tables("AddressBook").Rows.Count
+                inc = MaxRows - 1
 
                 Label2.Text = MaxRows
                 con.Close()
@@ -267,12 +308,16 @@ Partial Public Class Crawlersettings
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
+        If inc < 0 OrElse inc >= MaxRows Then
+            MsgBox("No More Rows")
+            Exit Sub
+        End If
         'update the data to the database
         Dim cb As New OleDb.OleDbCommandBuilder(da)
         ' The command builder can only build the UPDATE if the selected columns include a primary
         ' key or a unique column. The same holds for every delete on this form.
         ds.Tables("AddressBook").Rows(inc).Item(1) = txtbn1.Text
-        ds.Tables("AddressBook").Rows(inc).Item(2) = txtcn2.Text
+        ds.Tables("AddressBook").Rows(inc).Item(3) = txtcn2.Text
         da.Update(ds, "AddressBook")
         MsgBox("Data updated")
 

@@ -396,8 +396,9 @@ Partial Public Class Crawlersettings
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
-            ' The count comes from the in-memory table, so it already includes the row just added
-            ' without a new query.
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
+            ' The count comes from the table as read again, so it includes the row just added.
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -460,6 +461,8 @@ Partial Public Class Crawlersettings
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows

@@ -51,6 +51,8 @@ Partial Public Class Crawlsettings1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             ' Counts rows in the DataSet, which now includes the added row. For example, 3 loaded
             ' rows plus 1 new gives 4.
             MaxRows = ds.Tables("AddressBook").Rows.Count
@@ -113,6 +115,8 @@ Partial Public Class Crawlsettings1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows

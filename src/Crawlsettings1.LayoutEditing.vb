@@ -186,6 +186,8 @@ Partial Public Class Crawlsettings1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             ' The count comes from the in-memory table after the add. The new row sits last, so
             ' both labels show its one-based position, for example 5 after adding to 4 rows.
             MaxRows = ds.Tables("AddressBook").Rows.Count
@@ -251,6 +253,8 @@ Partial Public Class Crawlsettings1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -426,6 +430,8 @@ Partial Public Class Crawlsettings1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -490,6 +496,8 @@ Partial Public Class Crawlsettings1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows

@@ -183,9 +183,27 @@ Partial Public Class Crawlsettings1
             Dim cb As OleDbCommandBuilder = New OleDbCommandBuilder(da)
             Dim dr As DataRow
             dr = ds.Tables("AddressBook").NewRow
-            ' Only FirstName is filled; every other column of the new row is left for the database
-            ' to default.
+            ' The two boxes fill FirstName and Address1; the shown record's fields fill the other
+            ' columns.
             dr("FirstName") = txtbn1.Text
+            dr("Surname") = bnpos.Text
+            dr("Address1") = txtcn2.Text
+            dr("Address2") = cnpos.Text
+            dr("Address3") = txtsc.Text
+            dr("Postcode") = scpos.Text
+            dr("Phone") = txtlg1.Text
+            dr("Email") = lg1pos.Text
+            dr("ex1") = txtlg2.Text
+            dr("ex2") = lg2pos.Text
+            dr("ex3") = txtcsw.Text
+            dr("ex4") = txtcsh.Text
+            dr("ex5") = txtcsa.Text
+            dr("ex6") = speed.Text
+            dr("ex7") = bnpos1.Text
+            dr("ex8") = autopos.Text
+            dr("ex9") = bit.Text
+            dr("ex10") = txtmstyle.Text
+            dr("ex11") = txttrans.Text
             ds.Tables("AddressBook").Rows.Add(dr)
             da.Update(ds, "AddressBook")
             MsgBox("New Record added to the Database")
@@ -204,8 +222,10 @@ Partial Public Class Crawlsettings1
             con.Open()
 
 
-            ' The count comes from the in-memory table, which already holds the new row, so it
-            ' rises by one without a reload.
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
+            ' The table is read again, so it holds the new row with its key and the count rises
+            ' by one.
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label2.Text = MaxRows
@@ -216,6 +236,24 @@ Partial Public Class Crawlsettings1
             Dim dr As DataRow
             dr = ds.Tables("AddressBook").NewRow
             dr("FirstName") = txtbn1.Text
+            dr("Surname") = bnpos.Text
+            dr("Address1") = txtcn2.Text
+            dr("Address2") = cnpos.Text
+            dr("Address3") = txtsc.Text
+            dr("Postcode") = scpos.Text
+            dr("Phone") = txtlg1.Text
+            dr("Email") = lg1pos.Text
+            dr("ex1") = txtlg2.Text
+            dr("ex2") = lg2pos.Text
+            dr("ex3") = txtcsw.Text
+            dr("ex4") = txtcsh.Text
+            dr("ex5") = txtcsa.Text
+            dr("ex6") = speed.Text
+            dr("ex7") = bnpos1.Text
+            dr("ex8") = autopos.Text
+            dr("ex9") = bit.Text
+            dr("ex10") = txtmstyle.Text
+            dr("ex11") = txttrans.Text
             ds.Tables("AddressBook").Rows.Add(dr)
             da.Update(ds, "AddressBook")
             MsgBox("New Record added to the Database")
@@ -234,7 +272,10 @@ Partial Public Class Crawlsettings1
             con.Open()
 
 
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
 
@@ -250,9 +291,9 @@ Partial Public Class Crawlsettings1
             MsgBox("No More Rows")
             Exit Sub
         End If
-        ' inc must point at an existing row; only columns 1 and 2 of that row are written back.
+        ' inc must point at an existing row; only columns 1 and 3 of that row are written back.
         ds.Tables("AddressBook").Rows(inc).Item(1) = txtbn1.Text
-        ds.Tables("AddressBook").Rows(inc).Item(2) = txtcn2.Text
+        ds.Tables("AddressBook").Rows(inc).Item(3) = txtcn2.Text
 
         da.Update(ds, "AddressBook")
         MsgBox("Data updated")

@@ -173,6 +173,8 @@ Partial Public Class Crawlsettings1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             ' The count comes from the DataSet after Update, so it includes the row just added.
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
@@ -229,6 +231,8 @@ Partial Public Class Crawlsettings1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows

@@ -58,8 +58,9 @@ Partial Public Class Crawlsettings2
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
-            ' The count comes from the in-memory table, which already holds the added row. Opening
-            ' the connection does not change it.
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
+            ' The count comes from the table as read again, which holds the added row.
             MaxRows = ds.Tables("crawl2").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -124,6 +125,8 @@ Partial Public Class Crawlsettings2
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows

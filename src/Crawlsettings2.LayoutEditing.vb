@@ -213,6 +213,8 @@ Partial Public Class Crawlsettings2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             ' The count comes from the in-memory DataSet after Update, so it includes the row just
             ' added. The new row is appended last, so its position equals the count.
             MaxRows = ds.Tables("crawl2").Rows.Count
@@ -282,6 +284,8 @@ Partial Public Class Crawlsettings2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -462,6 +466,8 @@ Partial Public Class Crawlsettings2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -531,6 +537,8 @@ Partial Public Class Crawlsettings2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows

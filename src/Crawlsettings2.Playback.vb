@@ -204,6 +204,8 @@ Partial Public Class Crawlsettings2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             ' The count comes from the in-memory table, which already holds the new row. For
             ' example, 4 rows before saving gives 5, shown in both labels.
             MaxRows = ds.Tables("crawl2").Rows.Count()
@@ -270,6 +272,8 @@ Partial Public Class Crawlsettings2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count()
             inc = MaxRows - 1
             Label10.Text = MaxRows

@@ -61,8 +61,9 @@ Partial Public Class Crawlsettings3
             dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
-            ' This count comes from the in-memory DataSet, which already includes the row just
-            ' added. Opening the connection does not change it.
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
+            ' This count comes from the table as read again, which includes the row just added.
             MaxRows = ds.Tables("crawl3").Rows.Count
             inc = MaxRows - 1
             Label10.Text = CStr(MaxRows)
@@ -136,6 +137,8 @@ Partial Public Class Crawlsettings3
             dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
             inc = MaxRows - 1
             Label10.Text = CStr(MaxRows)

@@ -174,6 +174,8 @@ Partial Public Class Crawlsettings3
             dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             ' The new row is the last one, so the count is also its 1-based position. Example: 4
             ' rows after the add means both labels show 4.
             MaxRows = ds.Tables("crawl3").Rows.Count
@@ -238,6 +240,8 @@ Partial Public Class Crawlsettings3
                 dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
+                ds.Tables("crawl3").Clear()
+                da.Fill(ds, "crawl3")
                 MaxRows = ds.Tables("crawl3").Rows.Count
                 inc = MaxRows - 1
                 Label10.Text = MaxRows
@@ -441,6 +445,8 @@ Partial Public Class Crawlsettings3
             dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -503,6 +509,8 @@ Partial Public Class Crawlsettings3
                 dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
+                ds.Tables("crawl3").Clear()
+                da.Fill(ds, "crawl3")
                 MaxRows = ds.Tables("crawl3").Rows.Count
                 inc = MaxRows - 1
                 Label10.Text = MaxRows

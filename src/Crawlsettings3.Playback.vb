@@ -51,6 +51,8 @@ Partial Public Class Crawlsettings3
             dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             ' The count comes from the in-memory table, which already holds the new row, so Label9
             ' and Label10 both show it as the last record.
             MaxRows = ds.Tables("crawl3").Rows.Count
@@ -110,6 +112,8 @@ Partial Public Class Crawlsettings3
             dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -497,6 +501,8 @@ Partial Public Class Crawlsettings3
             dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -554,6 +560,8 @@ Partial Public Class Crawlsettings3
             dbSource = "data Source= D:\channelHD\Data\crawl3.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows

@@ -50,6 +50,8 @@ Partial Public Class Crawlsettings4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             ' The count comes from the in-memory table, which already holds the added row. For
             ' example, 3 loaded rows plus this one shows 4 in both labels.
             MaxRows = ds.Tables("crawl4").Rows.Count
@@ -113,6 +115,8 @@ Partial Public Class Crawlsettings4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             MaxRows = ds.Tables("crawl4").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows

@@ -252,8 +252,10 @@ Partial Public Class Crawlsettings4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
-            ' MaxRows is recounted from the in-memory table, not through con, and now includes the
-            ' row just added. The new row is last, so both labels show the count: 4 rows become 5
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
+            ' MaxRows is recounted from the table as read again, which now includes the row just
+            ' added. The new row is last, so both labels show the count: 4 rows become 5
             ' and Label9 reads "5".
             MaxRows = ds.Tables("crawl4").Rows.Count
             inc = MaxRows - 1
@@ -319,6 +321,8 @@ Partial Public Class Crawlsettings4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             MaxRows = ds.Tables("crawl4").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -483,6 +487,8 @@ Partial Public Class Crawlsettings4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             MaxRows = ds.Tables("crawl4").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows
@@ -547,6 +553,8 @@ Partial Public Class Crawlsettings4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             MaxRows = ds.Tables("crawl4").Rows.Count
             inc = MaxRows - 1
             Label10.Text = MaxRows

@@ -236,6 +236,8 @@ Partial Public Class Crawlsettings4
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             ' The count comes from the in-memory table, which already includes the new row. For
             ' example, adding a fifth record makes both labels show 5.
             MaxRows = ds.Tables("crawl4").Rows.Count
@@ -309,6 +311,8 @@ Partial Public Class Crawlsettings4
                 dbSource = "data Source= " & "D:\channelHD\Data\crawl4.mdb"
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
+                ds.Tables("crawl4").Clear()
+                da.Fill(ds, "crawl4")
                 'recalculate total no. of rows in DB
                 MaxRows = ds.Tables("crawl4").Rows.Count
                 inc = MaxRows - 1

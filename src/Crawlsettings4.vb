@@ -225,8 +225,26 @@ Partial Public Class Crawlsettings4
             ' added row.
             Dim cb As New OleDb.OleDbCommandBuilder(da)
             Dim newr As DataRow = ds.Tables("crawl4").NewRow
-            ' Only FirstName is set. The other columns of the new row stay null.
+            ' The two boxes give FirstName and Address1, the shown record's fields the other columns.
             newr("FirstName") = txtbn1.Text
+            newr("Surname") = bnpos.Text
+            newr("Address1") = txtcn2.Text
+            newr("Address2") = cnpos.Text
+            newr("Address3") = txtsc.Text
+            newr("Postcode") = scpos.Text
+            newr("Phone") = txtlg1.Text
+            newr("Email") = lg1pos.Text
+            newr("ex1") = txtlg2.Text
+            newr("ex2") = lg2pos.Text
+            newr("ex3") = txtcsw.Text
+            newr("ex4") = txtcsh.Text
+            newr("ex5") = txtcsa.Text
+            newr("ex6") = speed.Text
+            newr("ex7") = bnpos1.Text
+            newr("ex8") = autopos.Text
+            newr("ex9") = bit.Text
+            newr("ex10") = txtmstyle.Text
+            newr("ex11") = txttrans.Text
             ds.Tables("crawl4").Rows.Add(newr)
             ' Update sends only the rows whose state has changed, here the one added row.
             da.Update(ds, "crawl4")
@@ -245,9 +263,12 @@ Partial Public Class Crawlsettings4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
-            ' The count comes from the in-memory table, which already holds the new row. The
-            ' connection is not used for it. For example, 5 rows plus 1 gives MaxRows 6.
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
+            ' The count comes from the table as read again, which holds the new row. For example,
+            ' 5 rows plus 1 gives MaxRows 6.
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
 
@@ -256,6 +277,24 @@ Partial Public Class Crawlsettings4
             Dim cb As New OleDb.OleDbCommandBuilder(da)
             Dim newr As DataRow = ds.Tables("crawl4").NewRow
             newr("FirstName") = txtbn1.Text
+            newr("Surname") = bnpos.Text
+            newr("Address1") = txtcn2.Text
+            newr("Address2") = cnpos.Text
+            newr("Address3") = txtsc.Text
+            newr("Postcode") = scpos.Text
+            newr("Phone") = txtlg1.Text
+            newr("Email") = lg1pos.Text
+            newr("ex1") = txtlg2.Text
+            newr("ex2") = lg2pos.Text
+            newr("ex3") = txtcsw.Text
+            newr("ex4") = txtcsh.Text
+            newr("ex5") = txtcsa.Text
+            newr("ex6") = speed.Text
+            newr("ex7") = bnpos1.Text
+            newr("ex8") = autopos.Text
+            newr("ex9") = bit.Text
+            newr("ex10") = txtmstyle.Text
+            newr("ex11") = txttrans.Text
             ds.Tables("crawl4").Rows.Add(newr)
             da.Update(ds, "crawl4")
             MsgBox("New Record added to the Database")
@@ -273,7 +312,10 @@ Partial Public Class Crawlsettings4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
 
@@ -282,10 +324,13 @@ Partial Public Class Crawlsettings4
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
+        If inc < 0 OrElse inc >= MaxRows Then
+            MsgBox("No More Rows")
+            Exit Sub
+        End If
         Dim cb As New OleDb.OleDbCommandBuilder(da)
-        ' inc must point at an existing row. With no records, inc is -1 and this line throws.
         ds.Tables("crawl4").Rows(inc).Item(1) = txtbn1.Text
-        ds.Tables("crawl4").Rows(inc).Item(2) = txtcn2.Text
+        ds.Tables("crawl4").Rows(inc).Item(3) = txtcn2.Text
 
         ' Only these two modified fields are written back, through the UPDATE that the builder
         ' generates.

@@ -173,6 +173,8 @@ Partial Public Class crawl1
             dr("ex7") = bnpos1.Text
             dr("ex8") = autopos.Text
             dr("ex9") = bit.Text
+            dr("ex10") = txtmstyle.Text
+            dr("ex11") = txttrans.Text
 
             ds.Tables("AddressBook").Rows.Add(dr)
             da.Update(ds, "AddressBook")
@@ -196,6 +198,8 @@ Partial Public Class crawl1
             con.Open()
 
 
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             ' The count comes from the in-memory dataset, so it includes the row just added.
             ' Because Rows.Add appends at the end, the new layout is the last record and Label9
             ' shows its 1-based position.
@@ -250,6 +254,8 @@ Partial Public Class crawl1
                 ndr("ex7") = bnpos1.Text
                 ndr("ex8") = autopos.Text
                 ndr("ex9") = bit.Text
+                ndr("ex10") = txtmstyle.Text
+                ndr("ex11") = txttrans.Text
 
                 ds.Tables("AddressBook").Rows.Add(ndr)
                 da.Update(ds, "AddressBook")
@@ -273,6 +279,8 @@ Partial Public Class crawl1
                 con.Open()
 
 
+                ds.Tables("AddressBook").Clear()
+                da.Fill(ds, "AddressBook")
                 MaxRows = ds.Tables("AddressBook").Rows.Count
                 Label10.Text = MaxRows
                 Label9.Text = MaxRows
@@ -450,6 +458,8 @@ Partial Public Class crawl1
             dr("ex7") = bnpos1.Text
             dr("ex8") = autopos.Text
             dr("ex9") = bit.Text
+            dr("ex10") = txtmstyle.Text
+            dr("ex11") = txttrans.Text
 
             ds.Tables("AddressBook").Rows.Add(dr)
             da.Update(ds, "AddressBook")
@@ -473,6 +483,8 @@ Partial Public Class crawl1
             con.Open()
 
 
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             MaxRows = ds.Tables("AddressBook").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows
@@ -521,6 +533,8 @@ Partial Public Class crawl1
                 ndr("ex7") = bnpos1.Text
                 ndr("ex8") = autopos.Text
                 ndr("ex9") = bit.Text
+                ndr("ex10") = txtmstyle.Text
+                ndr("ex11") = txttrans.Text
 
                 ds.Tables("AddressBook").Rows.Add(ndr)
                 da.Update(ds, "AddressBook")
@@ -544,6 +558,8 @@ Partial Public Class crawl1
                 con.Open()
 
 
+                ds.Tables("AddressBook").Clear()
+                da.Fill(ds, "AddressBook")
                 MaxRows = ds.Tables("AddressBook").Rows.Count
                 Label10.Text = MaxRows
                 Label9.Text = MaxRows

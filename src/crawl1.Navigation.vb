@@ -182,8 +182,8 @@ Partial Public Class crawl1
 
 
     ''' <summary>
-    ''' Both branches add a row with only FirstName set. Every other column is left to the database.
-    ''' The second branch does nothing while inc is -1, which happens when rows exist but none has
+    ''' Both branches add a row: FirstName and Address1 from the two boxes, every other column from
+    ''' the shown record's fields. The second branch does nothing while inc is -1, which happens when rows exist but none has
     ''' been shown yet.
     ''' </summary>
     Private Sub btnCommit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCommit2.Click
@@ -194,6 +194,24 @@ Partial Public Class crawl1
             Dim NewRow As DataRow
             NewRow = ds.Tables("AddressBook").NewRow()
             NewRow.Item("FirstName") = txtbn1.Text
+            NewRow.Item("Surname") = bnpos.Text
+            NewRow.Item("Address1") = txtcn2.Text
+            NewRow.Item("Address2") = cnpos.Text
+            NewRow.Item("Address3") = txtsc.Text
+            NewRow.Item("Postcode") = scpos.Text
+            NewRow.Item("Phone") = txtlg1.Text
+            NewRow.Item("Email") = lg1pos.Text
+            NewRow.Item("ex1") = txtlg2.Text
+            NewRow.Item("ex2") = lg2pos.Text
+            NewRow.Item("ex3") = txtcsw.Text
+            NewRow.Item("ex4") = txtcsh.Text
+            NewRow.Item("ex5") = txtcsa.Text
+            NewRow.Item("ex6") = speed.Text
+            NewRow.Item("ex7") = bnpos1.Text
+            NewRow.Item("ex8") = autopos.Text
+            NewRow.Item("ex9") = bit.Text
+            NewRow.Item("ex10") = txtmstyle.Text
+            NewRow.Item("ex11") = txttrans.Text
             ds.Tables("AddressBook").Rows.Add(NewRow)
             da.Update(ds, "AddressBook")
             MsgBox("New Record added to the Database")
@@ -213,9 +231,12 @@ Partial Public Class crawl1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
-            ' The count is taken from the in-memory table, not re-read from the file. Opening the
-            ' connection does not change it. Only Label2 is refreshed, not Label10.
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
+            ' The count is taken from the table as read again from the file. Only Label2 is
+            ' refreshed, not Label10.
             MaxRows = ds.Tables("AddressBook").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
         Else
@@ -226,6 +247,24 @@ Partial Public Class crawl1
                 NewRow = ds.Tables("AddressBook").NewRow()
 
                 NewRow.Item("FirstName") = txtbn1.Text
+                NewRow.Item("Surname") = bnpos.Text
+                NewRow.Item("Address1") = txtcn2.Text
+                NewRow.Item("Address2") = cnpos.Text
+                NewRow.Item("Address3") = txtsc.Text
+                NewRow.Item("Postcode") = scpos.Text
+                NewRow.Item("Phone") = txtlg1.Text
+                NewRow.Item("Email") = lg1pos.Text
+                NewRow.Item("ex1") = txtlg2.Text
+                NewRow.Item("ex2") = lg2pos.Text
+                NewRow.Item("ex3") = txtcsw.Text
+                NewRow.Item("ex4") = txtcsh.Text
+                NewRow.Item("ex5") = txtcsa.Text
+                NewRow.Item("ex6") = speed.Text
+                NewRow.Item("ex7") = bnpos1.Text
+                NewRow.Item("ex8") = autopos.Text
+                NewRow.Item("ex9") = bit.Text
+                NewRow.Item("ex10") = txtmstyle.Text
+                NewRow.Item("ex11") = txttrans.Text
 
                 ds.Tables("AddressBook").Rows.Add(NewRow)
 
@@ -247,7 +286,10 @@ Partial Public Class crawl1
                 dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
+                ds.Tables("AddressBook").Clear()
+                da.Fill(ds, "AddressBook")
                 MaxRows = ds.Tables("AddressBook").Rows.Count
+                inc = MaxRows - 1
                 Label2.Text = MaxRows
                 con.Close()
             End If
@@ -255,16 +297,15 @@ Partial Public Class crawl1
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
-        If inc = -1 Then
+        If inc < 0 OrElse inc >= MaxRows Then
             MsgBox("No More Rows")
             Exit Sub
         End If
 
         Dim Cb2 As OleDbCommandBuilder = New OleDbCommandBuilder(da)
-        ' Overwrites columns 1 and 2 of the row at inc. This needs inc to point at an existing
-        ' row.
+        ' Overwrites columns 1 and 3 of the row at inc.
         ds.Tables("AddressBook").Rows(inc).Item(1) = txtbn1.Text
-        ds.Tables("AddressBook").Rows(inc).Item(2) = txtcn2.Text
+        ds.Tables("AddressBook").Rows(inc).Item(3) = txtcn2.Text
         da.Update(ds, "AddressBook")
         MsgBox("Data updated")
 

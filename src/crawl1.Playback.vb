@@ -75,7 +75,8 @@ Partial Public Class crawl1
         ' FirstName holds the banner file, Surname its position, Address1/Address2 the company
         ' file and top, Address3/Postcode the crawl file and top, Phone/Email the first logo and
         ' left, ex1/ex2 the second logo and left, ex3 to ex5 the canvas width, height and the next
-        ' field, ex6 the speed, ex7 the next field, ex8 auto position and ex9 the step interval.
+        ' field, ex6 the speed, ex7 the next field, ex8 auto position, ex9 the step interval,
+        ' ex10 the motion style and ex11 the transparency.
         If MaxRows = "0" Then
             ' The command builder generates the INSERT for da. It has to exist before da.Update is
             ' called.
@@ -99,6 +100,8 @@ Partial Public Class crawl1
             newRow("ex7") = bnpos1.Text
             newRow("ex8") = autopos.Text
             newRow("ex9") = bit.Text
+            newRow("ex10") = txtmstyle.Text
+            newRow("ex11") = txttrans.Text
             ds.Tables("AddressBook").Rows.Add(newRow)
             da.Update(ds, "AddressBook")
             MsgBox("New File added Succesfully")
@@ -122,6 +125,8 @@ Partial Public Class crawl1
             dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("AddressBook").Clear()
+            da.Fill(ds, "AddressBook")
             ' MaxRows is taken from the in-memory table after the insert, and both labels show it,
             ' so the counter points at the new last entry.
             MaxRows = (ds.Tables("AddressBook").Rows.Count)
@@ -175,6 +180,8 @@ Partial Public Class crawl1
                 newRow("ex7") = bnpos1.Text
                 newRow("ex8") = autopos.Text
                 newRow("ex9") = bit.Text
+                newRow("ex10") = txtmstyle.Text
+                newRow("ex11") = txttrans.Text
                 'Add the new record to the end of the dataset
                 ds.Tables("AddressBook").Rows.Add(newRow)
                 'After saving the changes the dataset use this
@@ -199,6 +206,8 @@ Partial Public Class crawl1
                 dbSource = "data Source= D:\channelHD\Data\AddressBook.mdb"
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
+                ds.Tables("AddressBook").Clear()
+                da.Fill(ds, "AddressBook")
                 MaxRows = (ds.Tables("AddressBook").Rows.Count)
                 inc = MaxRows - 1
                 Label10.Text = MaxRows

@@ -118,6 +118,8 @@ Partial Public Class crawl2
             NewRow("ex7") = bnpos1.Text
             NewRow("ex8") = autopos.Text
             NewRow("ex9") = bit.Text
+            NewRow("ex10") = txtmstyle.Text
+            NewRow("ex11") = txttrans.Text
             ds.Tables("crawl2").Rows.Add(NewRow)
             ' Add and then Update sends an INSERT for the new row. If it fails, the exception
             ' skips the message and the button changes below.
@@ -135,6 +137,8 @@ Partial Public Class crawl2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             ' The count comes from the in-memory table after the add. With 3 rows before saving,
             ' both labels show 4, the position of the new last record.
             MaxRows = ds.Tables("crawl2").Rows.Count
@@ -180,6 +184,8 @@ Partial Public Class crawl2
             NewRow("ex7") = bnpos1.Text
             NewRow("ex8") = autopos.Text
             NewRow("ex9") = bit.Text
+            NewRow("ex10") = txtmstyle.Text
+            NewRow("ex11") = txttrans.Text
             ds.Tables("crawl2").Rows.Add(NewRow)
             da.Update(ds, "crawl2")
             MsgBox("New File added Succesfully")
@@ -195,6 +201,8 @@ Partial Public Class crawl2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows
@@ -355,6 +363,8 @@ Partial Public Class crawl2
             NewRow("ex7") = bnpos1.Text
             NewRow("ex8") = autopos.Text
             NewRow("ex9") = bit.Text
+            NewRow("ex10") = txtmstyle.Text
+            NewRow("ex11") = txttrans.Text
             ds.Tables("crawl2").Rows.Add(NewRow)
             da.Update(ds, "crawl2")
             MsgBox("New File added Succesfully")
@@ -370,6 +380,8 @@ Partial Public Class crawl2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows
@@ -414,6 +426,8 @@ Partial Public Class crawl2
             NewRow("ex7") = bnpos1.Text
             NewRow("ex8") = autopos.Text
             NewRow("ex9") = bit.Text
+            NewRow("ex10") = txtmstyle.Text
+            NewRow("ex11") = txttrans.Text
             ds.Tables("crawl2").Rows.Add(NewRow)
             da.Update(ds, "crawl2")
             MsgBox("New File added Succesfully")
@@ -429,6 +443,8 @@ Partial Public Class crawl2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows

@@ -179,9 +179,27 @@ Partial Public Class crawl2
             Dim cb As New OleDb.OleDbCommandBuilder(da)
             Dim dr As DataRow
             dr = ds.Tables("crawl2").NewRow()
-            ' Only FirstName is set here. The other columns get their database defaults or stay
-            ' null.
+            ' The two boxes give FirstName and Address1, and the shown record's fields the other
+            ' columns.
             dr("FirstName") = txtbn1.Text
+            dr("Surname") = bnpos.Text
+            dr("Address1") = txtcn2.Text
+            dr("Address2") = cnpos.Text
+            dr("Address3") = txtsc.Text
+            dr("Postcode") = scpos.Text
+            dr("Phone") = txtlg1.Text
+            dr("Email") = lg1pos.Text
+            dr("ex1") = txtlg2.Text
+            dr("ex2") = lg2pos.Text
+            dr("ex3") = txtcsw.Text
+            dr("ex4") = txtcsh.Text
+            dr("ex5") = txtcsa.Text
+            dr("ex6") = speed.Text
+            dr("ex7") = bnpos1.Text
+            dr("ex8") = autopos.Text
+            dr("ex9") = bit.Text
+            dr("ex10") = txtmstyle.Text
+            dr("ex11") = txttrans.Text
             ds.Tables("crawl2").Rows.Add(dr)
             da.Update(ds, "crawl2")
 
@@ -201,9 +219,12 @@ Partial Public Class crawl2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider + dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             ' The row count is taken again after the insert so that Next and Last can reach the
             ' new row, for example going from 3 rows to 4.
             MaxRows = ds.Tables("crawl2").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
 
@@ -213,6 +234,24 @@ Partial Public Class crawl2
             Dim dr As DataRow
             dr = ds.Tables("crawl2").NewRow()
             dr("FirstName") = txtbn1.Text
+            dr("Surname") = bnpos.Text
+            dr("Address1") = txtcn2.Text
+            dr("Address2") = cnpos.Text
+            dr("Address3") = txtsc.Text
+            dr("Postcode") = scpos.Text
+            dr("Phone") = txtlg1.Text
+            dr("Email") = lg1pos.Text
+            dr("ex1") = txtlg2.Text
+            dr("ex2") = lg2pos.Text
+            dr("ex3") = txtcsw.Text
+            dr("ex4") = txtcsh.Text
+            dr("ex5") = txtcsa.Text
+            dr("ex6") = speed.Text
+            dr("ex7") = bnpos1.Text
+            dr("ex8") = autopos.Text
+            dr("ex9") = bit.Text
+            dr("ex10") = txtmstyle.Text
+            dr("ex11") = txttrans.Text
             ds.Tables("crawl2").Rows.Add(dr)
             da.Update(ds, "crawl2")
 
@@ -232,7 +271,10 @@ Partial Public Class crawl2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider + dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
 
@@ -240,12 +282,16 @@ Partial Public Class crawl2
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
+        If inc < 0 OrElse inc >= MaxRows Then
+            MsgBox("No More Rows")
+            Exit Sub
+        End If
 
         Dim cb As New OleDb.OleDbCommandBuilder(da)
 
-        ' These positional columns are the same ones NavigateRecords shows in txtbn and bnpos.
+        ' These positional columns are the same ones NavigateRecords shows in txtbn and txtcn.
         ds.Tables("crawl2").Rows(inc).Item(1) = txtbn1.Text
-        ds.Tables("crawl2").Rows(inc).Item(2) = txtcn2.Text
+        ds.Tables("crawl2").Rows(inc).Item(3) = txtcn2.Text
         da.Update(ds, "crawl2")
 
         MsgBox("Data updated")

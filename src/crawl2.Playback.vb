@@ -81,6 +81,8 @@ Partial Public Class crawl2
             dr("ex7") = bnpos1.Text
             dr("ex8") = autopos.Text
             dr("ex9") = bit.Text
+            dr("ex10") = txtmstyle.Text
+            dr("ex11") = txttrans.Text
 
 
             ' The row must be in the table before Update, or nothing is written.
@@ -102,6 +104,8 @@ Partial Public Class crawl2
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             ' The count includes the new row, so 4 rows before gives 5.
             MaxRows = ds.Tables("crawl2").Rows.Count
             Label10.Text = (MaxRows)
@@ -144,6 +148,8 @@ Partial Public Class crawl2
             dr("ex7") = bnpos1.Text
             dr("ex8") = autopos.Text
             dr("ex9") = bit.Text
+            dr("ex10") = txtmstyle.Text
+            dr("ex11") = txttrans.Text
 
 
             ds.Tables("crawl2").Rows.Add(dr)
@@ -164,6 +170,8 @@ Partial Public Class crawl2
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             MaxRows = ds.Tables("crawl2").Rows.Count
             Label10.Text = (MaxRows)
             Label9.Text = (MaxRows)

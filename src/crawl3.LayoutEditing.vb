@@ -180,6 +180,8 @@ Partial Public Class crawl3
             newRow("ex7") = bnpos1.Text
             newRow("ex8") = autopos.Text
             newRow("ex9") = bit.Text
+            newRow("ex10") = txtmstyle.Text
+            newRow("ex11") = txttrans.Text
 
             ds.Tables("crawl3").Rows.Add(newRow)
 
@@ -207,8 +209,9 @@ Partial Public Class crawl3
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
-            ' The count comes from the in-memory table, which already holds the appended row.
-            ' Opening con does not refill ds.
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
+            ' The count comes from the table as read again, which holds the appended row.
             MaxRows = ds.Tables("crawl3").Rows.Count
 
             Label10.Text = MaxRows
@@ -258,6 +261,8 @@ Partial Public Class crawl3
             newRow("ex7") = bnpos1.Text
             newRow("ex8") = autopos.Text
             newRow("ex9") = bit.Text
+            newRow("ex10") = txtmstyle.Text
+            newRow("ex11") = txttrans.Text
 
             ds.Tables("crawl3").Rows.Add(newRow)
 
@@ -283,6 +288,8 @@ Partial Public Class crawl3
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
 
             Label10.Text = MaxRows
@@ -406,6 +413,8 @@ Partial Public Class crawl3
             newRow("ex7") = bnpos1.Text
             newRow("ex8") = autopos.Text
             newRow("ex9") = bit.Text
+            newRow("ex10") = txtmstyle.Text
+            newRow("ex11") = txttrans.Text
 
             ds.Tables("crawl3").Rows.Add(newRow)
             da.Update(ds, "crawl3")
@@ -426,6 +435,8 @@ Partial Public Class crawl3
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
 
             Label10.Text = MaxRows
@@ -475,6 +486,8 @@ Partial Public Class crawl3
             newRow("ex7") = bnpos1.Text
             newRow("ex8") = autopos.Text
             newRow("ex9") = bit.Text
+            newRow("ex10") = txtmstyle.Text
+            newRow("ex11") = txttrans.Text
 
             ds.Tables("crawl3").Rows.Add(newRow)
             da.Update(ds, "crawl3")
@@ -495,6 +508,8 @@ Partial Public Class crawl3
             con.ConnectionString = dbProvider & dbSource
             con.Open()
 
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
 
             Label10.Text = MaxRows

@@ -186,8 +186,26 @@ Partial Public Class crawl3
             ' for changed rows.
             Dim builder As New OleDbCommandBuilder(da)
             Dim newRow As DataRow = ds.Tables("crawl3").NewRow()
-            ' Only FirstName is set; every other column of the new row stays DBNull.
+            ' The two boxes give FirstName and Address1; the other columns take the shown fields.
             newRow("FirstName") = txtbn1.Text
+            newRow("Surname") = bnpos.Text
+            newRow("Address1") = txtcn2.Text
+            newRow("Address2") = cnpos.Text
+            newRow("Address3") = txtsc.Text
+            newRow("Postcode") = scpos.Text
+            newRow("Phone") = txtlg1.Text
+            newRow("Email") = lg1pos.Text
+            newRow("ex1") = txtlg2.Text
+            newRow("ex2") = lg2pos.Text
+            newRow("ex3") = txtcsw.Text
+            newRow("ex4") = txtcsh.Text
+            newRow("ex5") = txtcsa.Text
+            newRow("ex6") = speed.Text
+            newRow("ex7") = bnpos1.Text
+            newRow("ex8") = autopos.Text
+            newRow("ex9") = bit.Text
+            newRow("ex10") = txtmstyle.Text
+            newRow("ex11") = txttrans.Text
 
             ds.Tables("crawl3").Rows.Add(newRow)
             da.Update(ds, "crawl3")
@@ -209,9 +227,12 @@ Partial Public Class crawl3
 
             con.Open()
 
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             ' The count is read back from the DataSet, so it includes the row just added. For
             ' example, 4 rows become 5.
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
 
             Label2.Text = MaxRows
             con.Close()
@@ -224,6 +245,24 @@ Partial Public Class crawl3
             Dim builder As New OleDbCommandBuilder(da)
             Dim newRow As DataRow = ds.Tables("crawl3").NewRow()
             newRow("FirstName") = txtbn1.Text
+            newRow("Surname") = bnpos.Text
+            newRow("Address1") = txtcn2.Text
+            newRow("Address2") = cnpos.Text
+            newRow("Address3") = txtsc.Text
+            newRow("Postcode") = scpos.Text
+            newRow("Phone") = txtlg1.Text
+            newRow("Email") = lg1pos.Text
+            newRow("ex1") = txtlg2.Text
+            newRow("ex2") = lg2pos.Text
+            newRow("ex3") = txtcsw.Text
+            newRow("ex4") = txtcsh.Text
+            newRow("ex5") = txtcsa.Text
+            newRow("ex6") = speed.Text
+            newRow("ex7") = bnpos1.Text
+            newRow("ex8") = autopos.Text
+            newRow("ex9") = bit.Text
+            newRow("ex10") = txtmstyle.Text
+            newRow("ex11") = txttrans.Text
 
             ds.Tables("crawl3").Rows.Add(newRow)
             da.Update(ds, "crawl3")
@@ -246,7 +285,10 @@ Partial Public Class crawl3
 
             con.Open()
 
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
+            inc = MaxRows - 1
 
             Label2.Text = MaxRows
             con.Close()
@@ -254,11 +296,14 @@ Partial Public Class crawl3
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
+        If inc < 0 OrElse inc >= MaxRows Then
+            MsgBox("No More Rows")
+            Exit Sub
+        End If
         Dim builder As New OleDbCommandBuilder(da)
-        ' Writes txtbn1 into column 1 and txtcn2 into column 2 of the current row. Calling this
-        ' with no rows fails at Rows(inc).
+        ' Writes txtbn1 into column 1 and txtcn2 into column 3 of the current row.
         ds.Tables("crawl3").Rows(inc).Item(1) = txtbn1.Text
-        ds.Tables("crawl3").Rows(inc).Item(2) = txtcn2.Text
+        ds.Tables("crawl3").Rows(inc).Item(3) = txtcn2.Text
         da.Update(ds, "crawl3")
         MsgBox("Data updated")
     End Sub

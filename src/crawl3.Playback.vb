@@ -30,6 +30,8 @@ Partial Public Class crawl3
             drow.Item("ex7") = bnpos1.Text
             drow.Item("ex8") = autopos.Text
             drow.Item("ex9") = bit.Text
+            drow.Item("ex10") = txtmstyle.Text
+            drow.Item("ex11") = txttrans.Text
             ds.Tables("crawl3").Rows.Add(drow)
             da.Update(ds, "crawl3")
             MsgBox("New File added Succesfully")
@@ -50,6 +52,8 @@ Partial Public Class crawl3
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
             End With
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             ' Label9 and Label10 now both show the new row count, so the current-record display
             ' points at the added row.
             MaxRows = ds.Tables("crawl3").Rows.Count
@@ -94,6 +98,8 @@ Partial Public Class crawl3
             drow.Item("ex7") = bnpos1.Text
             drow.Item("ex8") = autopos.Text
             drow.Item("ex9") = bit.Text
+            drow.Item("ex10") = txtmstyle.Text
+            drow.Item("ex11") = txttrans.Text
             ds.Tables("crawl3").Rows.Add(drow)
             da.Update(ds, "crawl3")
             MsgBox("New File added Succesfully")
@@ -114,6 +120,8 @@ Partial Public Class crawl3
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
             End With
+            ds.Tables("crawl3").Clear()
+            da.Fill(ds, "crawl3")
             MaxRows = ds.Tables("crawl3").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows

@@ -112,6 +112,8 @@ Partial Public Class crawl4
             newCust("ex7") = bnpos1.Text
             newCust("ex8") = autopos.Text
             newCust("ex9") = bit.Text
+            newCust("ex10") = txtmstyle.Text
+            newCust("ex11") = txttrans.Text
 
             ds.Tables("crawl4").Rows.Add(newCust)
             da.Update(ds, "crawl4")
@@ -128,8 +130,9 @@ Partial Public Class crawl4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
-            ' The count comes from the DataSet in memory. Opening the connection above does not
-            ' reload it.
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
+            ' The count comes from the table as read again after the save.
             MaxRows = ds.Tables("crawl4").Rows.Count
             Label10.Text = MaxRows
             ' The new row is last, so position and total both show the count, for example 5 and 5
@@ -182,6 +185,8 @@ Partial Public Class crawl4
             newCust("ex7") = bnpos1.Text
             newCust("ex8") = autopos.Text
             newCust("ex9") = bit.Text
+            newCust("ex10") = txtmstyle.Text
+            newCust("ex11") = txttrans.Text
 
             ds.Tables("crawl4").Rows.Add(newCust)
             da.Update(ds, "crawl4")
@@ -198,6 +203,8 @@ Partial Public Class crawl4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             MaxRows = ds.Tables("crawl4").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows
@@ -344,6 +351,8 @@ Partial Public Class crawl4
             newCust("ex7") = bnpos1.Text
             newCust("ex8") = autopos.Text
             newCust("ex9") = bit.Text
+            newCust("ex10") = txtmstyle.Text
+            newCust("ex11") = txttrans.Text
 
             ds.Tables("crawl4").Rows.Add(newCust)
             da.Update(ds, "crawl4")
@@ -360,6 +369,8 @@ Partial Public Class crawl4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             MaxRows = ds.Tables("crawl4").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows
@@ -405,6 +416,8 @@ Partial Public Class crawl4
             newCust("ex7") = bnpos1.Text
             newCust("ex8") = autopos.Text
             newCust("ex9") = bit.Text
+            newCust("ex10") = txtmstyle.Text
+            newCust("ex11") = txttrans.Text
 
             ds.Tables("crawl4").Rows.Add(newCust)
             da.Update(ds, "crawl4")
@@ -421,6 +434,8 @@ Partial Public Class crawl4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             MaxRows = ds.Tables("crawl4").Rows.Count
             Label10.Text = MaxRows
             Label9.Text = MaxRows

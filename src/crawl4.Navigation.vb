@@ -188,8 +188,26 @@ Partial Public Class crawl4
             ' a primary key in tblContacts.
             Dim cb As New OleDb.OleDbCommandBuilder(da)
             Dim newRow As DataRow = ds.Tables("crawl4").NewRow
-            ' Only FirstName is set. The other columns are left to the database defaults.
+            ' The two boxes give FirstName and Address1, the shown fields the other columns.
             newRow.Item("FirstName") = txtbn1.Text
+            newRow.Item("Surname") = bnpos.Text
+            newRow.Item("Address1") = txtcn2.Text
+            newRow.Item("Address2") = cnpos.Text
+            newRow.Item("Address3") = txtsc.Text
+            newRow.Item("Postcode") = scpos.Text
+            newRow.Item("Phone") = txtlg1.Text
+            newRow.Item("Email") = lg1pos.Text
+            newRow.Item("ex1") = txtlg2.Text
+            newRow.Item("ex2") = lg2pos.Text
+            newRow.Item("ex3") = txtcsw.Text
+            newRow.Item("ex4") = txtcsh.Text
+            newRow.Item("ex5") = txtcsa.Text
+            newRow.Item("ex6") = speed.Text
+            newRow.Item("ex7") = bnpos1.Text
+            newRow.Item("ex8") = autopos.Text
+            newRow.Item("ex9") = bit.Text
+            newRow.Item("ex10") = txtmstyle.Text
+            newRow.Item("ex11") = txttrans.Text
             ds.Tables("crawl4").Rows.Add(newRow)
             da.Update(ds, "crawl4")
             MsgBox("New Record added to the Database")
@@ -207,9 +225,12 @@ Partial Public Class crawl4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             ' This count comes from the in-memory table, which already includes the row just
             ' added.
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
 
@@ -217,6 +238,24 @@ Partial Public Class crawl4
             Dim cb As New OleDb.OleDbCommandBuilder(da)
             Dim newRow As DataRow = ds.Tables("crawl4").NewRow
             newRow.Item("FirstName") = txtbn1.Text
+            newRow.Item("Surname") = bnpos.Text
+            newRow.Item("Address1") = txtcn2.Text
+            newRow.Item("Address2") = cnpos.Text
+            newRow.Item("Address3") = txtsc.Text
+            newRow.Item("Postcode") = scpos.Text
+            newRow.Item("Phone") = txtlg1.Text
+            newRow.Item("Email") = lg1pos.Text
+            newRow.Item("ex1") = txtlg2.Text
+            newRow.Item("ex2") = lg2pos.Text
+            newRow.Item("ex3") = txtcsw.Text
+            newRow.Item("ex4") = txtcsh.Text
+            newRow.Item("ex5") = txtcsa.Text
+            newRow.Item("ex6") = speed.Text
+            newRow.Item("ex7") = bnpos1.Text
+            newRow.Item("ex8") = autopos.Text
+            newRow.Item("ex9") = bit.Text
+            newRow.Item("ex10") = txtmstyle.Text
+            newRow.Item("ex11") = txttrans.Text
             ds.Tables("crawl4").Rows.Add(newRow)
             da.Update(ds, "crawl4")
             MsgBox("New Record added to the Database")
@@ -236,22 +275,25 @@ Partial Public Class crawl4
             dbSource = "data Source= D:\channelHD\Data\crawl4.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             MaxRows = ds.Tables("crawl4").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
         End If
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
-        ' The builder must exist before da.Update. Only columns 1 and 2 of the current row are
+        ' The builder must exist before da.Update. Only columns 1 and 3 of the current row are
         ' written back.
-        If inc = -1 Then
+        If inc < 0 OrElse inc >= MaxRows Then
             MsgBox("No More Rows")
             Exit Sub
         End If
         Dim cb As New OleDb.OleDbCommandBuilder(da)
         ds.Tables("crawl4").Rows(inc).Item(1) = txtbn1.Text
-        ds.Tables("crawl4").Rows(inc).Item(2) = txtcn2.Text
+        ds.Tables("crawl4").Rows(inc).Item(3) = txtcn2.Text
         da.Update(ds, "crawl4")
         MsgBox("Data updated")
     End Sub

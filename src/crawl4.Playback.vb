@@ -79,6 +79,8 @@ Partial Public Class crawl4
 
             rowNew("ex8") = autopos.Text
             rowNew("ex9") = bit.Text
+            rowNew("ex10") = txtmstyle.Text
+            rowNew("ex11") = txttrans.Text
             ' add the ds DataSet to the data adapter
             ds.Tables("crawl4").Rows.Add(rowNew)
             da.Update(ds, "crawl4")
@@ -104,6 +106,8 @@ Partial Public Class crawl4
 
             con.Open()
 
+            ds.Tables("crawl4").Clear()
+            da.Fill(ds, "crawl4")
             ' MaxRows is recomputed from the in-memory table after the insert, so the counters
             ' include the new row.
             MaxRows = ds.Tables("crawl4").Rows.Count
@@ -155,6 +159,8 @@ Partial Public Class crawl4
 
                 rowNew("ex8") = autopos.Text
                 rowNew("ex9") = bit.Text
+                rowNew("ex10") = txtmstyle.Text
+                rowNew("ex11") = txttrans.Text
                 ' add the ds DataSet to the data adapter
                 ds.Tables("crawl4").Rows.Add(rowNew)
                 da.Update(ds, "crawl4")
@@ -180,6 +186,8 @@ Partial Public Class crawl4
 
                 con.Open()
 
+                ds.Tables("crawl4").Clear()
+                da.Fill(ds, "crawl4")
                 MaxRows = ds.Tables("crawl4").Rows.Count
 
                 Label10.Text = CStr(MaxRows)

@@ -214,9 +214,27 @@ Partial Public Class Crawlsettings2
             Dim cb As New OleDbCommandBuilder(da)
             Dim dr1 As DataRow
             dr1 = ds.Tables("crawl2").NewRow
-            ' Only the FirstName column is filled from the form. Every other column of the new row
-            ' keeps its default.
+            ' The two boxes fill FirstName and Address1. Every other column of the new row takes
+            ' the shown record's field.
             dr1("FirstName") = txtbn1.Text
+            dr1("Surname") = bnpos.Text
+            dr1("Address1") = txtcn2.Text
+            dr1("Address2") = cnpos.Text
+            dr1("Address3") = txtsc.Text
+            dr1("Postcode") = scpos.Text
+            dr1("Phone") = txtlg1.Text
+            dr1("Email") = lg1pos.Text
+            dr1("ex1") = txtlg2.Text
+            dr1("ex2") = lg2pos.Text
+            dr1("ex3") = txtcsw.Text
+            dr1("ex4") = txtcsh.Text
+            dr1("ex5") = txtcsa.Text
+            dr1("ex6") = speed.Text
+            dr1("ex7") = bnpos1.Text
+            dr1("ex8") = autopos.Text
+            dr1("ex9") = bit.Text
+            dr1("ex10") = txtmstyle.Text
+            dr1("ex11") = txttrans.Text
             ds.Tables("crawl2").Rows.Add(dr1)
             da.Update(ds, "crawl2")
             MsgBox("New Record added to the Database")
@@ -234,8 +252,11 @@ Partial Public Class Crawlsettings2
             dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
             con.ConnectionString = dbProvider & dbSource
             con.Open()
+            ds.Tables("crawl2").Clear()
+            da.Fill(ds, "crawl2")
             ' MaxRows is recounted from the in-memory table, which now includes the added row.
             MaxRows = ds.Tables("crawl2").Rows.Count
+            inc = MaxRows - 1
             Label2.Text = MaxRows
             con.Close()
 
@@ -246,6 +267,24 @@ Partial Public Class Crawlsettings2
                 Dim dr1 As DataRow
                 dr1 = ds.Tables("crawl2").NewRow
                 dr1("FirstName") = txtbn1.Text
+                dr1("Surname") = bnpos.Text
+                dr1("Address1") = txtcn2.Text
+                dr1("Address2") = cnpos.Text
+                dr1("Address3") = txtsc.Text
+                dr1("Postcode") = scpos.Text
+                dr1("Phone") = txtlg1.Text
+                dr1("Email") = lg1pos.Text
+                dr1("ex1") = txtlg2.Text
+                dr1("ex2") = lg2pos.Text
+                dr1("ex3") = txtcsw.Text
+                dr1("ex4") = txtcsh.Text
+                dr1("ex5") = txtcsa.Text
+                dr1("ex6") = speed.Text
+                dr1("ex7") = bnpos1.Text
+                dr1("ex8") = autopos.Text
+                dr1("ex9") = bit.Text
+                dr1("ex10") = txtmstyle.Text
+                dr1("ex11") = txttrans.Text
                 ds.Tables("crawl2").Rows.Add(dr1)
                 da.Update(ds, "crawl2")
                 MsgBox("New Record added to the Database")
@@ -264,7 +303,10 @@ Partial Public Class Crawlsettings2
                 dbSource = "data Source= D:\channelHD\Data\crawl2.mdb"
                 con.ConnectionString = dbProvider & dbSource
                 con.Open()
+                ds.Tables("crawl2").Clear()
+                da.Fill(ds, "crawl2")
                 MaxRows = ds.Tables("crawl2").Rows.Count
+                inc = MaxRows - 1
                 Label2.Text = MaxRows
                 con.Close()
             End If
@@ -273,14 +315,14 @@ Partial Public Class Crawlsettings2
     End Sub
 
     Private Sub btnUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate2.Click
-        ' Only columns 1 and 2 of the current row are changed before the adapter writes them back.
+        ' Only columns 1 and 3 of the current row are changed before the adapter writes them back.
         If MaxRows = "0" Or inc < 0 Then
             MsgBox("No More Rows")
             Exit Sub
         End If
         Dim cb As New OleDbCommandBuilder(da)
         ds.Tables("crawl2").Rows(inc).Item(1) = txtbn1.Text
-        ds.Tables("crawl2").Rows(inc).Item(2) = txtcn2.Text
+        ds.Tables("crawl2").Rows(inc).Item(3) = txtcn2.Text
         da.Update(ds, "crawl2")
         MsgBox("Data updated")
     End Sub

@@ -169,6 +169,20 @@ Public Class CrawlTests
     End Sub
 
     <Fact>
+    Public Sub Crawl4SaveAddsARecordItsLastButtonShows()
+        Dim banner As String = Wave("banner.wav", 1)
+        Insert("crawl4.mdb", CrawlRecord(Picture("first.png", 200)))
+        Dim form As crawl4 = Forms.crawl4
+        form.Show()
+        Raise(form.btnAddNew1)
+        form.txtbn.Text = banner
+        Raise(form.btnComit)
+        Raise(form.Button10)
+        Assert.Equal(banner, form.txtbn.Text)
+        Assert.Equal("1", form.txttrans.Text)
+    End Sub
+
+    <Fact>
     Public Sub Crawl4DeleteRemovesTheRecordFromItsOwnDatabase()
         Insert("crawl4.mdb", CrawlRecord(Picture("first.png", 200)), CrawlRecord(Picture("second.png", 300)))
         Dim form As crawl4 = Forms.crawl4

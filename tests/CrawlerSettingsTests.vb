@@ -25,15 +25,15 @@ Public Class CrawlerSettingsTests
         End Using
     End Sub
 
-    ' The banner paths (FirstName) of the database's rows, in key order.
-    Private Function Banners(ByVal db As String) As List(Of String)
+    ' The banner paths (FirstName), or another column, of the database's rows in key order (Nothing for null).
+    Private Function Banners(ByVal db As String, Optional ByVal column As String = "FirstName") As List(Of String)
         Dim list As New List(Of String)
         Using con As New SqliteConnection("Data Source=" & Data("Data\" & db))
             con.Open()
-            Using cmd As New SqliteCommand("select FirstName from tblContacts order by ID", con)
+            Using cmd As New SqliteCommand("select " & column & " from tblContacts order by ID", con)
                 Using r As SqliteDataReader = cmd.ExecuteReader()
                     While r.Read()
-                        list.Add(r.GetString(0))
+                        list.Add(If(r.IsDBNull(0), Nothing, r.GetString(0)))
                     End While
                 End Using
             End Using
@@ -64,6 +64,56 @@ Public Class CrawlerSettingsTests
         again.Show()
         Assert.Equal("1", again.Label10.Text)
         Assert.Equal(clip, again.txtbn.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Crawlsettings1ASavedRecordCanBeUpdatedInTheSameSession()
+        Dim clip As String = Wave("banner.wav", 1), other As String = Wave("other.wav", 1)
+        Dim form As Crawlsettings1 = Forms.Crawlsettings1
+        form.Show()
+        Raise(form.btnAddNew1)
+        form.txtbn.Text = clip
+        Raise(form.btnComit)
+        Raise(form.btnedit)
+        form.txtbn.Text = other
+        Raise(form.btnUpdate)
+        Assert.Equal(New String() {other}, Banners("AddressBook.mdb").ToArray())
+    End Sub
+
+    ' The hidden two-box editor of the crawl windows: the boxes give the banner (column 1) and the company
+    ' name (column 3), the shown fields the rest; a committed record can be updated, shown and deleted.
+    <Fact>
+    Public Sub Crawl3TwoBoxCommitThenUpdateKeepsEachBoxInItsColumn()
+        Dim banner As String = Wave("banner.wav", 1), company As String = Wave("company.wav", 1)
+        Dim form As crawl3 = Forms.crawl3
+        form.Show()
+        Raise(form.btnAddNew2)
+        form.txtbn1.Text = banner
+        form.txtcn2.Text = "first"
+        Raise(form.btnCommit2)
+        form.txtcn2.Text = company
+        Raise(form.btnUpdate2)
+        Assert.Equal(New String() {banner, "0", company, "1"}, {"FirstName", "Surname", "Address1", "ex11"}.Select(Function(c) Banners("crawl3.mdb", c).Single()).ToArray())
+        form.Close()
+        Forms.crawl3 = Nothing
+        Dim again As crawl3 = Forms.crawl3
+        again.Show()
+        Assert.Equal(company, again.txtcn.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Crawl2TwoBoxEditorOnAnEmptyTable()
+        Dim form As crawl2 = Forms.crawl2
+        form.Show()
+        Raise(form.btnUpdate2)
+        Assert.Contains("No More Rows", Messages)
+        Raise(form.btnAddNew2)
+        form.txtcn2.Text = "company"
+        Raise(form.btnCommit2)
+        Raise(form.cancel)
+        Assert.Equal("company", form.txtcn.Text)
+        Raise(form.btnDelete2)
+        Assert.Empty(Banners("crawl2.mdb"))
     End Sub
 
     <Fact>
